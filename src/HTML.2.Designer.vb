@@ -1,0 +1,54 @@
+Partial Class HTML
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Dir1 As Microsoft.VisualBasic.Compatibility.VB6.DirListBox
+    Friend WithEvents Drive1 As Microsoft.VisualBasic.Compatibility.VB6.DriveListBox
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents FileListBox1 As Microsoft.VisualBasic.Compatibility.VB6.FileListBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents ScriviNotaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScriviGruppoNotaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents messaggio As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScriviNotaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScriviGruppoNotaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScriviTuttoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScriviNotaToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScriviGruppoNotaToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScriviTuttoToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScriviPaginaHTMLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScriviPDFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EsciToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScriviSingolaNotaEVariantiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScriviTutteLeNoteEVariantiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScriviPDFSingolaNotaEVariantiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScriviPDFTutteLeNoteEVariantiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScriveTutteLeNoteETutteLeTonalitàToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ScriveTutteLeNoteETutteLeTonalitàInPDFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ScriveFrameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+End Class
