@@ -112,4 +112,13 @@ Partial Public Class HTML
             MyBase.Dispose(disposing)
         End Try
     End Sub
+
+    Public Sub ScriviCellNew(ByVal NomefileAsp As String, ByVal Titolo As String)
+    End Sub
+
+    Public Sub ScriviCercaHTML()
+    End Sub
+
+    Public Sub CopiaIcone()
+    End Sub
 End Class

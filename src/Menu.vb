@@ -592,6 +592,9 @@ Public Class Menu
                 Ric.Close()
             Else
                 Ric.Close()
+                ' The key is already there: RsControllo moves to its row, so that row is the one written.
+                RsControllo.MoveFirst()
+                Do Until RsControllo.Fields("Controllo").Value = Stringa : RsControllo.MoveNext() : Loop
             End If
             RsControllo.Fields("Capotasto").Value = Cont
             RsControllo.Fields("Controllo").Value = Stringa

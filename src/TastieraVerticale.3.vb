@@ -46,7 +46,7 @@ Partial Public Class TastieraVerticale
         ' if that file is absent.
         Stringa = "Mezzomanico" & val1
         nomedafissare = Stringa
-        val2 = System.IO.Path.Combine(MyDirPath & "\Resources", nomedafissare & ".jpg")
+        val2 = System.IO.Path.Combine(MyDirPath, "Resources", nomedafissare & ".jpg")
         Myaccordo.Image = Image.FromFile(val2)
         spostamento = 0
         ' Capotasto 0 or 1 gives an offset of 0, and capotasto 5 gives 4. Fret numbers are reduced

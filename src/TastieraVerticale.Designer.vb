@@ -1,6 +1,783 @@
 Partial Class TastieraVerticale
     Inherits System.Windows.Forms.Form
 
+    'Crea i controlli; le parti 2 e 3 ne configurano la maggior parte.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.A0 = New System.Windows.Forms.PictureBox()
+        Me.A1 = New System.Windows.Forms.PictureBox()
+        Me.A2 = New System.Windows.Forms.PictureBox()
+        Me.A3 = New System.Windows.Forms.PictureBox()
+        Me.A4 = New System.Windows.Forms.PictureBox()
+        Me.A5 = New System.Windows.Forms.PictureBox()
+        Me.A6 = New System.Windows.Forms.PictureBox()
+        Me.B0 = New System.Windows.Forms.PictureBox()
+        Me.B1 = New System.Windows.Forms.PictureBox()
+        Me.B2 = New System.Windows.Forms.PictureBox()
+        Me.B3 = New System.Windows.Forms.PictureBox()
+        Me.B4 = New System.Windows.Forms.PictureBox()
+        Me.B5 = New System.Windows.Forms.PictureBox()
+        Me.B6 = New System.Windows.Forms.PictureBox()
+        Me.D0 = New System.Windows.Forms.PictureBox()
+        Me.D1 = New System.Windows.Forms.PictureBox()
+        Me.D2 = New System.Windows.Forms.PictureBox()
+        Me.D3 = New System.Windows.Forms.PictureBox()
+        Me.D4 = New System.Windows.Forms.PictureBox()
+        Me.D5 = New System.Windows.Forms.PictureBox()
+        Me.D6 = New System.Windows.Forms.PictureBox()
+        Me.G0 = New System.Windows.Forms.PictureBox()
+        Me.G1 = New System.Windows.Forms.PictureBox()
+        Me.G2 = New System.Windows.Forms.PictureBox()
+        Me.G3 = New System.Windows.Forms.PictureBox()
+        Me.G4 = New System.Windows.Forms.PictureBox()
+        Me.G5 = New System.Windows.Forms.PictureBox()
+        Me.G6 = New System.Windows.Forms.PictureBox()
+        Me.E10 = New System.Windows.Forms.PictureBox()
+        Me.E11 = New System.Windows.Forms.PictureBox()
+        Me.E12 = New System.Windows.Forms.PictureBox()
+        Me.E13 = New System.Windows.Forms.PictureBox()
+        Me.E14 = New System.Windows.Forms.PictureBox()
+        Me.E15 = New System.Windows.Forms.PictureBox()
+        Me.E16 = New System.Windows.Forms.PictureBox()
+        Me.E60 = New System.Windows.Forms.PictureBox()
+        Me.E61 = New System.Windows.Forms.PictureBox()
+        Me.E62 = New System.Windows.Forms.PictureBox()
+        Me.E63 = New System.Windows.Forms.PictureBox()
+        Me.E64 = New System.Windows.Forms.PictureBox()
+        Me.E65 = New System.Windows.Forms.PictureBox()
+        Me.E66 = New System.Windows.Forms.PictureBox()
+        Me.A10 = New System.Windows.Forms.PictureBox()
+        Me.A11 = New System.Windows.Forms.PictureBox()
+        Me.A12 = New System.Windows.Forms.PictureBox()
+        Me.A13 = New System.Windows.Forms.PictureBox()
+        Me.A14 = New System.Windows.Forms.PictureBox()
+        Me.A20 = New System.Windows.Forms.PictureBox()
+        Me.A21 = New System.Windows.Forms.PictureBox()
+        Me.A22 = New System.Windows.Forms.PictureBox()
+        Me.A23 = New System.Windows.Forms.PictureBox()
+        Me.A30 = New System.Windows.Forms.PictureBox()
+        Me.A31 = New System.Windows.Forms.PictureBox()
+        Me.A32 = New System.Windows.Forms.PictureBox()
+        Me.A40 = New System.Windows.Forms.PictureBox()
+        Me.A41 = New System.Windows.Forms.PictureBox()
+        Me.A50 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.Myaccordo = New System.Windows.Forms.PictureBox()
+        Me.PictureBox52 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox53 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox54 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox55 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox56 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox57 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox58 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox59 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox60 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox61 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox62 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox63 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox64 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox65 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox66 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox67 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox68 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox69 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox70 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox71 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox72 = New System.Windows.Forms.PictureBox()
+        Me.punto1_2 = New System.Windows.Forms.PictureBox()
+        Me.punto1_1 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox75 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox76 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox77 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox78 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox79 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox80 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox81 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox82 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox83 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox84 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox85 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox86 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox87 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox88 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox89 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox90 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox91 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox92 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox93 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox94 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox95 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox96 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox97 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox98 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox99 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox100 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox101 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox102 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox103 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox104 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox105 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox106 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox107 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox108 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox109 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox110 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox111 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox112 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox113 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox114 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox115 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox116 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox117 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox118 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox119 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox120 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox121 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox122 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox123 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox124 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox125 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox126 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox127 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox128 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox129 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox130 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox131 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox132 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox133 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox134 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox135 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox136 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox137 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox138 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox139 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox140 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox141 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox142 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox143 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox144 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox145 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox146 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox147 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox148 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox149 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox150 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox151 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox152 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox153 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox154 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox155 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox156 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox157 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox158 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox159 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox160 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox161 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox162 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox163 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox164 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox165 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox166 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox167 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox168 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox169 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox170 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox171 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox172 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox173 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox174 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox175 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox176 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox177 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox178 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox179 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox180 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox181 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox182 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox183 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox184 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox185 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox186 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox187 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox188 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox189 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox190 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox191 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox192 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox193 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox194 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox195 = New System.Windows.Forms.PictureBox()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.TextBox2 = New System.Windows.Forms.TextBox()
+        Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.TextBox4 = New System.Windows.Forms.TextBox()
+        Me.TextBox5 = New System.Windows.Forms.TextBox()
+        Me.TextBox6 = New System.Windows.Forms.TextBox()
+        Me.TextBox7 = New System.Windows.Forms.TextBox()
+        Me.TextBox8 = New System.Windows.Forms.TextBox()
+        Me.TextBox9 = New System.Windows.Forms.TextBox()
+        Me.TextBox10 = New System.Windows.Forms.TextBox()
+        Me.TextBox11 = New System.Windows.Forms.TextBox()
+        Me.TextBox12 = New System.Windows.Forms.TextBox()
+        Me.TextBox13 = New System.Windows.Forms.TextBox()
+        Me.TextBox14 = New System.Windows.Forms.TextBox()
+        Me.TextBox15 = New System.Windows.Forms.TextBox()
+        Me.TextBox16 = New System.Windows.Forms.TextBox()
+        Me.TextBox17 = New System.Windows.Forms.TextBox()
+        Me.TextBox18 = New System.Windows.Forms.TextBox()
+        Me.TextBox19 = New System.Windows.Forms.TextBox()
+        Me.LblStatus = New System.Windows.Forms.TextBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.Button6 = New System.Windows.Forms.Button()
+        Me.Button7 = New System.Windows.Forms.Button()
+        Me.Button8 = New System.Windows.Forms.Button()
+        Me.Button40 = New System.Windows.Forms.Button()
+        Me.Button41 = New System.Windows.Forms.Button()
+        Me.Button42 = New System.Windows.Forms.Button()
+        Me.Button43 = New System.Windows.Forms.Button()
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox2 = New System.Windows.Forms.ComboBox()
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
+        Me.RadioButton1 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton2 = New System.Windows.Forms.RadioButton()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.ProvaImmagineToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ImmaginiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CreaSoloAccordoAVideoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CreaTuttiGliAccordiDelDatabaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VisualizzaImmagineSalvata = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EsciToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
+        Me.ShapeContainer1 = New Microsoft.VisualBasic.PowerPacks.ShapeContainer()
+        Me.LineShape1 = New Microsoft.VisualBasic.PowerPacks.LineShape()
+        Me.SuspendLayout()
+        'MenuStrip1
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ProvaImmagineToolStripMenuItem, Me.ImmaginiToolStripMenuItem, Me.EsciToolStripMenuItem})
+        Me.MenuStrip1.Name = "MenuStrip1"
+        'ProvaImmagineToolStripMenuItem
+        Me.ProvaImmagineToolStripMenuItem.Name = "ProvaImmagineToolStripMenuItem"
+        Me.ProvaImmagineToolStripMenuItem.Text = "Prova immagine"
+        'ImmaginiToolStripMenuItem
+        Me.ImmaginiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CreaSoloAccordoAVideoToolStripMenuItem, Me.CreaTuttiGliAccordiDelDatabaseToolStripMenuItem, Me.VisualizzaImmagineSalvata})
+        Me.ImmaginiToolStripMenuItem.Name = "ImmaginiToolStripMenuItem"
+        Me.ImmaginiToolStripMenuItem.Text = "Immagini"
+        'CreaSoloAccordoAVideoToolStripMenuItem
+        Me.CreaSoloAccordoAVideoToolStripMenuItem.Name = "CreaSoloAccordoAVideoToolStripMenuItem"
+        Me.CreaSoloAccordoAVideoToolStripMenuItem.Text = "Crea solo accordo a video"
+        'CreaTuttiGliAccordiDelDatabaseToolStripMenuItem
+        Me.CreaTuttiGliAccordiDelDatabaseToolStripMenuItem.Name = "CreaTuttiGliAccordiDelDatabaseToolStripMenuItem"
+        Me.CreaTuttiGliAccordiDelDatabaseToolStripMenuItem.Text = "Crea tutti gli accordi del database"
+        'VisualizzaImmagineSalvata
+        Me.VisualizzaImmagineSalvata.Name = "VisualizzaImmagineSalvata"
+        Me.VisualizzaImmagineSalvata.Text = "Visualizza immagine salvata"
+        'EsciToolStripMenuItem
+        Me.EsciToolStripMenuItem.Name = "EsciToolStripMenuItem"
+        Me.EsciToolStripMenuItem.Text = "Esci"
+        'Label1
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(400, 35)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "Nota"
+        'Label2
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(572, 35)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Text = "Tono"
+        'Label3
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(785, 35)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Text = "Id"
+        'TextBox1
+        Me.TextBox1.Location = New System.Drawing.Point(440, 32)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(120, 20)
+        'TextBox2
+        Me.TextBox2.Location = New System.Drawing.Point(612, 32)
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Size = New System.Drawing.Size(160, 20)
+        'TextBox13
+        Me.TextBox13.Location = New System.Drawing.Point(805, 32)
+        Me.TextBox13.Name = "TextBox13"
+        Me.TextBox13.Size = New System.Drawing.Size(60, 20)
+        'Button4
+        Me.Button4.Location = New System.Drawing.Point(880, 30)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(100, 25)
+        Me.Button4.Text = "Pagina Web"
+        'LinkLabel1
+        Me.LinkLabel1.AutoSize = True
+        Me.LinkLabel1.Location = New System.Drawing.Point(995, 35)
+        Me.LinkLabel1.Name = "LinkLabel1"
+        Me.LinkLabel1.Text = "Sito accordi"
+        'Label17
+        Me.Label17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label17.Location = New System.Drawing.Point(572, 268)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(200, 28)
+        Me.Label17.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        'Button6
+        Me.Button6.Location = New System.Drawing.Point(780, 268)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(40, 28)
+        Me.Button6.Text = "|<"
+        'Button8
+        Me.Button8.Location = New System.Drawing.Point(822, 268)
+        Me.Button8.Name = "Button8"
+        Me.Button8.Size = New System.Drawing.Size(40, 28)
+        Me.Button8.Text = "<"
+        'Button7
+        Me.Button7.Location = New System.Drawing.Point(864, 268)
+        Me.Button7.Name = "Button7"
+        Me.Button7.Size = New System.Drawing.Size(40, 28)
+        Me.Button7.Text = ">"
+        'Button5
+        Me.Button5.Location = New System.Drawing.Point(906, 268)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(40, 28)
+        Me.Button5.Text = ">|"
+        'Myaccordo
+        Me.Myaccordo.Location = New System.Drawing.Point(58, 100)
+        Me.Myaccordo.Name = "Myaccordo"
+        Me.Myaccordo.Size = New System.Drawing.Size(265, 440)
+        Me.Myaccordo.Tag = "NO"
+        'A10
+        Me.A10.Image = Global.Chitarra.My.Resources.Resources._10
+        Me.A10.Location = New System.Drawing.Point(64, 137)
+        Me.A10.Name = "A10"
+        Me.A10.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        'A11
+        Me.A11.Image = Global.Chitarra.My.Resources.Resources._11
+        Me.A11.Location = New System.Drawing.Point(64, 137)
+        Me.A11.Name = "A11"
+        Me.A11.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        'A12
+        Me.A12.Image = Global.Chitarra.My.Resources.Resources._12
+        Me.A12.Location = New System.Drawing.Point(64, 137)
+        Me.A12.Name = "A12"
+        Me.A12.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        'A13
+        Me.A13.Image = Global.Chitarra.My.Resources.Resources._13
+        Me.A13.Location = New System.Drawing.Point(64, 137)
+        Me.A13.Name = "A13"
+        Me.A13.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        'A14
+        Me.A14.Image = Global.Chitarra.My.Resources.Resources._14
+        Me.A14.Location = New System.Drawing.Point(64, 137)
+        Me.A14.Name = "A14"
+        Me.A14.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        'A20
+        Me.A20.Image = Global.Chitarra.My.Resources.Resources._20
+        Me.A20.Location = New System.Drawing.Point(64, 137)
+        Me.A20.Name = "A20"
+        Me.A20.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        'A21
+        Me.A21.Image = Global.Chitarra.My.Resources.Resources._21
+        Me.A21.Location = New System.Drawing.Point(64, 137)
+        Me.A21.Name = "A21"
+        Me.A21.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        'A22
+        Me.A22.Image = Global.Chitarra.My.Resources.Resources._22
+        Me.A22.Location = New System.Drawing.Point(64, 137)
+        Me.A22.Name = "A22"
+        Me.A22.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        'A23
+        Me.A23.Image = Global.Chitarra.My.Resources.Resources._23
+        Me.A23.Location = New System.Drawing.Point(64, 137)
+        Me.A23.Name = "A23"
+        Me.A23.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        'PictureBox52
+        Me.PictureBox52.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox52.Location = New System.Drawing.Point(1239, 406)
+        Me.PictureBox52.Name = "PictureBox52"
+        Me.PictureBox52.Size = New System.Drawing.Size(21, 21)
+        Me.PictureBox52.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox52.Tag = "MIC23"
+        'PictureBox53
+        Me.PictureBox53.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox53.Location = New System.Drawing.Point(1216, 406)
+        Me.PictureBox53.Name = "PictureBox53"
+        Me.PictureBox53.Size = New System.Drawing.Size(17, 21)
+        Me.PictureBox53.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox53.Tag = "MIC22"
+        'PictureBox54
+        Me.PictureBox54.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox54.Location = New System.Drawing.Point(1193, 406)
+        Me.PictureBox54.Name = "PictureBox54"
+        Me.PictureBox54.Size = New System.Drawing.Size(17, 21)
+        Me.PictureBox54.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox54.Tag = "MIC21"
+        'PictureBox55
+        Me.PictureBox55.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox55.Location = New System.Drawing.Point(1168, 406)
+        Me.PictureBox55.Name = "PictureBox55"
+        Me.PictureBox55.Size = New System.Drawing.Size(19, 21)
+        Me.PictureBox55.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox55.Tag = "MIC20"
+        'PictureBox56
+        Me.PictureBox56.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox56.Location = New System.Drawing.Point(1144, 406)
+        Me.PictureBox56.Name = "PictureBox56"
+        Me.PictureBox56.Size = New System.Drawing.Size(18, 21)
+        Me.PictureBox56.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox56.Tag = "MIC19"
+        'PictureBox57
+        Me.PictureBox57.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox57.Location = New System.Drawing.Point(1122, 406)
+        Me.PictureBox57.Name = "PictureBox57"
+        Me.PictureBox57.Size = New System.Drawing.Size(19, 21)
+        Me.PictureBox57.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox57.Tag = "MIC18"
+        'PictureBox58
+        Me.PictureBox58.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox58.Location = New System.Drawing.Point(1098, 406)
+        Me.PictureBox58.Name = "PictureBox58"
+        Me.PictureBox58.Size = New System.Drawing.Size(21, 21)
+        Me.PictureBox58.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox58.Tag = "MIC17"
+        'PictureBox59
+        Me.PictureBox59.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox59.Location = New System.Drawing.Point(1034, 400)
+        Me.PictureBox59.Name = "PictureBox59"
+        Me.PictureBox59.Size = New System.Drawing.Size(27, 27)
+        Me.PictureBox59.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox59.Tag = "MIC16"
+        'PictureBox60
+        Me.PictureBox60.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox60.Location = New System.Drawing.Point(1000, 400)
+        Me.PictureBox60.Name = "PictureBox60"
+        Me.PictureBox60.Size = New System.Drawing.Size(27, 27)
+        Me.PictureBox60.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox60.Tag = "MIC15"
+        'PictureBox61
+        Me.PictureBox61.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox61.Location = New System.Drawing.Point(963, 400)
+        Me.PictureBox61.Name = "PictureBox61"
+        Me.PictureBox61.Size = New System.Drawing.Size(27, 27)
+        Me.PictureBox61.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox61.Tag = "MIC14"
+        'PictureBox62
+        Me.PictureBox62.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox62.Location = New System.Drawing.Point(926, 400)
+        Me.PictureBox62.Name = "PictureBox62"
+        Me.PictureBox62.Size = New System.Drawing.Size(27, 27)
+        Me.PictureBox62.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox62.Tag = "MIC13"
+        'PictureBox63
+        Me.PictureBox63.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox63.Location = New System.Drawing.Point(888, 400)
+        Me.PictureBox63.Name = "PictureBox63"
+        Me.PictureBox63.Size = New System.Drawing.Size(27, 27)
+        Me.PictureBox63.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox63.Tag = "MIC12"
+        'PictureBox64
+        Me.PictureBox64.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox64.Location = New System.Drawing.Point(849, 400)
+        Me.PictureBox64.Name = "PictureBox64"
+        Me.PictureBox64.Size = New System.Drawing.Size(27, 27)
+        Me.PictureBox64.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox64.Tag = "MIC11"
+        'PictureBox65
+        Me.PictureBox65.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox65.Location = New System.Drawing.Point(809, 400)
+        Me.PictureBox65.Name = "PictureBox65"
+        Me.PictureBox65.Size = New System.Drawing.Size(27, 27)
+        Me.PictureBox65.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox65.Tag = "MIC10"
+        'PictureBox66
+        Me.PictureBox66.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox66.Location = New System.Drawing.Point(768, 400)
+        Me.PictureBox66.Name = "PictureBox66"
+        Me.PictureBox66.Size = New System.Drawing.Size(27, 27)
+        Me.PictureBox66.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox66.Tag = "MIC9"
+        'PictureBox67
+        Me.PictureBox67.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox67.Location = New System.Drawing.Point(728, 400)
+        Me.PictureBox67.Name = "PictureBox67"
+        Me.PictureBox67.Size = New System.Drawing.Size(27, 27)
+        Me.PictureBox67.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox67.Tag = "MIC8"
+        'PictureBox68
+        Me.PictureBox68.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox68.Location = New System.Drawing.Point(684, 400)
+        Me.PictureBox68.Name = "PictureBox68"
+        Me.PictureBox68.Size = New System.Drawing.Size(27, 27)
+        Me.PictureBox68.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox68.Tag = "MIC7"
+        'PictureBox69
+        Me.PictureBox69.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox69.Location = New System.Drawing.Point(641, 400)
+        Me.PictureBox69.Name = "PictureBox69"
+        Me.PictureBox69.Size = New System.Drawing.Size(27, 27)
+        Me.PictureBox69.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox69.Tag = "MIC6"
+        'PictureBox70
+        Me.PictureBox70.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox70.Location = New System.Drawing.Point(596, 400)
+        Me.PictureBox70.Name = "PictureBox70"
+        Me.PictureBox70.Size = New System.Drawing.Size(27, 27)
+        Me.PictureBox70.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox70.Tag = "MIC5"
+        'PictureBox71
+        Me.PictureBox71.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox71.Location = New System.Drawing.Point(550, 400)
+        Me.PictureBox71.Name = "PictureBox71"
+        Me.PictureBox71.Size = New System.Drawing.Size(27, 27)
+        Me.PictureBox71.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox71.Tag = "MIC4"
+        'PictureBox72
+        Me.PictureBox72.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.PictureBox72.Location = New System.Drawing.Point(502, 400)
+        Me.PictureBox72.Name = "PictureBox72"
+        Me.PictureBox72.Size = New System.Drawing.Size(27, 27)
+        Me.PictureBox72.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox72.Tag = "MIC3"
+        'punto1_2
+        Me.punto1_2.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.punto1_2.Location = New System.Drawing.Point(460, 400)
+        Me.punto1_2.Name = "punto1_2"
+        Me.punto1_2.Size = New System.Drawing.Size(27, 27)
+        Me.punto1_2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.punto1_2.Tag = "MIC2"
+        'punto1_1
+        Me.punto1_1.Image = Global.Chitarra.My.Resources.Resources.NewPUNTOnero
+        Me.punto1_1.Location = New System.Drawing.Point(418, 400)
+        Me.punto1_1.Name = "punto1_1"
+        Me.punto1_1.Size = New System.Drawing.Size(27, 27)
+        Me.punto1_1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.punto1_1.Tag = "MIC1"
+        'GroupBox1
+        Me.GroupBox1.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label19, Me.Label20, Me.Label21, Me.Label22, Me.Label23, Me.Label24, Me.Label25, Me.Label26, Me.Label27, Me.Label28, Me.Label29, Me.TextBox9, Me.TextBox10, Me.TextBox7, Me.TextBox8, Me.TextBox5, Me.TextBox6, Me.TextBox14, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.RadioButton1, Me.RadioButton2})
+        Me.GroupBox1.Location = New System.Drawing.Point(935, 585)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(340, 205)
+        Me.GroupBox1.Text = "Prova immagine"
+        Me.GroupBox1.Visible = False
+        'Label23
+        Me.Label23.AutoSize = True
+        Me.Label23.Location = New System.Drawing.Point(100, 16)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Text = "X"
+        'Label24
+        Me.Label24.AutoSize = True
+        Me.Label24.Location = New System.Drawing.Point(148, 16)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Text = "Y"
+        'Label25
+        Me.Label25.AutoSize = True
+        Me.Label25.Location = New System.Drawing.Point(196, 16)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Text = "Largh."
+        'Label26
+        Me.Label26.AutoSize = True
+        Me.Label26.Location = New System.Drawing.Point(244, 16)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Text = "Alt."
+        'Label27
+        Me.Label27.AutoSize = True
+        Me.Label27.Location = New System.Drawing.Point(292, 16)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Text = "Font"
+        'Label19
+        Me.Label19.AutoSize = True
+        Me.Label19.Location = New System.Drawing.Point(6, 37)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Text = "Area finestra"
+        'TextBox9
+        Me.TextBox9.Location = New System.Drawing.Point(100, 34)
+        Me.TextBox9.Name = "TextBox9"
+        Me.TextBox9.Size = New System.Drawing.Size(44, 20)
+        Me.TextBox9.Text = "40"
+        'TextBox10
+        Me.TextBox10.Location = New System.Drawing.Point(148, 34)
+        Me.TextBox10.Name = "TextBox10"
+        Me.TextBox10.Size = New System.Drawing.Size(44, 20)
+        Me.TextBox10.Text = "45"
+        'TextBox7
+        Me.TextBox7.Location = New System.Drawing.Point(196, 34)
+        Me.TextBox7.Name = "TextBox7"
+        Me.TextBox7.Size = New System.Drawing.Size(44, 20)
+        Me.TextBox7.Text = "285"
+        'TextBox8
+        Me.TextBox8.Location = New System.Drawing.Point(244, 34)
+        Me.TextBox8.Name = "TextBox8"
+        Me.TextBox8.Size = New System.Drawing.Size(44, 20)
+        Me.TextBox8.Text = "560"
+        'Label20
+        Me.Label20.AutoSize = True
+        Me.Label20.Location = New System.Drawing.Point(6, 63)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Text = "Immagine"
+        'TextBox5
+        Me.TextBox5.Location = New System.Drawing.Point(196, 60)
+        Me.TextBox5.Name = "TextBox5"
+        Me.TextBox5.Size = New System.Drawing.Size(44, 20)
+        Me.TextBox5.Text = "285"
+        'TextBox6
+        Me.TextBox6.Location = New System.Drawing.Point(244, 60)
+        Me.TextBox6.Name = "TextBox6"
+        Me.TextBox6.Size = New System.Drawing.Size(44, 20)
+        Me.TextBox6.Text = "560"
+        'Label21
+        Me.Label21.AutoSize = True
+        Me.Label21.Location = New System.Drawing.Point(6, 89)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Text = "Nome accordo"
+        'TextBox14
+        Me.TextBox14.Location = New System.Drawing.Point(100, 86)
+        Me.TextBox14.Name = "TextBox14"
+        Me.TextBox14.Size = New System.Drawing.Size(44, 20)
+        Me.TextBox14.Text = "20"
+        'TextBox15
+        Me.TextBox15.Location = New System.Drawing.Point(148, 86)
+        Me.TextBox15.Name = "TextBox15"
+        Me.TextBox15.Size = New System.Drawing.Size(44, 20)
+        Me.TextBox15.Text = "525"
+        'TextBox16
+        Me.TextBox16.Location = New System.Drawing.Point(292, 86)
+        Me.TextBox16.Name = "TextBox16"
+        Me.TextBox16.Size = New System.Drawing.Size(44, 20)
+        Me.TextBox16.Text = "16"
+        'Label22
+        Me.Label22.AutoSize = True
+        Me.Label22.Location = New System.Drawing.Point(6, 115)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Text = "Tasto n."
+        'TextBox17
+        Me.TextBox17.Location = New System.Drawing.Point(100, 112)
+        Me.TextBox17.Name = "TextBox17"
+        Me.TextBox17.Size = New System.Drawing.Size(44, 20)
+        Me.TextBox17.Text = "5"
+        'TextBox18
+        Me.TextBox18.Location = New System.Drawing.Point(148, 112)
+        Me.TextBox18.Name = "TextBox18"
+        Me.TextBox18.Size = New System.Drawing.Size(44, 20)
+        Me.TextBox18.Text = "5"
+        'TextBox19
+        Me.TextBox19.Location = New System.Drawing.Point(292, 112)
+        Me.TextBox19.Name = "TextBox19"
+        Me.TextBox19.Size = New System.Drawing.Size(44, 20)
+        Me.TextBox19.Text = "15"
+        'RadioButton1
+        Me.RadioButton1.AutoSize = True
+        Me.RadioButton1.Checked = True
+        Me.RadioButton1.Location = New System.Drawing.Point(9, 140)
+        Me.RadioButton1.Name = "RadioButton1"
+        Me.RadioButton1.Text = "Con nome e tasto"
+        'RadioButton2
+        Me.RadioButton2.AutoSize = True
+        Me.RadioButton2.Location = New System.Drawing.Point(170, 140)
+        Me.RadioButton2.Name = "RadioButton2"
+        Me.RadioButton2.Text = "Solo manico"
+        'Label28
+        Me.Label28.AutoSize = True
+        Me.Label28.Location = New System.Drawing.Point(6, 166)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Text = "Valori in pixel,"
+        'Label29
+        Me.Label29.AutoSize = True
+        Me.Label29.Location = New System.Drawing.Point(6, 183)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Text = "salvati in INI\DefaultImmagine.ini"
+        'ShapeContainer1
+        Me.ShapeContainer1.Location = New System.Drawing.Point(0, 0)
+        Me.ShapeContainer1.Name = "ShapeContainer1"
+        Me.ShapeContainer1.Size = New System.Drawing.Size(1280, 800)
+        Me.ShapeContainer1.Shapes.AddRange(New Microsoft.VisualBasic.PowerPacks.Shape() {Me.LineShape1})
+        'LineShape1
+        Me.LineShape1.Name = "LineShape1"
+        Me.LineShape1.X1 = 360
+        Me.LineShape1.X2 = 360
+        Me.LineShape1.Y1 = 30
+        Me.LineShape1.Y2 = 790
+        'TastieraVerticale
+        Me.InitializeComponentPart2()
+        Me.InitializeComponentPart3()
+        Me.PictureBox97.Tag = "SI1"
+        Me.PictureBox97.Visible = False
+        Me.ClientSize = New System.Drawing.Size(1280, 800)
+        Me.Controls.AddRange(New System.Windows.Forms.Control() { _
+            Me.A0, Me.A1, Me.A2, Me.A3, Me.A4, Me.A5, Me.A6, Me.B0, Me.B1, Me.B2, _
+            Me.B3, Me.B4, Me.B5, Me.B6, Me.D0, Me.D1, Me.D2, Me.D3, Me.D4, Me.D5, _
+            Me.D6, Me.G0, Me.G1, Me.G2, Me.G3, Me.G4, Me.G5, Me.G6, Me.E10, Me.E11, _
+            Me.E12, Me.E13, Me.E14, Me.E15, Me.E16, Me.E60, Me.E61, Me.E62, Me.E63, Me.E64, _
+            Me.E65, Me.E66, Me.A10, Me.A11, Me.A12, Me.A13, Me.A14, Me.A20, Me.A21, Me.A22, _
+            Me.A23, Me.A30, Me.A31, Me.A32, Me.A40, Me.A41, Me.A50, Me.PictureBox52, Me.PictureBox53, Me.PictureBox54, _
+            Me.PictureBox55, Me.PictureBox56, Me.PictureBox57, Me.PictureBox58, Me.PictureBox59, Me.PictureBox60, Me.PictureBox61, Me.PictureBox62, Me.PictureBox63, Me.PictureBox64, _
+            Me.PictureBox65, Me.PictureBox66, Me.PictureBox67, Me.PictureBox68, Me.PictureBox69, Me.PictureBox70, Me.PictureBox71, Me.PictureBox72, Me.punto1_2, Me.punto1_1, _
+            Me.PictureBox75, Me.PictureBox76, Me.PictureBox77, Me.PictureBox78, Me.PictureBox79, Me.PictureBox80, Me.PictureBox81, Me.PictureBox82, Me.PictureBox83, Me.PictureBox84, _
+            Me.PictureBox85, Me.PictureBox86, Me.PictureBox87, Me.PictureBox88, Me.PictureBox89, Me.PictureBox90, Me.PictureBox91, Me.PictureBox92, Me.PictureBox93, Me.PictureBox94, _
+            Me.PictureBox95, Me.PictureBox96, Me.PictureBox97, Me.PictureBox98, Me.PictureBox99, Me.PictureBox100, Me.PictureBox101, Me.PictureBox102, Me.PictureBox103, Me.PictureBox104, _
+            Me.PictureBox105, Me.PictureBox106, Me.PictureBox107, Me.PictureBox108, Me.PictureBox109, Me.PictureBox110, Me.PictureBox111, Me.PictureBox112, Me.PictureBox113, Me.PictureBox114, _
+            Me.PictureBox115, Me.PictureBox116, Me.PictureBox117, Me.PictureBox118, Me.PictureBox119, Me.PictureBox120, Me.PictureBox121, Me.PictureBox122, Me.PictureBox123, Me.PictureBox124, _
+            Me.PictureBox125, Me.PictureBox126, Me.PictureBox127, Me.PictureBox128, Me.PictureBox129, Me.PictureBox130, Me.PictureBox131, Me.PictureBox132, Me.PictureBox133, Me.PictureBox134, _
+            Me.PictureBox135, Me.PictureBox136, Me.PictureBox137, Me.PictureBox138, Me.PictureBox139, Me.PictureBox140, Me.PictureBox141, Me.PictureBox142, Me.PictureBox143, Me.PictureBox144, _
+            Me.PictureBox145, Me.PictureBox146, Me.PictureBox147, Me.PictureBox148, Me.PictureBox149, Me.PictureBox150, Me.PictureBox151, Me.PictureBox152, Me.PictureBox153, Me.PictureBox154, _
+            Me.PictureBox155, Me.PictureBox156, Me.PictureBox157, Me.PictureBox158, Me.PictureBox159, Me.PictureBox160, Me.PictureBox161, Me.PictureBox162, Me.PictureBox163, Me.PictureBox164, _
+            Me.PictureBox165, Me.PictureBox166, Me.PictureBox167, Me.PictureBox168, Me.PictureBox169, Me.PictureBox170, Me.PictureBox171, Me.PictureBox172, Me.PictureBox173, Me.PictureBox174, _
+            Me.PictureBox175, Me.PictureBox176, Me.PictureBox177, Me.PictureBox178, Me.PictureBox179, Me.PictureBox180, Me.PictureBox181, Me.PictureBox182, Me.PictureBox183, Me.PictureBox184, _
+            Me.PictureBox185, Me.PictureBox186, Me.PictureBox187, Me.PictureBox188, Me.PictureBox189, Me.PictureBox190, Me.PictureBox191, Me.PictureBox192, Me.PictureBox193, Me.PictureBox194, _
+            Me.PictureBox195, Me.Myaccordo, Me.CheckBox1, Me.PictureBox1, Me.CheckBox2, Me.GroupBox1, Me.TextBox1, Me.TextBox2, Me.TextBox3, Me.TextBox4, _
+            Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.LblStatus, Me.Label1, Me.Label2, Me.Label3, Me.Label4, Me.Label14, Me.Label15, _
+            Me.Label16, Me.Label17, Me.Button1, Me.Button2, Me.Button4, Me.Button5, Me.Button6, Me.Button7, Me.Button8, Me.Button40, _
+            Me.Button41, Me.Button42, Me.Button43, Me.ComboBox1, Me.ComboBox2, Me.LinkLabel1, Me.MenuStrip1, Me.ShapeContainer1})
+        Me.KeyPreview = True
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.Name = "TastieraVerticale"
+        Me.Text = "Accordi"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
+    'Controlli che nessun altro file dichiara.
+    Friend WithEvents A1, A2, A3, A4, A5, A6, B1, B2, B3, B4 As System.Windows.Forms.PictureBox
+    Friend WithEvents B5, B6, D1, D2, D3, D4, D5, D6, G1, G2 As System.Windows.Forms.PictureBox
+    Friend WithEvents G3, G4, G5, G6, E11, E12, E13, E14, E15, E16 As System.Windows.Forms.PictureBox
+    Friend WithEvents E61, E62, E63, E64, E65, E66, PictureBox1, PictureBox53, PictureBox60, PictureBox61 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox62, PictureBox63, PictureBox64, PictureBox65, PictureBox68, PictureBox69, PictureBox70, PictureBox71, PictureBox72, PictureBox75 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox76, PictureBox77, PictureBox78, PictureBox79, PictureBox80, PictureBox81, PictureBox82, PictureBox83, PictureBox84, PictureBox85 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox86, PictureBox87, PictureBox88, PictureBox89, PictureBox90, PictureBox91, PictureBox92, PictureBox93, PictureBox94, PictureBox95 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox96, PictureBox97, PictureBox98, PictureBox99, PictureBox100, PictureBox101, PictureBox102, PictureBox103, PictureBox104, PictureBox105 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox106, PictureBox107, PictureBox108, PictureBox109, PictureBox110, PictureBox111, PictureBox112, PictureBox113, PictureBox114, PictureBox115 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox116, PictureBox117, PictureBox118, PictureBox119, PictureBox120, PictureBox121, PictureBox122, PictureBox123, PictureBox124, PictureBox125 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox126, PictureBox127, PictureBox128, PictureBox129, PictureBox130, PictureBox131, PictureBox132, PictureBox133, PictureBox134, PictureBox135 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox136, PictureBox137, PictureBox138, PictureBox139, PictureBox140, PictureBox141, PictureBox142, PictureBox143, PictureBox144, PictureBox145 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox146, PictureBox147, PictureBox148, PictureBox149, PictureBox150, PictureBox151, PictureBox152, PictureBox153, PictureBox154, PictureBox155 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox156, PictureBox157, PictureBox158, PictureBox159, PictureBox160, PictureBox161, PictureBox162, PictureBox163, PictureBox164, PictureBox165 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox166, PictureBox167, PictureBox168, PictureBox169, PictureBox170, PictureBox171, PictureBox172, PictureBox173, PictureBox174, PictureBox175 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox176, PictureBox177, PictureBox178, PictureBox179, PictureBox180, PictureBox181, PictureBox182, PictureBox183, PictureBox184, PictureBox185 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox186, PictureBox187, PictureBox188, PictureBox189, PictureBox190, PictureBox191, PictureBox192, PictureBox193, PictureBox194, PictureBox195 As System.Windows.Forms.PictureBox
+    Friend WithEvents TextBox11, LblStatus As System.Windows.Forms.TextBox
+    Friend WithEvents Label4, Label14, Label15, Label16 As System.Windows.Forms.Label
+    Friend WithEvents Button2, Button4, Button40, Button41, Button42, Button43 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+
     'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
     'Può essere modificata in Progettazione Windows Form.  
     'Non modificarla nell'editor del codice.
