@@ -785,10 +785,10 @@ Public Class Menu
             For i = 1 To 6
                 If Not System.DBNull.Value.Equals(RsCecord.Fields("2LA" & i).Value) Then
                     If Trim(RsCecord.Fields("2LA" & i).Value) <> "" Then
-                        If Nota(2, 0) = "" Then
-                            Nota(2, 0) = RsCecord.Fields("2LA" & i).Value
-                        ElseIf Nota(2, 1) = "" Then
-                            Nota(2, 1) = RsCecord.Fields("2LA" & i).Value
+                        If Nota(5, 0) = "" Then
+                            Nota(5, 0) = RsCecord.Fields("2LA" & i).Value
+                        ElseIf Nota(5, 1) = "" Then
+                            Nota(5, 1) = RsCecord.Fields("2LA" & i).Value
                         Else
                             MsgBox("ci sono errori su 2LA", MsgBoxStyle.Critical)
                         End If
@@ -799,10 +799,10 @@ Public Class Menu
             For i = 1 To 6
                 If Not System.DBNull.Value.Equals(RsCecord.Fields("3RE" & i).Value) Then
                     If Trim(RsCecord.Fields("3RE" & i).Value) <> "" Then
-                        If Nota(3, 0) = "" Then
-                            Nota(3, 0) = RsCecord.Fields("3RE" & i).Value
-                        ElseIf Nota(3, 1) = "" Then
-                            Nota(3, 1) = RsCecord.Fields("3RE" & i).Value
+                        If Nota(4, 0) = "" Then
+                            Nota(4, 0) = RsCecord.Fields("3RE" & i).Value
+                        ElseIf Nota(4, 1) = "" Then
+                            Nota(4, 1) = RsCecord.Fields("3RE" & i).Value
                         Else
                             MsgBox("ci sono errori su 3RE", MsgBoxStyle.Critical)
                         End If
@@ -813,10 +813,10 @@ Public Class Menu
             For i = 1 To 6
                 If Not System.DBNull.Value.Equals(RsCecord.Fields("4SOL" & i).Value) Then
                     If Trim(RsCecord.Fields("4SOL" & i).Value) <> "" Then
-                        If Nota(4, 0) = "" Then
-                            Nota(4, 0) = RsCecord.Fields("4SOL" & i).Value
-                        ElseIf Nota(4, 1) = "" Then
-                            Nota(4, 1) = RsCecord.Fields("4SOL" & i).Value
+                        If Nota(3, 0) = "" Then
+                            Nota(3, 0) = RsCecord.Fields("4SOL" & i).Value
+                        ElseIf Nota(3, 1) = "" Then
+                            Nota(3, 1) = RsCecord.Fields("4SOL" & i).Value
                         Else
                             MsgBox("ci sono errori su 4SOL", MsgBoxStyle.Critical)
                         End If
@@ -827,10 +827,10 @@ Public Class Menu
             For i = 1 To 6
                 If Not System.DBNull.Value.Equals(RsCecord.Fields("5SI" & i).Value) Then
                     If Trim(RsCecord.Fields("5SI" & i).Value) <> "" Then
-                        If Nota(5, 0) = "" Then
-                            Nota(5, 0) = RsCecord.Fields("5SI" & i).Value
-                        ElseIf Nota(5, 1) = "" Then
-                            Nota(5, 1) = RsCecord.Fields("5SI" & i).Value
+                        If Nota(2, 0) = "" Then
+                            Nota(2, 0) = RsCecord.Fields("5SI" & i).Value
+                        ElseIf Nota(2, 1) = "" Then
+                            Nota(2, 1) = RsCecord.Fields("5SI" & i).Value
                         Else
                             MsgBox("ci sono errori su 5SI", MsgBoxStyle.Critical)
                         End If

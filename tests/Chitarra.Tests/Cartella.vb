@@ -52,16 +52,18 @@ Public Module Cartella
     End Function
 
     ''' <summary>
-    ''' Answers every message box that opens while azione runs with the given button and returns
-    ''' their texts, so a MsgBox in a job never blocks the run.
+    ''' Answers every message box (or other window whose type name holds tipo) that opens while
+    ''' azione runs with the given button and returns their texts, so a job never blocks the run.
     ''' </summary>
-    Public Function Rispondi(ByVal azione As Action, Optional ByVal risposta As DialogResult = DialogResult.OK) As List(Of String)
+    Public Function Rispondi(ByVal azione As Action, Optional ByVal risposta As DialogResult = DialogResult.OK, Optional ByVal tipo As String = "MessageBox") As List(Of String)
         Dim visti As New List(Of String)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If f.GetType().Name.Contains("MessageBox") Then
-                                           visti.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                       If f.GetType().Name.Contains(tipo) Then
+                                           ' Mono's message box keeps its text in a private field, not in a control.
+                                           Dim testo = f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(c) c.FieldType Is GetType(String)).Select(Function(c) c.GetValue(f))
+                                           visti.Add(f.Text & ": " & String.Join(" ", testo))
                                            f.DialogResult = risposta
                                            f.Close()
                                        End If
