@@ -113,12 +113,167 @@ Partial Public Class HTML
         End Try
     End Sub
 
+    Private Sub Drive1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Drive1.SelectedIndexChanged
+        Dir1.Path = Drive1.Drive
+    End Sub
+
+    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
+        ' Label6 e' la didascalia di CheckBox1
+        CheckBox1.Checked = Not CheckBox1.Checked
+    End Sub
+
+    Private Sub EsciToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EsciToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub ScriviSingolaNotaEVariantiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScriviSingolaNotaEVariantiToolStripMenuItem.Click
+        ScriviPaginaAccordi(ComboBox1.Text, ComboBox4.Text, True)
+    End Sub
+
+    Private Sub ScriviTutteLeNoteEVariantiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScriviTutteLeNoteEVariantiToolStripMenuItem.Click
+        ScriviNoteHTML({ComboBox1.Text})
+    End Sub
+
+    Private Sub ScriveTutteLeNoteETutteLeTonalitàToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScriveTutteLeNoteETutteLeTonalitàToolStripMenuItem.Click
+        ' ComboBox1 e' caricata dalla tabella Nota
+        ScriviNoteHTML(ComboBox1.Items)
+    End Sub
+
+    '*********************************************************
+    '** Per ogni nota una pagina per tonalita' o, con CheckBox4,
+    '** una sola pagina col nome della nota
+    '*********************************************************
+    Private Sub ScriviNoteHTML(ByVal Note As IEnumerable)
+        Dim RsTono As New ADODB.Recordset
+        Dim Cmd As ADODB.Command
+        MyNomeaccordo = ""
+        For Each Nota As String In Note
+            If CheckBox4.Checked = True Then
+                ScriviPaginaAccordi(Nota, Nothing, False)
+            Else
+                Cmd = New ADODB.Command
+                Cmd.ActiveConnection = Con
+                Cmd.CommandText = "SELECT Accordi.Tono FROM Accordi WHERE Accordi.Nota = ? GROUP BY Accordi.Tono, Accordi.OrdineTono ORDER BY Accordi.OrdineTono;"
+                Cmd.Parameters.Append(Cmd.CreateParameter("Nota", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, Nota))
+                RsTono.Open(Cmd, , 3, 3)
+                Do Until RsTono.EOF
+                    ScriviPaginaAccordi(Nota, RsTono.Fields("Tono").Value, False)
+                    RsTono.MoveNext()
+                Loop
+                RsTono.Close()
+            End If
+        Next
+        ' a fine elaborazione si apre l'ultima pagina scritta
+        If CheckBox1.Checked = True And MyNomeaccordo <> "" Then Shell("Explorer.exe """ & Dir1.Path & "\" & MyNomeaccordo & ".html""", 1)
+    End Sub
+
+    ''' <summary>
+    ''' Apre in Rs gli accordi di Nota e Tono (di tutta la nota quando Tono e' Nothing), varianti
+    ''' comprese, e li scrive con ScriviTestata nella pagina che IndiceAccordi.Asp collega.
+    ''' </summary>
+    Private Sub ScriviPaginaAccordi(ByVal Nota As String, ByVal Tono As String, ByVal Apri As Boolean)
+        Dim Cmd As New ADODB.Command
+        Cmd.ActiveConnection = Con
+        Cmd.CommandText = "SELECT Accordi.* FROM Accordi WHERE Accordi.Nota = ?" & IIf(Tono Is Nothing, "", " AND Accordi.Tono = ?") & " ORDER BY Accordi.Ordine, Accordi.OrdineTono, Accordi.variante DESC;"
+        Cmd.Parameters.Append(Cmd.CreateParameter("Nota", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, Nota))
+        If Tono IsNot Nothing Then
+            Cmd.Parameters.Append(Cmd.CreateParameter("Tono", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, Tono))
+            Nota = Nota & " " & Tono
+        End If
+        If Not Rs.State = 0 Then Rs.Close()
+        Rs.Open(Cmd, , 3, 3)
+        If Rs.EOF Then Exit Sub
+        MyNomeaccordo = NomePagina(Nota)
+        NomeAccordo = MyNomeaccordo
+        ScriviTestata(MyNomeaccordo, 1, Apri)
+    End Sub
+
+    ' Il nome delle pagine come in IndiceAccordi.Asp: "#" diventa "d", via "," "." "/" ":"
+    Private Function NomePagina(ByVal Nome As String) As String
+        Return Replace(Replace(Replace(Replace(Replace(Nome, ",", ""), ".", ""), "#", "d"), "/", ""), ":", "")
+    End Function
+
+    '*********************************************************
+    '** Pagina per CELL di un accordo: le immagini di Rs una per riga
+    '*********************************************************
     Public Sub ScriviCellNew(ByVal NomefileAsp As String, ByVal Titolo As String)
+        FileOpen(1, NomefileAsp, OpenMode.Output)
+        PrintLine(1, "<%@ LANGUAGE=""VBSCRIPT"" CODEPAGE=""65001""%> ")
+        PrintLine(1, "<!DOCTYPE html PUBLIC ""-//W3C//DTD XHTML 1.0 Transitional//IT"" ""http://www.w3.org/TR/xhtml1/DTD/xhtml1-transitional.dtd"">  ")
+        PrintLine(1, "<html xmlns=""http://www.w3.org/1999/xhtml"">  ")
+        PrintLine(1, "<head>  ")
+        PrintLine(1, "<meta http-equiv=""Content-Type"" content=""text/html; charset=utf-8"" />  ")
+        PrintLine(1, "<meta name=""viewport"" content=""width=device-width, initial-scale=1"" />  ")
+        PrintLine(1, "<title>" & Titolo & "</title>  ")
+        PrintLine(1, "<style> img { width: 100%; height: auto; border-radius: 8px; } </style>  ")
+        If TextBox3.Text = "#000000" Then PrintLine(1, "<style> body, a { color: #FFF; } </style>  ")
+        PrintLine(1, "</head>  ")
+        If TextBox3.Text = "" Then
+            PrintLine(1, "<body>  ")
+        Else
+            PrintLine(1, "<body bgcolor=""" & TextBox3.Text & """>  ")
+        End If
+        PrintLine(1, "<center><a href=""IndexCell.asp"">HOME</a><h1>" & Titolo & "</h1><hr /></center>  ")
+        PrintLine(1, "<table align=""center"" width=""90%"">  ")
+        Rs.MoveFirst()
+        Do Until Rs.EOF
+            PrintLine(1, "<tr><td align=""center""><img src=""IMG/" & Rs.Fields("NomeFile").Value & """ /></td></tr>  ")
+            Rs.MoveNext()
+        Loop
+        Rs.MoveFirst()
+        PrintLine(1, "</table>  ")
+        PrintLine(1, "</body>  ")
+        PrintLine(1, "</html>  ")
+        FileClose(1)
     End Sub
 
+    '*********************************************************
+    '** Cerca.html: le pagine degli accordi come IndiceAccordi.Asp
+    '** con una casella che restringe l'elenco
+    '*********************************************************
     Public Sub ScriviCercaHTML()
+        FileOpen(1, Dir1.Path & "\Cerca.html", OpenMode.Output)
+        PrintLine(1, "<!DOCTYPE html PUBLIC ""-//W3C//DTD XHTML 1.0 Transitional//EN"" ""http://www.w3.org/TR/xhtml1/DTD/xhtml1-transitional.dtd""> ")
+        PrintLine(1, "<html xmlns=""http://www.w3.org/1999/xhtml""> ")
+        PrintLine(1, "<head> ")
+        PrintLine(1, "<meta http-equiv=""Content-Type"" content=""text/html; charset=utf-8"" /> ")
+        PrintLine(1, "<title>Cerca</title> ")
+        PrintLine(1, "<script type=""text/javascript""> ")
+        PrintLine(1, "function Filtra() { ")
+        PrintLine(1, vbTab & "var t = document.getElementById(""testo"").value.toUpperCase(); ")
+        PrintLine(1, vbTab & "var li = document.getElementById(""elenco"").getElementsByTagName(""li""); ")
+        PrintLine(1, vbTab & "for (var i = 0; i < li.length; i++) ")
+        PrintLine(1, vbTab & vbTab & "li[i].style.display = li[i].textContent.toUpperCase().indexOf(t) > -1 ? """" : ""none""; ")
+        PrintLine(1, "} ")
+        PrintLine(1, "</script> ")
+        PrintLine(1, "</head> ")
+        PrintLine(1, "<body> ")
+        PrintLine(1, "<p><a href=""IndiceAccordi.Asp"">Indice</a></p> ")
+        PrintLine(1, "<input type=""text"" id=""testo"" onkeyup=""Filtra()"" placeholder=""Cerca accordo"" /> ")
+        PrintLine(1, "<ul id=""elenco""> ")
+        RsCerca.Open("SELECT Accordi.Nota, Accordi.Tono FROM Accordi GROUP BY Accordi.Nota, Accordi.Tono, Accordi.Ordine, Accordi.OrdineTono ORDER BY Accordi.Ordine, Accordi.OrdineTono;", Con, 3, 3)
+        Do Until RsCerca.EOF
+            NomeAccordo = NomePagina(RsCerca.Fields("Nota").Value & " " & RsCerca.Fields("Tono").Value)
+            PrintLine(1, " <li><a href=""" & NomeAccordo & ".html"" target=""Principale"">" & NomeAccordo & "</a></li> ")
+            RsCerca.MoveNext()
+        Loop
+        RsCerca.Close()
+        PrintLine(1, "</ul> ")
+        PrintLine(1, "</body> ")
+        PrintLine(1, "</html> ")
+        FileClose(1)
     End Sub
 
+    ' Crea IMG\ nella cartella scelta (ScriveFrame vi copia senza crearla) e vi copia le icone
     Public Sub CopiaIcone()
+        Dim Icona As String
+        If Dir(Dir1.Path & "\IMG", vbDirectory) = "" Then
+            MkDir(Dir1.Path & "\IMG")
+        End If
+        Icona = Dir(MyDirPath & "\image\*.ICO")
+        Do While Icona <> ""
+            FileCopy(MyDirPath & "\image\" & Icona, Dir1.Path & "\IMG\" & Icona)
+            Icona = Dir()
+        Loop
     End Sub
 End Class

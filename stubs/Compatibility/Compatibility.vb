@@ -52,6 +52,14 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
             MyBase.Refresh()
         End Sub
 
+        ' Re-listing (Path, Refresh, and Mono's own Refresh when a dialog disables the form) is not
+        ' a pick: only the user's selection raises SelectedIndexChanged.
+        Private Elencando As Boolean
+
+        Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
+            If Not Elencando Then MyBase.OnSelectedIndexChanged(e)
+        End Sub
+
         Private Sub Elenca()
             Dim Catena As New List(Of String)
             Dim d As DirectoryInfo = New DirectoryInfo(_path)
@@ -68,6 +76,7 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
             End Try
             Sotto.Sort(StringComparer.OrdinalIgnoreCase)
             Cartelle.Clear()
+            Elencando = True
             BeginUpdate()
             Items.Clear()
             For i As Integer = 0 To Catena.Count - 1
@@ -80,6 +89,7 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
             Next
             EndUpdate()
             SelectedIndex = Catena.Count - 1
+            Elencando = False
         End Sub
 
         Private Shared Function Nome(ByVal p As String) As String
