@@ -110,7 +110,7 @@ Partial Public Class HTML
 
                 ' Dir returns "" for a missing file. A missing image leaves i unchanged, so the
                 ' later slots on this page test the same file and skip it too.
-                If i <= RS.RecordCount - 1 And Dir(Manu2(i, 4)) <> "" Then
+                If i <= RS.RecordCount - 1 AndAlso Dir(Manu2(i, 4)) <> "" Then
                     .DrawImage(Manu2(i, 4), 2, 5, 17, 0, , "")
                     Img = 1
                     i = i + 1
@@ -118,21 +118,21 @@ Partial Public Class HTML
                     If i > RS.RecordCount - 1 Then GoTo Testi
                 End If
 
-                If i <= RS.RecordCount - 1 And Dir(Manu2(i, 4)) <> "" Then
+                If i <= RS.RecordCount - 1 AndAlso Dir(Manu2(i, 4)) <> "" Then
                     .DrawImage(Manu2(i, 4), 2, 10, 17, 0, , "")
                     Img = 2
                     i = i + 1
                 Else
                     If i > RS.RecordCount - 1 Then GoTo Testi
                 End If
-                If i <= RS.RecordCount - 1 And Dir(Manu2(i, 4)) <> "" Then
+                If i <= RS.RecordCount - 1 AndAlso Dir(Manu2(i, 4)) <> "" Then
                     .DrawImage(Manu2(i, 4), 2, 15, 17, 0, , "")
                     Img = 3
                     i = i + 1
                 Else
                     If i > RS.RecordCount - 1 Then GoTo Testi
                 End If
-                If i <= RS.RecordCount - 1 And Dir(Manu2(i, 4)) <> "" Then
+                If i <= RS.RecordCount - 1 AndAlso Dir(Manu2(i, 4)) <> "" Then
                     .DrawImage(Manu2(i, 4), 2, 20, 17, 0, , "")
                     Img = 4
                     i = i + 1
@@ -183,7 +183,7 @@ Testi:
 
                 .EndPage()
                 BeginPag = True
-                If i <= RS.RecordCount - 1 Then .BeginPage()
+                i = i - 1
 
             Next
 

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 Partial Public Class HTML
 	Inherits System.Windows.Forms.Form
-	    Sub ScriviTestataPDFNew(ByVal StringaRecordset As String, ByVal TipoStampa As Integer)
+	    Sub ScriviTestataPDFNew(ByVal StringaRecordset As ADODB.Command, ByVal TipoStampa As Integer)
         Dim LINEA As String
         Dim LINEAVECCHIA As String
         Dim InizioStringa As String
@@ -12,6 +12,7 @@ Partial Public Class HTML
         Dim TitoloDocumento As String
         Dim Y As Long
         Contatore = 1
+        I = 0
         Dim Apertura As Boolean = False
         ' Six diagram slots, index 0 unused: x and y in centimetres, width 5, and a fourth value
         ' passed as 0. Columns sit at x 2, 8 and 14, rows at y 5 and 16, so each page holds a 3 by
@@ -26,7 +27,7 @@ Partial Public Class HTML
         If Rs.State = 1 Then Rs.Close()
         ' Cursor type 3 and lock type 3 are ADO static and optimistic; a static cursor gives the
         ' real RecordCount that the loops and progress bar rely on.
-        Rs.Open(StringaRecordset, Con, 3, 3)
+        Rs.Open(StringaRecordset, , 3, 3)
         ' An empty result has no first row, so MoveFirst raises an error; the query must return at
         ' least one record.
         Rs.MoveFirst()
@@ -205,9 +206,9 @@ Partial Public Class HTML
                                 ProgressBar1.Value = 0
                             End If
                             'FineBarra
-                            If Not Rs.EOF = True Then
+                            If Not Rs.EOF = True And LINEA = VecchiaLinea Then
                                 .DrawImage(MyDirPath & "\Picture\" & Rs.Fields("Nomefile").Value, ImgArr(Y, 1), ImgArr(Y, 2), ImgArr(Y, 3), ImgArr(Y, 4), 1, "")
-                            Else
+                            ElseIf Rs.EOF Then
                                 Exit Do
                             End If
                             If Not Rs.EOF And Not LINEA = VecchiaLinea Then
@@ -215,9 +216,10 @@ Partial Public Class HTML
                                     VecchiaLinea = Rs.Fields("tono").Value
                                     .EndPage()
                                     .BeginPage(0)
-                                    ' Next Y raises this to 1, so the following diagram lands in
-                                    ' the first slot of the new page.
-                                    Y = 0
+                                    ' This diagram takes the first slot of the new page, and Next Y
+                                    ' raises this to 2 for the following one.
+                                    Y = 1
+                                    .DrawImage(MyDirPath & "\Picture\" & Rs.Fields("Nomefile").Value, ImgArr(1, 1), ImgArr(1, 2), ImgArr(1, 3), ImgArr(1, 4), 1, "")
                                     ' Same header as the first page; keep every copy in step.
                                     .SetFont("Arial", 18, vbPDF.pdfFontStyle.pdfBold, vbPDF.pdfEncoding.pdfWinAnsiEncoding)
                                     .DrawText(10.5, 2, UCase(Rs.Fields("nota").Value) & " " & Replace(UCase(Rs.Fields("tono").Value), " ", ""), vbPDF.pdfTextAlignment.pdfCenter)
@@ -286,5 +288,31 @@ Partial Public Class HTML
         ' Shown after EndDoc has returned, when the file has been written.
         MsgBox("Stampa PDF terminata con successo", MsgBoxStyle.Information, "OK!")
 
+    End Sub
+
+    ' The three PDF menu items: the chords of the note and tonality chosen, of the note
+    ' chosen, or all of them (the chords loaded by HTML_Load), in the order of the HTML pages.
+    Private Sub ScriviPDFSingolaNotaEVariantiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScriviPDFSingolaNotaEVariantiToolStripMenuItem.Click
+        Dim Cmd As New ADODB.Command
+        Cmd.ActiveConnection = Con
+        Cmd.CommandText = "SELECT Accordi.* FROM(Accordi) WHERE(((Accordi.Nota) = ?) And ((Accordi.Tono) = ?)) Order by Accordi.Ordine, Accordi.OrdineTono, Accordi.variante DESC;"
+        Cmd.Parameters.Append(Cmd.CreateParameter("Nota", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, ComboBox1.Text))
+        Cmd.Parameters.Append(Cmd.CreateParameter("Tono", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, ComboBox4.Text))
+        ScriviTestataPDFNew(Cmd, 1)
+    End Sub
+
+    Private Sub ScriviPDFTutteLeNoteEVariantiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScriviPDFTutteLeNoteEVariantiToolStripMenuItem.Click
+        Dim Cmd As New ADODB.Command
+        Cmd.ActiveConnection = Con
+        Cmd.CommandText = "SELECT Accordi.* FROM(Accordi) WHERE((Accordi.Nota) = ?) Order by Accordi.Ordine, Accordi.OrdineTono, Accordi.variante DESC;"
+        Cmd.Parameters.Append(Cmd.CreateParameter("Nota", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, ComboBox1.Text))
+        ScriviTestataPDFNew(Cmd, 2)
+    End Sub
+
+    Private Sub ScriveTutteLeNoteETutteLeTonalitàInPDFToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScriveTutteLeNoteETutteLeTonalitàInPDFToolStripMenuItem.Click
+        Dim Cmd As New ADODB.Command
+        Cmd.ActiveConnection = Con
+        Cmd.CommandText = MyRecordsetInizioLoad
+        ScriviTestataPDFNew(Cmd, 3)
     End Sub
 End Class

@@ -41,6 +41,7 @@ Partial Public Class HTML
             Rs.MoveNext()
         End While
         Rs.Close()
+        Con.Close()
         HTML_Load(sender, e)
     End Sub
 #Region "Componi il lavoro in PDF (Makepdf)"

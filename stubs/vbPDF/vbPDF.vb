@@ -227,12 +227,25 @@ Public Class vbPDF
     End Function
 
     ' Windows paths as the callers give them, for this machine: off Windows each "\" becomes
-    ' "/" and a leading drive letter is dropped, so "c:\prova\x.pdf" is "/prova/x.pdf".
+    ' "/" and a leading drive letter is dropped, so "c:\prova\x.pdf" is "/prova/x.pdf"; and, as
+    ' on Windows, a folder or file named in another case is the one that exists.
     Private Shared Function PercorsoLocale(ByVal Percorso As String) As String
         If Path.DirectorySeparatorChar = "\"c Then Return Percorso
         Percorso = Percorso.Replace("\", "/")
         If Percorso.Length >= 2 AndAlso Percorso(1) = ":"c AndAlso Char.IsLetter(Percorso(0)) Then Percorso = Percorso.Substring(2)
-        Return Percorso
+        Dim Parti() As String = Percorso.Split("/"c)
+        Dim Cartella As String = If(Percorso.StartsWith("/"), "/", ".")
+        For k As Integer = 0 To Parti.Length - 1
+            If Parti(k) = "" Then Continue For
+            Dim Voce As String = Path.Combine(Cartella, Parti(k))
+            If Not File.Exists(Voce) AndAlso Not Directory.Exists(Voce) AndAlso Directory.Exists(Cartella) Then
+                For Each Altra As String In Directory.GetFileSystemEntries(Cartella)
+                    If String.Equals(Path.GetFileName(Altra), Parti(k), StringComparison.OrdinalIgnoreCase) Then Parti(k) = Path.GetFileName(Altra) : Voce = Altra
+                Next
+            End If
+            Cartella = Voce
+        Next
+        Return String.Join("/", Parti)
     End Function
 
 End Class
