@@ -1,7 +1,6 @@
 ' Stand-in for the ADODB library (ActiveX Data Objects over the Jet provider): the members the
 ' program calls, working on a SQLite file through Mono.Data.Sqlite. Jet's SQL dialect is adapted
 ' on the fly; a Recordset keeps its rows in memory and writes edits back by the ID column.
-Imports System.Collections.Generic
 Imports System.Runtime.InteropServices
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite

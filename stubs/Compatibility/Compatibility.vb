@@ -2,7 +2,6 @@
 ' DirListBox, DriveListBox and FileListBox, with only the members the program uses.
 Imports System.IO
 Imports System.Text.RegularExpressions
-Imports System.Windows.Forms
 
 Namespace Microsoft.VisualBasic.Compatibility.VB6
 

@@ -1,7 +1,5 @@
 ' Stand-in for the Visual Basic PowerPacks shapes (Microsoft.VisualBasic.PowerPacks):
 ' ShapeContainer and LineShape, with only the members the program uses.
-Imports System.Drawing
-Imports System.Windows.Forms
 
 Namespace Microsoft.VisualBasic.PowerPacks
 

@@ -1,4 +1,3 @@
-Imports System.Drawing
 
 Public Class TastieraVerticaleTest
     ''' <summary>The markers the window shows: its own pictures that are visible, the neck left out.</summary>
