@@ -247,8 +247,7 @@ Partial Public Class HTML
                                 .EndPage()
                                 Y = 0
                             End If
-                            ' Stops once the counter reaches the record count, even when rows
-                            ' remain.
+                            ' Stops once the counter reaches the record count.
                             If Not I < Rs.RecordCount Then Exit Do
                             I = I + 1
                             ' Saves the note and chord type of the record just drawn, before
@@ -276,6 +275,8 @@ Partial Public Class HTML
                             End If
                         Next Y
                     Loop
+                    ' The last group ends with the records, so its bookmark is added here.
+                    .AddBookmark(UCase(LINEAVECCHIA) & " " & Replace(UCase(VecchiaLinea), " ", ""), 1, vbPDF.pdfBookmarkType.pdfFitPage, 0, 0, 0, 0, "", "", vbPDF.pdfFontStyle.pdfNormal)
                 End If
             End If
             '-------------------------------------------------

@@ -67,26 +67,34 @@ Partial Public Class TastieraVerticale
 
         ' The image values, one a line in the order OriginaleCreaImmagine writes them; without
         ' the file the panel's own values stay.
-        Dim Caselle() As TextBox = {TextBox9, TextBox10, TextBox7, TextBox8, TextBox5, TextBox6, TextBox14, TextBox15, TextBox16, TextBox17, TextBox18, TextBox19}
-        Dim Ini As String = System.IO.Path.Combine(MyDirPath, "INI", "DefaultImmagine.ini")
-        If System.IO.File.Exists(Ini) Then
-            Dim Righe() As String = System.IO.File.ReadAllLines(Ini)
-            For n As Integer = 0 To Math.Min(Righe.Length, Caselle.Length) - 1
-                Caselle(n).Text = Righe(n)
-            Next
+        If Dir(MyDirPath & "\INI\DefaultImmagine.ini") <> "" Then
+            FileOpen(1, MyDirPath & "\INI\DefaultImmagine.ini", OpenMode.Input)
+            TextBox9.Text = LineInput(1)
+            TextBox10.Text = LineInput(1)
+            TextBox7.Text = LineInput(1)
+            TextBox8.Text = LineInput(1)
+            TextBox5.Text = LineInput(1)
+            TextBox6.Text = LineInput(1)
+            TextBox14.Text = LineInput(1)
+            TextBox15.Text = LineInput(1)
+            TextBox16.Text = LineInput(1)
+            TextBox17.Text = LineInput(1)
+            TextBox18.Text = LineInput(1)
+            TextBox19.Text = LineInput(1)
+            FileClose(1)
         End If
-        Image9 = Val(TextBox9.Text)
-        Image10 = Val(TextBox10.Text)
-        Image7 = Val(TextBox7.Text)
-        Image8 = Val(TextBox8.Text)
-        Image5 = Val(TextBox5.Text)
-        Image6 = Val(TextBox6.Text)
-        Image14 = Val(TextBox14.Text)
-        Image15 = Val(TextBox15.Text)
-        Image16 = Val(TextBox16.Text)
-        Image17 = Val(TextBox17.Text)
-        Image18 = Val(TextBox18.Text)
-        Image19 = Val(TextBox19.Text)
+        Image9 = TextBox9.Text
+        Image10 = TextBox10.Text
+        Image7 = TextBox7.Text
+        Image8 = TextBox8.Text
+        Image5 = TextBox5.Text
+        Image6 = TextBox6.Text
+        Image14 = TextBox14.Text
+        Image15 = TextBox15.Text
+        Image16 = TextBox16.Text
+        Image17 = TextBox17.Text
+        Image18 = TextBox18.Text
+        Image19 = TextBox19.Text
 
         Call Button42_Click(sender, e)
     End Sub
@@ -99,7 +107,7 @@ Partial Public Class TastieraVerticale
         Call VisibileFalse()
         Call ComponiPicture()
         TextBox13.Text = rs.Fields("id").Value
-        TextBox12.Text = rs.Fields("ControlloNum").Value & ""
+        TextBox12.Text = rs.Fields("ControlloNum").Value
         If rs.Fields("variante").Value = True Then
             CheckBox2.Visible = True
             TextBox4.Text = TextBox4.Text & " - Variaz."
@@ -108,17 +116,15 @@ Partial Public Class TastieraVerticale
             CheckBox2.Visible = False
             TextBox4.BackColor = Color.White
         End If
-        If Not IsDBNull(rs.Fields("IndiceCoppia").Value) Then ControllaSimili(rs.Fields("IndiceCoppia").Value)
+        ControllaSimili(rs.Fields("IndiceCoppia").Value)
     End Sub
 
     Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button42.Click
-        If rs.RecordCount = 0 Then Exit Sub
         rs.MoveFirst()
         Call MostraAccordo()
     End Sub
 
     Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button40.Click
-        If rs.RecordCount = 0 Then Exit Sub
         If Not rs.BOF Then rs.MovePrevious()
         ' Before the first chord: beep and stay on it.
         If rs.BOF Then
@@ -129,7 +135,6 @@ Partial Public Class TastieraVerticale
     End Sub
 
     Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button41.Click
-        If rs.RecordCount = 0 Then Exit Sub
         If Not rs.EOF Then rs.MoveNext()
         If rs.EOF Then
             Beep()
@@ -139,7 +144,6 @@ Partial Public Class TastieraVerticale
     End Sub
 
     Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
-        If rs.RecordCount = 0 Then Exit Sub
         rs.MoveLast()
         Call MostraAccordo()
     End Sub
@@ -168,7 +172,6 @@ Partial Public Class TastieraVerticale
 
     ''' <summary>The caption of Rs2's chord: note, tonality, capotasto and TextBox4.</summary>
     Private Sub ComponiLabel2(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If Rs2.EOF Or Rs2.BOF Then Exit Sub
         TextBox1.Text = Rs2.Fields("nota").Value
         TextBox2.Text = Rs2.Fields("tono").Value
         TextBox3.Text = Rs2.Fields("capotasto").Value
@@ -191,24 +194,19 @@ Partial Public Class TastieraVerticale
     End Sub
 
     Private Sub CreaSoloAccordoAVideoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreaSoloAccordoAVideoToolStripMenuItem.Click
-        Dim NomeFile As String
         Call OriginaleCreaImmagine()
-        NomeFile = SalvaImmagine()
-        If NomeFile = "" Then
-            LblStatus.Text = "Accordo senza NomeFile"
-        ElseIf CheckBox1.Checked Then
-            Call VediImmagine(NomeFile)
-        End If
+        Call SalvaImmagine()
+        If CheckBox1.Checked Then Call VediImmagine(rs.Fields("NomeFile").Value)
     End Sub
 
     Private Sub CreaTuttiGliAccordiDelDatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreaTuttiGliAccordiDelDatabaseToolStripMenuItem.Click
         Call OriginaleCreaImmagine()
-        If rs.RecordCount = 0 Then Exit Sub
         i = 0
         rs.MoveFirst()
         Do Until rs.EOF
             Call MostraAccordo()
-            If SalvaImmagine() <> "" Then i = i + 1
+            Call SalvaImmagine()
+            i = i + 1
             LblStatus.Text = rs.AbsolutePosition & " / " & rs.RecordCount
             System.Windows.Forms.Application.DoEvents()
             rs.MoveNext()
@@ -218,7 +216,7 @@ Partial Public Class TastieraVerticale
     End Sub
 
     Private Sub VisualizzaImmagineSalvata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisualizzaImmagineSalvata.Click
-        Call VediImmagine(rs.Fields("NomeFile").Value & "")
+        Call VediImmagine(rs.Fields("NomeFile").Value)
     End Sub
 
     ''' <summary>
@@ -226,13 +224,12 @@ Partial Public Class TastieraVerticale
     ''' The pictures shown in the window's area Image9, Image10, Image7 x Image8 (the neck and its
     ''' markers) are scaled to Image5 x Image6; with RadioButton1 the caption is written at
     ''' Image14, Image15 in size Image16 and the fret at Image17, Image18 in size Image19.
-    ''' Markers count only while the window is shown. Returns "" when the chord has no NomeFile.
+    ''' Markers count only while the window is shown.
     ''' </summary>
-    Private Function SalvaImmagine() As String
-        Dim NomeFile As String = rs.Fields("NomeFile").Value & ""
+    Private Sub SalvaImmagine()
+        Dim NomeFile As String = rs.Fields("NomeFile").Value
         Dim Area As New Rectangle(Image9, Image10, Image7, Image8)
         Dim p As PictureBox
-        If Trim(NomeFile) = "" Then Return ""
         Using Foto As New Bitmap(Image5, Image6)
             Using g As Graphics = Graphics.FromImage(Foto)
                 g.Clear(BackColor)
@@ -263,7 +260,6 @@ Partial Public Class TastieraVerticale
                     End Using
                 End If
             End Using
-            System.IO.Directory.CreateDirectory(System.IO.Path.Combine(MyDirPath, "Picture"))
             Foto.Save(System.IO.Path.Combine(MyDirPath, "Picture", NomeFile), System.Drawing.Imaging.ImageFormat.Jpeg)
         End Using
         TextBox11.Text = NomeFile
@@ -271,17 +267,11 @@ Partial Public Class TastieraVerticale
         Label14.Visible = True
         CheckBox1.Visible = True
         LblStatus.Text = "Creato " & NomeFile
-        Return NomeFile
-    End Function
+    End Sub
 
     ''' <summary>Shows Picture\NomeFile in PictureBox1, read into memory so the file stays free.</summary>
     Private Sub VediImmagine(ByVal NomeFile As String)
-        Dim Percorso As String = System.IO.Path.Combine(MyDirPath, "Picture", NomeFile)
-        If Not System.IO.File.Exists(Percorso) Then
-            LblStatus.Text = "Immagine non trovata " & NomeFile
-            Exit Sub
-        End If
-        PictureBox1.Image = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(Percorso)))
+        PictureBox1.Image = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(System.IO.Path.Combine(MyDirPath, "Picture", NomeFile))))
         TextBox11.Text = NomeFile
         TextBox11.Visible = True
         Label14.Visible = True

@@ -53,7 +53,6 @@ Public Class vbPDF
     Private ColoreTesto As XColor = XColors.Black
     Private ColoreLinea As XColor = XColors.Black
     Private UltimoTesto As XRect                  ' box of the last text drawn, in points
-    Private Segnalibri As New List(Of PdfOutline) ' last bookmark of each level
 
     ' PdfSharpCore's resolver finds the system's fonts; told to fail on a missing family
     ' rather than take its first font, so that SetFont can fall back to Liberation Sans.
@@ -79,14 +78,12 @@ Public Class vbPDF
         EndPage()
         Documento = New PdfDocument
         NomeFile = PercorsoLocale(File)
-        Segnalibri.Clear()
     End Sub
 
     ''' <summary>Opens a new A4 portrait page (the callers pass 0 or nothing), closing the
     ''' open one.</summary>
     Public Sub BeginPage(ByVal ParamArray Opzioni() As Object)
         EndPage()
-        If Documento Is Nothing Then Documento = New PdfDocument
         Pagina = Documento.AddPage()
         Pagina.Size = PdfSharpCore.PageSize.A4
         Grafica = XGraphics.FromPdfPage(Pagina)
@@ -101,7 +98,6 @@ Public Class vbPDF
 
     ''' <summary>The number of the current page (the last one begun).</summary>
     Public Function GetPage() As Integer
-        If Documento Is Nothing Then Return 0
         Return Documento.PageCount
     End Function
 
@@ -146,7 +142,6 @@ Public Class vbPDF
     ''' <summary>Makes the text drawn last a link to Url (a web or mailto address); the other
     ''' arguments the callers pass are not used.</summary>
     Public Sub LinkTo(ByVal Url As String, ByVal ParamArray Opzioni() As Object)
-        If Pagina Is Nothing Then Exit Sub
         Dim r As XRect = UltimoTesto
         r.Y = Pagina.Height.Point - r.Bottom          ' PDF space counts y from the bottom
         Pagina.AddWebLink(New PdfRectangle(r), Url)
@@ -174,45 +169,26 @@ Public Class vbPDF
         End Using
     End Sub
 
-    ''' <summary>Adds an outline entry that shows the current page whole. Livello 1 is the top
-    ''' level; a deeper one goes under the last entry of the level above.</summary>
+    ''' <summary>Adds a top-level outline entry that shows the current page whole (the callers
+    ''' pass level 1); the other arguments are not used.</summary>
     Public Sub AddBookmark(ByVal Titolo As String, ByVal Livello As Integer, ByVal Tipo As pdfBookmarkType, ByVal ParamArray Opzioni() As Object)
-        If Documento Is Nothing OrElse Documento.PageCount = 0 Then Exit Sub
-        Dim Destinazione As PdfPage = Documento.Pages(Documento.PageCount - 1)
-        Dim Padre As PdfOutlineCollection = Documento.Outlines
-        Livello = Math.Max(1, Math.Min(Livello, Segnalibri.Count + 1))
-        If Livello > 1 Then Padre = Segnalibri(Livello - 2).Outlines
-        Dim Voce As PdfOutline = Padre.Add(Titolo, Destinazione, True)
-        Voce.PageDestinationType = PdfPageDestinationType.Fit
-        If Segnalibri.Count >= Livello Then Segnalibri.RemoveRange(Livello - 1, Segnalibri.Count - Livello + 1)
-        Segnalibri.Add(Voce)
+        Documento.Outlines.Add(Titolo, Documento.Pages(Documento.PageCount - 1), True).PageDestinationType = PdfPageDestinationType.Fit
     End Sub
 
     ''' <summary>Closes the open page and writes the document to the file named in BeginDoc
-    ''' (again, with any pages added since, when called once more). Without a document it
-    ''' does nothing; the arguments the callers pass are not used.</summary>
+    ''' (again, with any pages added since, when called once more); the arguments the callers
+    ''' pass are not used.</summary>
     Public Sub EndDoc(ByVal ParamArray Opzioni() As Object)
         EndPage()
-        If Documento Is Nothing Then Exit Sub
         Documento.Save(NomeFile)
     End Sub
 
-    ''' <summary>Shows the written file in the PDF viewer: on Windows the desktop's, elsewhere
-    ''' the program pdfviewer found on PATH. A viewer that cannot be started is reported on
-    ''' the error output and does not stop the caller.</summary>
+    ''' <summary>Shows the written file in the PDF viewer, the program pdfviewer found on PATH
+    ''' (Process.Start of a document fails on this Mono).</summary>
     Public Sub OpenDoc()
-        If NomeFile = "" Then Exit Sub
-        Try
-            If Path.DirectorySeparatorChar = "\"c Then
-                Process.Start(NomeFile)
-            Else
-                Dim Avvio As New ProcessStartInfo("pdfviewer", """" & NomeFile & """")
-                Avvio.UseShellExecute = False
-                Process.Start(Avvio)
-            End If
-        Catch ex As Exception
-            Console.Error.WriteLine("vbPDF: viewer not started for " & NomeFile & ": " & ex.Message)
-        End Try
+        Dim Avvio As New ProcessStartInfo("pdfviewer", """" & NomeFile & """")
+        Avvio.UseShellExecute = False
+        Process.Start(Avvio)
     End Sub
 
     ' The graphics of the open page; drawing with no page open begins one.

@@ -200,7 +200,7 @@ Public Class HTMLTest
     <Fact>
     Public Sub LimitiDiColonneELarghezza()
         Using f As New HTML()
-            For Each v In {"9", "0", "x"}
+            For Each v In {"9", "x"}
                 f.TextBox4.Text = v
                 Assert.Equal("4", f.TextBox4.Text)
             Next

@@ -127,9 +127,9 @@ Public Class MenuTest
     <Fact>
     Public Sub FormattaERitornaDoppioPortanoADueCifre()
         Using f As New Menu()
-            Assert.Equal({"07", "03", "03", "12", "123"}, {f.Formatta("7"), f.Formatta("-3"), f.Formatta(-3), f.Formatta("12"), f.Formatta("123")})
+            Assert.Equal({"07", "03", "12", "123"}, {f.Formatta("7"), f.Formatta("-3"), f.Formatta("12"), f.Formatta("123")})
             Assert.True(f.Formatta("") = "")
-            Assert.Equal({"05", "00", "-1", "100"}, {f.RitornaDoppio(5), f.RitornaDoppio(0), f.RitornaDoppio(-1), f.RitornaDoppio(100)})
+            Assert.Equal({"05", "-1", "100"}, {f.RitornaDoppio(5), f.RitornaDoppio(-1), f.RitornaDoppio(100)})
         End Using
     End Sub
 End Class

@@ -91,7 +91,7 @@ Public Class PDFTest
         Assert.Equal({"DO MAGGIORE", "DO MINORE", "DO 7"}, Titoli(pdf))
         Assert.Equal({1, 1, 2, 3}, Immagini(pdf))
         Assert.EndsWith("Pag. 3", Pagine(pdf)(2).Trim())
-        Assert.Equal({"DO MAGGIORE", "DO MINORE"}, Segnalibri(pdf))
+        Assert.Equal({"DO MAGGIORE", "DO MINORE", "DO 7"}, Segnalibri(pdf))
     End Sub
 
     <Fact>

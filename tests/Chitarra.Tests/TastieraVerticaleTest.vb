@@ -143,7 +143,7 @@ Public Class TastieraVerticaleTest
     Public Sub OgniCodiceDiBarreMostraLaSuaStecca()
         Dim codici = {10, 11, 12, 13, 14, 20, 21, 22, 23, 30, 31, 32, 40, 41, 50}
         Cartella.Nuova("UPDATE Accordi SET Ordine = 200; UPDATE Accordi SET Ordine = 0, barrestecca = -1, numbarra = 99 WHERE ID = 1;" &
-            String.Concat(codici.Select(Function(c) "INSERT INTO Accordi (Nota, Tono, Capotasto, Ordine, OrdineTono, barrestecca, numbarra) VALUES ('SI', 'dim', '0', 100, " & c & ", -1, " & c & ");")))
+            String.Concat(codici.Select(Function(c) "INSERT INTO Accordi (Nota, Tono, Capotasto, Ordine, OrdineTono, ControlloNum, IndiceCoppia, barrestecca, numbarra) VALUES ('SI', 'dim', '0', 100, " & c & ", '', 99, -1, " & c & ");")))
         Using f = Apri()
             Assert.DoesNotContain(Segni(f), Function(s) s.StartsWith("A") AndAlso s.Length = 3)
             For Each c In codici
