@@ -90,6 +90,7 @@ Partial Public Class HTML
 
             For i = 0 To RS.RecordCount - 1 Step 1
                 BeginPag = False
+                Img = 0
                 .BeginPage()
                 .SetFont("Arial", 18, vbPDF.pdfFontStyle.pdfBold)
                 .SetFont("Arial", 18, vbPDF.pdfFontStyle.pdfBold)

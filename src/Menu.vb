@@ -153,8 +153,8 @@ Public Class Menu
     
     ''' <summary>
     ''' Rebuilds Controllo and ControlloNum for every Accordi row. It uses its own unfiltered
-    ''' recordset rather than RsCecord, and the groups always come in the order E1, B2, G3, D4, A5,
-    ''' E6.
+    ''' recordset rather than RsCecord, and the groups always come in the order CT, E1, B2, G3, D4,
+    ''' A5, E6.
     ''' </summary>
     Private Sub SincronizzaIndiceControlloToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SincronizzaIndiceControlloToolStripMenuItem.Click
         Dim Controllo As String
@@ -173,13 +173,15 @@ Public Class Menu
             Controllo = ""
             If Not System.DBNull.Value.Equals(Rs.Fields("Capotasto").Value) Then
                 If Len(Trim(Rs.Fields("Capotasto").Value)) > 0 Then
+                    Stringa = "CT" & Formatta(Trim(Rs.Fields("Capotasto").Value))
                 End If
             End If
 
-            ' Each non-blank field adds its string tag and its value, padded by Formatta, to
-            ' Controllo. The numbered fields also add the bare value to ControlloNum; the 0…0
-            ' fields do not. For example, 0MIC0 = "0", 6MI1 = "1" and 1MI3 = "3" give Controllo
-            ' "E100E101E603" and ControlloNum "0103".
+            ' Controllo begins with "CT" and the capotasto, padded by Formatta. Each non-blank field
+            ' then adds its string tag and its value, padded by Formatta, to Controllo. The numbered
+            ' fields also add the bare value to ControlloNum; the 0…0 fields do not. For example,
+            ' capotasto "0", 0MIC0 = "0", 6MI1 = "1" and 1MI3 = "3" give Controllo
+            ' "CT00E100E101E603" and ControlloNum "0103".
             If Not System.DBNull.Value.Equals(Rs.Fields("0MIC0").Value) Then
                 If Len(Trim(Rs.Fields("0MIC0").Value)) > 0 Then
                     Stringa = Stringa & "E1" & Formatta(Trim(Rs.Fields("0MIC0").Value))
@@ -515,10 +517,10 @@ Public Class Menu
             Txt(0, 2) = Rs.Fields("Capotasto").Value
             Stringa = Mid(Rs.Fields("Controllo").Value, 5, Len(Rs.Fields("Controllo").Value))
             TestoT = Rs.Fields("Controllo").Value
-            ' Controllo is read as 4-character pairs: a 2-character string tag, then a 2-character
-            ' value. The first value per tag goes in column 1, and any later one overwrites column
-            ' 2. The pairs only line up while every value Formatta wrote is at most two
-            ' characters.
+            ' Past its first pair, CT and the capotasto, Controllo is read as 4-character pairs: a
+            ' 2-character string tag, then a 2-character value. The first value per tag goes in
+            ' column 1, and any later one overwrites column 2. The pairs only line up while every
+            ' value Formatta wrote is at most two characters.
             Do While Len(Stringa) > 0
                 Appoggio(0) = Mid(Stringa, 1, 2)
                 Appoggio(1) = Mid(Stringa, 3, 2)

@@ -40,6 +40,7 @@ Partial Public Class TastieraVerticale
         Dim spostamento As Integer
         ' With no current record, nothing is changed and the form keeps what it already showed.
         If rs.EOF Then Exit Sub
+        RsVideo = rs
         val1 = rs.Fields("capotasto").Value
         TextBox3.Text = val1
         ' For example, capotasto "3" loads Mezzomanico3.jpg from Resources. Image.FromFile throws

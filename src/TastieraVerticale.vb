@@ -7,6 +7,8 @@ Partial Public Class TastieraVerticale
     Dim Rs2 As ADODB.Recordset = New ADODB.RecordsetClass
     Dim con As ADODB.Connection = New ADODB.ConnectionClass
     Dim rs As ADODB.Recordset = New ADODB.RecordsetClass
+    ' The recordset whose chord is on screen, set by ComponiPicture: rs, or Rs2 after a similar-chord walk.
+    Dim RsVideo As ADODB.Recordset = rs
     Dim i As Long = 0
 
     Dim Visualizza As Boolean = True
@@ -163,11 +165,8 @@ Partial Public Class TastieraVerticale
     Private Sub ComponiPicture2()
         Dim Principale As ADODB.Recordset = rs
         rs = Rs2
-        Try
-            Call ComponiPicture()
-        Finally
-            rs = Principale
-        End Try
+        Call ComponiPicture()
+        rs = Principale
     End Sub
 
     ''' <summary>The caption of Rs2's chord: note, tonality, capotasto and TextBox4.</summary>
@@ -196,7 +195,7 @@ Partial Public Class TastieraVerticale
     Private Sub CreaSoloAccordoAVideoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreaSoloAccordoAVideoToolStripMenuItem.Click
         Call OriginaleCreaImmagine()
         Call SalvaImmagine()
-        If CheckBox1.Checked Then Call VediImmagine(rs.Fields("NomeFile").Value)
+        If CheckBox1.Checked Then Call VediImmagine(RsVideo.Fields("NomeFile").Value)
     End Sub
 
     Private Sub CreaTuttiGliAccordiDelDatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreaTuttiGliAccordiDelDatabaseToolStripMenuItem.Click
@@ -216,7 +215,7 @@ Partial Public Class TastieraVerticale
     End Sub
 
     Private Sub VisualizzaImmagineSalvata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisualizzaImmagineSalvata.Click
-        Call VediImmagine(rs.Fields("NomeFile").Value)
+        Call VediImmagine(RsVideo.Fields("NomeFile").Value)
     End Sub
 
     ''' <summary>
@@ -227,7 +226,7 @@ Partial Public Class TastieraVerticale
     ''' Markers count only while the window is shown.
     ''' </summary>
     Private Sub SalvaImmagine()
-        Dim NomeFile As String = rs.Fields("NomeFile").Value
+        Dim NomeFile As String = RsVideo.Fields("NomeFile").Value
         Dim Area As New Rectangle(Image9, Image10, Image7, Image8)
         Dim p As PictureBox
         Using Foto As New Bitmap(Image5, Image6)

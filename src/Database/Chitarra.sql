@@ -36,14 +36,14 @@ INSERT INTO Nota (ID, Nota) VALUES
 (1, 'DO'),
 (2, 'DO#/Reb'),
 (3, 'RE'),
-(4, 'RE# /Mib'),
+(4, 'RE#/MIb'),
 (5, 'MI'),
 (6, 'FA'),
-(7, 'FA# /SOLb'),
+(7, 'FA#/SOLb'),
 (8, 'SOL'),
-(9, 'SOL# /Lab'),
+(9, 'SOL#/LAb'),
 (10, 'LA'),
-(11, 'LA# /Sib'),
+(11, 'LA#/SIb'),
 (12, 'SI');
 INSERT INTO Tono (ID, Tono) VALUES
 (1, 'Maggiore'),
@@ -100,31 +100,31 @@ INSERT INTO Tono (ID, Tono) VALUES
 -- Chords; a fret field holds the absolute fret, '' when unused. Controllo, ControlloNum,
 -- IndiceCoppia, NomeFile, NomePDF, E1…ee2, barrestecca and numbarra are what Utility writes.
 INSERT INTO Accordi (ID, Nota, Tono, Capotasto, Ordine, OrdineTono, variante, NomeFile, NomePDF, Controllo, ControlloNum, IdControllo, IndiceCoppia, barrestecca, numbarra, E1, b1, g1, d1, a1, Web, "0MIC0", "0SOL0", "5SI1", "3RE2", "2LA3")
-  VALUES (1, 'DO', 'Maggiore', '0', 1, 1, 0, 'MDOMaggiore-1.Jpg', 'DO Maggiore-1.Pdf', 'E100B201G300D402A503', '00|  |01|  |00|  |02|  |03|  |  |  |', 1, 1, 0, 0, 0, 1, 0, 2, 3, 'https://www.chords.example/musica/accordi/do-maggiore.html', '0', '0', '1', '2', '3');
+  VALUES (1, 'DO', 'Maggiore', '0', 1, 1, 0, 'MDOMaggiore-1.Jpg', 'DO Maggiore-1.Pdf', 'CT00E100B201G300D402A503', '00|  |01|  |00|  |02|  |03|  |  |  |', 1, 1, 0, 0, 0, 1, 0, 2, 3, 'https://www.chords.example/musica/accordi/do-maggiore.html', '0', '0', '1', '2', '3');
 INSERT INTO Accordi (ID, Nota, Tono, Capotasto, Ordine, OrdineTono, variante, NomeFile, NomePDF, Controllo, ControlloNum, IdControllo, IndiceCoppia, barrestecca, numbarra, E1, b1, b2, g1, g2, d1, d2, a1, Web, "1MI1", "5SI1", "5SI3", "4SOL1", "4SOL3", "3RE1", "3RE3", "2LA1")
-  VALUES (2, 'DO', 'Maggiore', '3', 1, 1, -1, 'MDOMaggiore-2.Jpg', 'DO Maggiore-2.Pdf', 'B203B205G303G305D403D405A503E603', '01|  |01|03|01|03|01|03|01|  |  |  |', 2, 4, -1, 40, 1, 1, 3, 1, 3, 1, 3, 1, 'https://www.chords.example/musica/accordi/do-maggiore.html', '3', '3', '5', '3', '5', '3', '5', '3');
+  VALUES (2, 'DO', 'Maggiore', '3', 1, 1, -1, 'MDOMaggiore-2.Jpg', 'DO Maggiore-2.Pdf', 'CT03B203B205G303G305D403D405A503E603', '01|  |01|03|01|03|01|03|01|  |  |  |', 2, 4, -1, 40, 1, 1, 3, 1, 3, 1, 3, 1, 'https://www.chords.example/musica/accordi/do-maggiore.html', '3', '3', '5', '3', '5', '3', '5', '3');
 INSERT INTO Accordi (ID, Nota, Tono, Capotasto, Ordine, OrdineTono, variante, NomeFile, NomePDF, Controllo, ControlloNum, IdControllo, IndiceCoppia, barrestecca, numbarra, E1, b1, b2, g1, g2, d1, d2, a1, Web, "1MI1", "5SI1", "5SI2", "4SOL1", "4SOL3", "3RE1", "3RE3", "2LA1")
-  VALUES (3, 'DO', 'Minore', '3', 1, 13, 0, 'MDOMinore-3.Jpg', 'DO Minore-3.Pdf', 'B203B204G303G305D403D405A503E603', '01|  |01|02|01|03|01|03|01|  |  |  |', 3, 3, -1, 40, 1, 1, 2, 1, 3, 1, 3, 1, 'https://www.chords.example/musica/accordi/do-minore.html', '3', '3', '4', '3', '5', '3', '5', '3');
+  VALUES (3, 'DO', 'Minore', '3', 1, 13, 0, 'MDOMinore-3.Jpg', 'DO Minore-3.Pdf', 'CT03B203B204G303G305D403D405A503E603', '01|  |01|02|01|03|01|03|01|  |  |  |', 3, 3, -1, 40, 1, 1, 2, 1, 3, 1, 3, 1, 'https://www.chords.example/musica/accordi/do-minore.html', '3', '3', '4', '3', '5', '3', '5', '3');
 INSERT INTO Accordi (ID, Nota, Tono, Capotasto, Ordine, OrdineTono, variante, NomeFile, NomePDF, Controllo, ControlloNum, IdControllo, IndiceCoppia, barrestecca, numbarra, E1, b1, g1, d1, a1, Web, "0MIC0", "5SI1", "4SOL3", "3RE2", "2LA3")
-  VALUES (4, 'DO', '7', '0', 1, 25, 0, 'MDO7-4.Jpg', 'DO 7-4.Pdf', 'E100B201G303D402A503', '00|  |01|  |03|  |02|  |03|  |  |  |', 4, 2, 0, 0, 0, 1, 3, 2, 3, 'https://www.chords.example/musica/accordi/do-7.html', '0', '1', '3', '2', '3');
+  VALUES (4, 'DO', '7', '0', 1, 25, 0, 'MDO7-4.Jpg', 'DO 7-4.Pdf', 'CT00E100B201G303D402A503', '00|  |01|  |03|  |02|  |03|  |  |  |', 4, 2, 0, 0, 0, 1, 3, 2, 3, 'https://www.chords.example/musica/accordi/do-7.html', '0', '1', '3', '2', '3');
 INSERT INTO Accordi (ID, Nota, Tono, Capotasto, Ordine, OrdineTono, variante, NomeFile, NomePDF, Controllo, ControlloNum, IdControllo, IndiceCoppia, barrestecca, numbarra, E1, b1, g1, d1, Web, "0RE0", "1MI2", "5SI3", "4SOL2")
-  VALUES (5, 'RE', 'Maggiore', '0', 3, 1, 0, 'MREMaggiore-5.Jpg', 'RE Maggiore-5.Pdf', 'B203G302D400E602', '02|  |03|  |02|  |00|  |  |  |  |  |', 5, 6, 0, 0, 2, 3, 2, 0, 'https://www.chords.example/musica/accordi/re-maggiore.html', '0', '2', '3', '2');
+  VALUES (5, 'RE', 'Maggiore', '0', 3, 1, 0, 'MREMaggiore-5.Jpg', 'RE Maggiore-5.Pdf', 'CT00B203G302D400E602', '02|  |03|  |02|  |00|  |  |  |  |  |', 5, 6, 0, 0, 2, 3, 2, 0, 'https://www.chords.example/musica/accordi/re-maggiore.html', '0', '2', '3', '2');
 INSERT INTO Accordi (ID, Nota, Tono, Capotasto, Ordine, OrdineTono, variante, NomeFile, NomePDF, Controllo, ControlloNum, IdControllo, IndiceCoppia, barrestecca, numbarra, E1, b1, b2, g1, g2, d1, d2, a1, Web, "1MI1", "5SI1", "5SI3", "4SOL1", "4SOL3", "3RE1", "3RE3", "2LA1")
-  VALUES (6, 'RE', 'Maggiore', '5', 3, 1, -1, 'MREMaggiore-6.Jpg', 'RE Maggiore-6.Pdf', 'B205B207G305G307D405D407A505E605', '01|  |01|03|01|03|01|03|01|  |  |  |', 2, 4, -1, 40, 1, 1, 3, 1, 3, 1, 3, 1, 'https://www.chords.example/musica/accordi/re-maggiore.html', '5', '5', '7', '5', '7', '5', '7', '5');
+  VALUES (6, 'RE', 'Maggiore', '5', 3, 1, -1, 'MREMaggiore-6.Jpg', 'RE Maggiore-6.Pdf', 'CT05B205B207G305G307D405D407A505E605', '01|  |01|03|01|03|01|03|01|  |  |  |', 2, 4, -1, 40, 1, 1, 3, 1, 3, 1, 3, 1, 'https://www.chords.example/musica/accordi/re-maggiore.html', '5', '5', '7', '5', '7', '5', '7', '5');
 INSERT INTO Accordi (ID, Nota, Tono, Capotasto, Ordine, OrdineTono, variante, NomeFile, NomePDF, Controllo, ControlloNum, IdControllo, IndiceCoppia, barrestecca, numbarra, E1, b1, g1, d1, Web, "0RE0", "1MI1", "5SI3", "4SOL2")
-  VALUES (7, 'RE', 'Minore', '0', 3, 13, 0, 'MREMinore-7.Jpg', 'RE Minore-7.Pdf', 'B203G302D400E601', '01|  |03|  |02|  |00|  |  |  |  |  |', 6, 5, 0, 0, 1, 3, 2, 0, 'https://www.chords.example/musica/accordi/re-minore.html', '0', '1', '3', '2');
+  VALUES (7, 'RE', 'Minore', '0', 3, 13, 0, 'MREMinore-7.Jpg', 'RE Minore-7.Pdf', 'CT00B203G302D400E601', '01|  |03|  |02|  |00|  |  |  |  |  |', 6, 5, 0, 0, 1, 3, 2, 0, 'https://www.chords.example/musica/accordi/re-minore.html', '0', '1', '3', '2');
 INSERT INTO Accordi (ID, Nota, Tono, Capotasto, Ordine, OrdineTono, variante, NomeFile, NomePDF, Controllo, ControlloNum, IdControllo, IndiceCoppia, barrestecca, numbarra, E1, b1, g1, g2, d1, d2, a1, a2, ee1, Web, "1MI1", "5SI1", "4SOL1", "4SOL2", "3RE1", "3RE3", "2LA1", "2LA3", "6MI1")
-  VALUES (8, 'FA', 'Maggiore', '1', 6, 1, 0, 'MFAMaggiore-8.Jpg', 'FA Maggiore-8.Pdf', 'E101B201G301G302D401D403A501A503E601', '00|  |00|  |00|01|00|02|00|02|00|  |', 7, 0, -1, 50, 0, 0, 0, 1, 0, 2, 0, 2, 0, 'https://www.chords.example/musica/accordi/fa-maggiore.html', '1', '1', '1', '2', '1', '3', '1', '3', '1');
+  VALUES (8, 'FA', 'Maggiore', '1', 6, 1, 0, 'MFAMaggiore-8.Jpg', 'FA Maggiore-8.Pdf', 'CT01E101B201G301G302D401D403A501A503E601', '00|  |00|  |00|01|00|02|00|02|00|  |', 7, 0, -1, 50, 0, 0, 0, 1, 0, 2, 0, 2, 0, 'https://www.chords.example/musica/accordi/fa-maggiore.html', '1', '1', '1', '2', '1', '3', '1', '3', '1');
 
 -- Fret schemes, as Utility > Sincronizza Schema Accordi writes them (Accordi.IdControllo).
 INSERT INTO AccordiControllo (Id, Controllo, Capotasto, MIC, MIC2, SI, SI2, SOL, SOL2, RE, RE2, LA, LA2, MI, MI2) VALUES
-(1, '01000203', 0, NULL, NULL, 1, NULL, 0, NULL, 2, NULL, 3, NULL, NULL, NULL),
-(2, '03010101010303', 4, NULL, NULL, 3, NULL, 1, 3, 1, 3, 1, NULL, 1, NULL),
-(3, '02010101010303', 2, NULL, NULL, 2, NULL, 1, 3, 1, 3, 1, NULL, 1, NULL),
-(4, '01030203', 0, NULL, NULL, 1, NULL, 3, NULL, 2, NULL, 3, NULL, NULL, NULL),
-(5, '020002', 0, NULL, NULL, NULL, NULL, 2, NULL, 0, NULL, NULL, NULL, 2, NULL),
-(6, '020001', 0, NULL, NULL, NULL, NULL, 2, NULL, 0, NULL, NULL, NULL, 1, NULL),
-(7, '0101010101020303', 0, NULL, NULL, 1, NULL, 1, 2, 1, 3, 1, 3, 1, NULL);
+(1, '0001000203', 0, 0, NULL, 1, NULL, 0, NULL, 2, NULL, 3, NULL, NULL, NULL),
+(2, '0101010101030303', 4, NULL, NULL, 1, 3, 1, 3, 1, 3, 1, NULL, 1, NULL),
+(3, '0101010101020303', 2, NULL, NULL, 1, 2, 1, 3, 1, 3, 1, NULL, 1, NULL),
+(4, '0001030203', 0, 0, NULL, 1, NULL, 3, NULL, 2, NULL, 3, NULL, NULL, NULL),
+(5, '03020002', 0, NULL, NULL, 3, NULL, 2, NULL, 0, NULL, NULL, NULL, 2, NULL),
+(6, '03020001', 0, NULL, NULL, 3, NULL, 2, NULL, 0, NULL, NULL, NULL, 1, NULL),
+(7, '010101010101020303', 0, 1, NULL, 1, NULL, 1, 2, 1, 3, 1, 3, 1, NULL);
 
 -- Scales: one group (HTML) per tonality, 3 fingers (D4 = 0) and 4 fingers (D4 = -1), five per
 -- line of the scale menu page; one row per position (scala), with its picture (File).

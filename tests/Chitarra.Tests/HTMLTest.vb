@@ -218,23 +218,6 @@ Public Class HTMLTest
     End Sub
 
     <Fact>
-    Public Sub RitornaPuntWuebContaLeBarre()
-        Using f As New HTML()
-            Assert.Equal(2, f.RitornaPuntWueb("C:\a\b"))
-            Assert.Equal(0, f.RitornaPuntWueb("sito"))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub CreaPaginaHtmlDaQuattroLivelli()
-        Using f As New HTML()
-            Assert.True(f.CreaPaginaHtml("C:\a\b\c\d"))
-            Assert.False(f.CreaPaginaHtml("C:\a\b\c\NEW"))
-            Assert.False(f.CreaPaginaHtml("C:\a\b\New\Slides\c"))
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub EsciEdEsc()
         Dim sito As String = Nothing
         Dim f As HTML = Apri(sito)

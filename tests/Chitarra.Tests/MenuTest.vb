@@ -94,7 +94,7 @@ Public Class MenuTest
         End Using
         Assert.Contains(visti, Function(t) t.Contains("Aggiornamento Database eseguito con successo"))
         Assert.Equal("1|1", Db("SELECT Ordine || '|' || OrdineTono FROM Accordi WHERE ID = 1;"))
-        Assert.Equal("MCdm7-12.Jpg|Cd m7-12.Pdf|E100E101E603|00|03|  |  |  |  |  |  |  |  |01|  ||0", Db("SELECT NomeFile || '|' || NomePDF || '|' || Controllo || '|' || ControlloNum || '|' || barrestecca FROM Accordi WHERE ID = 12;"))
+        Assert.Equal("MCdm7-12.Jpg|Cd m7-12.Pdf|CT00E100E101E603|00|03|  |  |  |  |  |  |  |  |01|  ||0", Db("SELECT NomeFile || '|' || NomePDF || '|' || Controllo || '|' || ControlloNum || '|' || barrestecca FROM Accordi WHERE ID = 12;"))
         ' Capotasto 5: the frets 05 and 07 are stored as 01 and 03; 5SI1, 4SOL1, 3RE1 make the mask 011100.
         Assert.Equal("-1|21|  |  |01|  |01|  |01|  |03|  |  |  |", Db("SELECT barrestecca || '|' || numbarra || '|' || ControlloNum FROM Accordi WHERE ID = 13;"))
         Assert.Equal("4|1|1|3", Db("SELECT c.Capotasto || '|' || c.SOL || '|' || c.RE || '|' || c.LA FROM Accordi a JOIN AccordiControllo c ON c.Id = a.IdControllo WHERE a.ID = 13;"))
@@ -103,13 +103,14 @@ Public Class MenuTest
     <Fact>
     Public Sub SchemaAccordiScriveLaRigaDellaSuaChiave()
         Cartella.Nuova("DELETE FROM Accordi; DELETE FROM AccordiControllo;" &
-            "INSERT INTO Accordi (ID, Nota, Tono, Capotasto, Ordine, Controllo) VALUES (1, 'DO', 'Maggiore', '0', 1, 'E100B201G302'), (2, 'RE', 'Maggiore', '0', 2, 'E100B203G304'), (3, 'MI', 'Maggiore', '0', 3, 'E100B201G302');")
+            "INSERT INTO Accordi (ID, Nota, Tono, Capotasto, Ordine, Controllo) VALUES (1, 'DO', 'Maggiore', '0', 1, 'CT00E100B201G302'), (2, 'RE', 'Maggiore', '0', 2, 'CT00E100B203G304'), (3, 'MI', 'Maggiore', '0', 3, 'CT00E100B201G302'), (4, 'FA', 'Maggiore', '0', 4, 'CT00E101B201G302');")
         Using f As New Menu()
             f.Show()
             f.SincronizzaSchemaAccordiToolStripMenuItem.PerformClick()
         End Using
-        Assert.Equal("0102|1|2 0304|3|4", Db("SELECT Controllo || '|' || SI || '|' || SOL FROM AccordiControllo ORDER BY Controllo;").Replace(vbLf, " "))
-        Assert.Equal("1|0102 2|0304 3|0102", Db("SELECT a.ID || '|' || c.Controllo FROM Accordi a JOIN AccordiControllo c ON c.Id = a.IdControllo ORDER BY a.ID;").Replace(vbLf, " "))
+        ' Keys and columns begin with the first string, E1 (MIC): chords 1 and 4 differ only there.
+        Assert.Equal("000102|0|1|2 000304|0|3|4 010102|1|1|2", Db("SELECT Controllo || '|' || MIC || '|' || SI || '|' || SOL FROM AccordiControllo ORDER BY Controllo;").Replace(vbLf, " "))
+        Assert.Equal("1|000102 2|000304 3|000102 4|010102", Db("SELECT a.ID || '|' || c.Controllo FROM Accordi a JOIN AccordiControllo c ON c.Id = a.IdControllo ORDER BY a.ID;").Replace(vbLf, " "))
     End Sub
 
     <Fact>

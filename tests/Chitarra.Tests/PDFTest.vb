@@ -130,7 +130,7 @@ Public Class PDFTest
     End Sub
 
     ' Suoni's groups have two rows (fewer than four: one page), DOMaggiore3 five (two pages);
-    ' SuoniBasso's four.
+    ' SuoniBasso's four. DOMaggiore3's fifth picture is missing: page 2 has its caption alone.
     <Fact>
     Public Sub ScaleA3OA4Dita()
         Dim dir As String = Nothing
@@ -138,6 +138,7 @@ Public Class PDFTest
             "INSERT INTO Suoni (Indice, Nota, Tono, Percorso, HTML, D4, scala, scalaN, File) VALUES (1, 'DO', 'Maggiore', 'Maggiore', 'DOMaggiore3.html', 0, {0}, '', 'DOMaggiore3-{0}.jpg');", n)))
         Using f = Finestra(dir, sql)
             Scale(dir, dir & "/out", "Percorso")
+            File.Delete(dir & "/out/Maggiore/DOMaggiore3-5.jpg")
             f.ScaleA3OA4DitaToolStripMenuItem.PerformClick()
             Assert.Equal(12, f.ComboBox1.Items.Count)
         End Using
@@ -146,7 +147,7 @@ Public Class PDFTest
         Assert.Matches("(?s)DO Minore a 4 dita.*DO Minore 1 Posizione.*DO Minore 2 Posizione", Pagine(pdf).Single())
         Assert.Equal({1, 1}, Immagini(pdf))
         pdf = dir & "/out/Maggiore/DOMaggiorea3dita.PDF"
-        Assert.Equal({1, 1, 1, 1, 2}, Immagini(pdf))
+        Assert.Equal({1, 1, 1, 1}, Immagini(pdf))
         Assert.Contains("DO Maggiore 5 Posizione", Pagine(pdf)(1))
         pdf = dir & "/out/Blues/BASSODOBLUES3..Pdf"
         Assert.Equal("DO Blues - DO - 1° Posizione", Titoli(pdf)(0))

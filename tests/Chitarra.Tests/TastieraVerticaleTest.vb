@@ -54,14 +54,15 @@ Public Class TastieraVerticaleTest
 
     <Fact>
     Public Sub FiltraGruppoETogliFiltro()
-        Cartella.Nuova()
+        ' A chord of a sharp note as the Nota table spells it, picked from the window's own list.
+        Cartella.Nuova("INSERT INTO Accordi (ID, Nota, Tono, Capotasto, Ordine, OrdineTono, ControlloNum, IndiceCoppia) SELECT 9, Nota, 'Minore', '2', 5, 13, '', 99 FROM Nota WHERE ID = 7;")
         Using f = Apri()
-            f.ComboBox1.Text = "RE"
+            f.ComboBox1.SelectedItem = "FA#/SOLb"
             f.ComboBox2.Text = "Minore"
             f.Button1.PerformClick()
-            Assert.Equal("7", f.TextBox13.Text)
+            Assert.Equal("9", f.TextBox13.Text)
             f.Button43.PerformClick()
-            Assert.Equal("7", f.TextBox13.Text)
+            Assert.Equal("9", f.TextBox13.Text)
             ' No chord of that group: the window falls back on every chord.
             f.ComboBox1.Text = "SI"
             f.ComboBox2.Text = "dim"
@@ -103,10 +104,16 @@ Public Class TastieraVerticaleTest
         Using f = Apri()
             f.CreaSoloAccordoAVideoToolStripMenuItem.PerformClick()
             Assert.Equal("MDOMaggiore-1.Jpg", f.TextBox11.Text)
+            ' After a walk to a similar chord, the picture is the one on screen and bears its name.
+            f.Button41.PerformClick()
+            f.Button7.PerformClick()
+            f.CreaSoloAccordoAVideoToolStripMenuItem.PerformClick()
+            Assert.Equal("MREMaggiore-6.Jpg", f.TextBox11.Text)
         End Using
         Using foto = Image.FromFile(Path.Combine(dir, "Picture", "MDOMaggiore-1.Jpg"))
             Assert.True(foto.Width > 8)
         End Using
+        Assert.Equal({"MDOMaggiore-1.Jpg", "MREMaggiore-6.Jpg"}, Directory.GetFiles(Path.Combine(dir, "Picture")).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n))
     End Sub
 
     <Fact>
