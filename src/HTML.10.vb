@@ -197,6 +197,7 @@ Testi:
 
 
         End With
+        RS.Close()
     End Sub
 
     Private Sub DemoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DemoToolStripMenuItem.Click

@@ -134,9 +134,9 @@ ErrorIni:
         Cmd.Parameters.Append(Cmd.CreateParameter("Nota", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, ComboBox1.Text))
         Cmd.Parameters.Append(Cmd.CreateParameter("Tono", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, ComboBox4.Text))
         RsNota.Open(Cmd, , 3, 3)
-        RsNota.MoveFirst()
 
         If RsNota.EOF = False Then
+            RsNota.MoveFirst()
             ' The picture name comes from nota and tono, with punctuation and spaces removed and #
             ' turned into d. For example, "C#" and "7" give "Cd7".
             Stringa = RsNota.Fields("nota").Value & RsNota.Fields("tono").Value
@@ -157,13 +157,14 @@ ErrorIni:
             End If
             ' If the source picture is missing, the copy is skipped and the page header is still
             ' written.
-            If Dir(MyDirPath & "\picture\" & Stringa & "bmp", FileAttribute.Normal) <> "" Then
-                FileCopy(MyDirPath & "\picture\" & Stringa & "bmp", Dir1.Path & "\Img\" & Stringa & "bmp")
+            If Dir(MyDirPath & "\Picture\" & Stringa & ".bmp", FileAttribute.Normal) <> "" Then
+                FileCopy(MyDirPath & "\Picture\" & Stringa & ".bmp", Dir1.Path & "\Img\" & Stringa & ".bmp")
             End If
             ScriviTestata(ComboBox1.Text & " " & ComboBox4.Text, 1, True)
             NumeroPagina = NumeroPagina + 1
 
         End If
+        RsNota.Close()
 
     End Sub
 

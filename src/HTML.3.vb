@@ -161,7 +161,8 @@ Partial Public Class HTML
         If Dir(Dir1.Path & "\IMG", vbDirectory) = "" Then
             MkDir(Dir1.Path & "\IMG")
         End If
-        Rs.MoveFirst()
+        ' A query with no records has no first record to move to.
+        If Rs.RecordCount > 0 Then Rs.MoveFirst()
         Do Until Rs.EOF
             ' Only images found in the Picture folder are copied. Missing ones stay referenced in
             ' the page but are not copied, and FileCopy overwrites files already present.
@@ -171,7 +172,7 @@ Partial Public Class HTML
             Rs.MoveNext()
         Loop
         ' This rewinds so later code finds the recordset at its first record.
-        Rs.MoveFirst()
+        If Rs.RecordCount > 0 Then Rs.MoveFirst()
         PrintLine(1, Chr(&H3C) & Chr(&H2F) & "table" & Chr(&H3E) & " ")
         PrintLine(1, " " & Chr(&H3C) & "hr " & Chr(&H2F) & Chr(&H3E) & " ")
         PrintLine(1, Chr(&H3C) & "Center" & Chr(&H3E))
@@ -179,9 +180,7 @@ Partial Public Class HTML
         ' number.
         PrintLine(1, "<font size=" & Chr(34) & "-2" & Chr(34) & " " & Chr(&H3E) & Chr(&H3C) & "strong" & Chr(&H3E) & "Pag. " & NumeroPagina)
         PrintLine(1, Chr(&H3C) & "br " & Chr(&H2F) & Chr(&H3E) & Chr(&H3C) & "br " & Chr(&H2F) & Chr(&H3E))
-        ' The year is taken as characters 7 to 10 of Now as text. That only works when the
-        ' regional date format is dd/mm/yyyy, where those positions hold yyyy.
-        If CheckBox2.Checked = True Then PrintLine(1, Chr(&H26) & "copy; 1997-" & Mid(Now, 7, 4) & " -   " & Chr(&H3C) & "a href=" & Chr(34) & "mailto:autore@posta.example" & Chr(34) & Chr(&H3E) & "Nome Autore " & Chr(&H3C) & Chr(&H2F) & "a" & Chr(&H3E) & "  " & Chr(&H26) & "nbsp;- Modifica del " & Now)
+        If CheckBox2.Checked = True Then PrintLine(1, Chr(&H26) & "copy; 1997-" & Year(Now) & " -   " & Chr(&H3C) & "a href=" & Chr(34) & "mailto:autore@posta.example" & Chr(34) & Chr(&H3E) & "Nome Autore " & Chr(&H3C) & Chr(&H2F) & "a" & Chr(&H3E) & "  " & Chr(&H26) & "nbsp;- Modifica del " & Now)
         PrintLine(1, " " & Chr(&H3C) & Chr(&H2F) & "strong" & Chr(&H3E) & Chr(&H3C) & "font" & Chr(&H3E) & " ")
         PrintLine(1, Chr(&H3C) & "br" & Chr(&H3E))
         PrintLine(1, Chr(&H3C) & "br" & Chr(&H3E))

@@ -58,6 +58,7 @@ Partial Public Class HTML
         PrintLine(1, "         cursor:hand;   ")
         PrintLine(1, "         font-weight: bold;   ")
         PrintLine(1, "         color: #003399;   ")
+        PrintLine(1, "         }   ")
         PrintLine(1, "         .bordato{border:solid 1px #003399}  ")
         PrintLine(1, "         .Stile1 {  ")
         PrintLine(1, "         color: #000099;  ")
@@ -236,6 +237,8 @@ Partial Public Class HTML
         PrintLine(1, "      if session(""autenticato"") = """"   then ")
         PrintLine(1, "	   ")
         PrintLine(1, "dim Totale ")
+        ' Without the file, or with an empty one, the first visit makes the total 1.
+        PrintLine(1, "totale = 1 ")
         PrintLine(1, "filePath = Server.Mappath(""file_testo.txt"") ")
         PrintLine(1, "Set objFileSystem = Server.CreateObject(""Scripting.FileSystemObject"") ")
         PrintLine(1, "if objFileSystem.FileExists(filePath ) then ")

@@ -189,7 +189,7 @@ Partial Public Class HTML
         If Val(TextBox4.Text) > 4 Or Val(TextBox4.Text) = 0 Then
             TextBox4.Text = 4
         End If
-        TextBox2.Text = Int(TextBox1.Text / TextBox4.Text)
+        TextBox2.Text = Int(Val(TextBox1.Text) / Val(TextBox4.Text))
     End Sub
 
     ''' <summary>
@@ -200,9 +200,9 @@ Partial Public Class HTML
         If Val(TextBox4.Text) > 4 Or Val(TextBox4.Text) = 0 Then
             TextBox4.Text = 4
         End If
-        ' This is the whole-number quotient of TextBox1 over TextBox4. For example, 10 and 4 give
-        ' 2.
-        TextBox2.Text = Int(TextBox1.Text / TextBox4.Text)
+        ' This is the whole-number quotient of TextBox1 over TextBox4, both read by Val. For
+        ' example, 10 and 4 give 2, and an empty TextBox1 gives 0.
+        TextBox2.Text = Int(Val(TextBox1.Text) / Val(TextBox4.Text))
     End Sub
     Public Sub ScriviLog()
         ' While Avvio is True, nothing is written and DefaultHTML.ini keeps its previous contents.

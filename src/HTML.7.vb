@@ -97,12 +97,13 @@ Partial Public Class HTML
                                 Rs.MoveNext()
                                 If Rs.EOF Then Exit For
                                 'INIZIO VECCHIO RIF DI SOTTO
-                                If I = Rs.RecordCount And Not Rs.EOF Or Rs.Fields("TONO").Value <> VecchiaLinea Then
-                                    ' A new chord type starts a fresh page with its own title,
-                                    ' rules, footer and page number.
-                                    If Rs.Fields("TONO").Value <> VecchiaLinea Then
+                                If I = Rs.RecordCount And Not Rs.EOF Or Rs.Fields("TONO").Value <> VecchiaLinea Or Y = 6 Then
+                                    ' A new chord type, or a full page with chords still to draw,
+                                    ' starts a fresh page with its own title, rules, footer and
+                                    ' page number.
+                                    If Rs.Fields("TONO").Value <> VecchiaLinea Or Y = 6 Then
                                         'TRATTA IL DISCORSO DEI BOOKMARKS
-                                        .AddBookmark(UCase(LINEA) & " " & Replace(UCase("tono"), " ", "") _
+                                        If Rs.Fields("TONO").Value <> VecchiaLinea Then .AddBookmark(UCase(LINEA) & " " & Replace(UCase(VecchiaLinea), " ", "") _
                                             , 1, vbPDF.pdfBookmarkType.pdfFitPage, 0, 0, 0, 0, "", "", vbPDF.pdfFontStyle.pdfNormal)
                                         VecchiaLinea = Rs.Fields("TONO").Value
                                         LINEAVECCHIA = UCase(Rs.Fields("nota").Value)
@@ -144,6 +145,8 @@ Partial Public Class HTML
                                 '----------------------- FINE VECCHIA IDEA
                             End If
                         Next Y
+                        ' I already counts the chords drawn, so Next must not add one more.
+                        I -= 1
                     Next
                     If Not Rs.EOF Then Rs.MoveNext()
                     If Rs.EOF Then Exit While
@@ -206,13 +209,14 @@ Partial Public Class HTML
                                 ProgressBar1.Value = 0
                             End If
                             'FineBarra
-                            If Not Rs.EOF = True And LINEA = VecchiaLinea Then
+                            If Not Rs.EOF = True And LINEA = VecchiaLinea And Not Apertura Then
                                 .DrawImage(MyDirPath & "\Picture\" & Rs.Fields("Nomefile").Value, ImgArr(Y, 1), ImgArr(Y, 2), ImgArr(Y, 3), ImgArr(Y, 4), 1, "")
                             ElseIf Rs.EOF Then
                                 Exit Do
                             End If
-                            If Not Rs.EOF And Not LINEA = VecchiaLinea Then
-                                If Not LINEA = VecchiaLinea Then
+                            If Not Rs.EOF And (Not LINEA = VecchiaLinea Or Apertura) Then
+                                If Not LINEA = VecchiaLinea Or Apertura Then
+                                    Apertura = False
                                     VecchiaLinea = Rs.Fields("tono").Value
                                     .EndPage()
                                     .BeginPage(0)
@@ -244,8 +248,10 @@ Partial Public Class HTML
                                 End If
                                 'Cambio Regola1
                             ElseIf Y = 6 Then
+                                ' The page is full: the next chord, if any, opens a new one.
                                 .EndPage()
                                 Y = 0
+                                Apertura = True
                             End If
                             ' Stops once the counter reaches the record count.
                             If Not I < Rs.RecordCount Then Exit Do

@@ -122,7 +122,6 @@ Partial Public Class HTML
             NPagin = NPagin + 1
 
             .SetFont("Arial", 12, vbPDF.pdfFontStyle.pdfNormal, vbPDF.pdfEncoding.pdfWinAnsiEncoding)
-            NPagin = 1
             rsDati.MoveFirst()
 
             Dim A(,) As String
@@ -147,70 +146,58 @@ Partial Public Class HTML
                 rsDati.MoveNext()
                 If rsDati.EOF Then Exit For
             Next
-            ' Entries 1 to 3 are read here, so at least four rows are needed. With fewer rows, the
-            ' index is out of range.
-            I = 1
-            .DrawImage(Dir1.Path + "\" + Percorso + "\" + A(I, 2), 2, 5, 5)
-            I = I + 1
-            .DrawImage(Dir1.Path + "\" + Percorso + "\" + A(I, 2), 2, 16, 5)
-            I = I + 1
-            .DrawImage(Dir1.Path + "\" + Percorso + "\" + A(I, 2), 2, 27, 5)
-            .EndPage()
+            rsDati.Close()
+            ' Three images a page, every row from the first, on the page begun above; the document
+            ' is ended once, after the last.
+            For I = 0 To N_Record
+                If I < N_Record Then
+                    If Dir(Dir1.Path + "\" + Percorso + "\" + A(I, 2)) <> "" Then
+                        .DrawImage(Dir1.Path + "\" + Percorso + "\" + A(I, 2), 2, 5)
+                    End If
+                Else
+                    Exit For
+                End If
+                I = I + 1
+                If I < N_Record Then
+                    If Dir(Dir1.Path + "\" + Percorso + "\" + A(I, 2)) <> "" Then
+                        .DrawImage(Dir1.Path + "\" + Percorso + "\" + A(I, 2), 2, 16)
+                    End If
+                Else
+                    Exit For
+                End If
+                I = I + 1
+                If I < N_Record Then
+                    If Dir(Dir1.Path + "\" + Percorso + "\" + A(I, 2)) <> "" Then
+                        .DrawImage(Dir1.Path + "\" + Percorso + "\" + A(I, 2), 2, 27)
+                    End If
+                Else
+                    Exit For
+                End If
+                ' After three images a new page starts, and the title, rules, footer and page
+                ' number are drawn again.
+                .EndPage()
+                .BeginPage()
+                .SetFont("Arial", 18, vbPDF.pdfFontStyle.pdfBold, vbPDF.pdfEncoding.pdfWinAnsiEncoding)
+                .DrawText(10.5, 2, sPagin, vbPDF.pdfTextAlignment.pdfCenter)
+                .SetColorLine("Black")
+                .DrawLine(1, 2.2, 20, 2.2, vbPDF.pdfDrawOptions.pdfVisible)
+                .DrawLine(1, 26, 20, 26, vbPDF.pdfDrawOptions.pdfVisible)
 
+                If CheckBox2.Checked = True Then
+                    .SetFont("Arial", 8, vbPDF.pdfFontStyle.pdfUnderline, vbPDF.pdfEncoding.pdfWinAnsiEncoding)
+                    .SetColorText("Blue")
+                    .DrawText(10, 27, "@mail Autore Mario Rossi -  Accordi per Chitarra generati il " & Now, vbPDF.pdfTextAlignment.pdfCenter)
+                    .LinkTo("mailto:autore@mail.example", 0, vbPDF.pdfLinkDown.pdfNone, vbPDF.pdfBookmarkType.pdfFitPage, 0, 0, 0, 0, 100)
+                    .SetColorLine("Black")
+                    .SetColorText("Black")
+                End If
+                .SetFont("Arial", 8, vbPDF.pdfFontStyle.pdfNormal, vbPDF.pdfEncoding.pdfWinAnsiEncoding)
+                .DrawText(10.5, 28, "Pag. " & NPagin, vbPDF.pdfTextAlignment.pdfAlignLeft)
+                NPagin = NPagin + 1
+            Next
             .EndDoc()
             If CheckBox1.Checked = True Then
                 .OpenDoc()
-            Else
-                For I = 0 To N_Record
-                    If I < N_Record Then
-                        If Dir(Dir1.Path + "\" + Percorso + "\" + A(I, 2)) <> "" Then
-                            .DrawImage(Dir1.Path + "\" + Percorso + "\" + A(I, 2), 2, 5)
-                        End If
-                    Else
-                        Exit For
-                    End If
-                    I = I + 1
-                    If I < N_Record Then
-                        If Dir(Dir1.Path + "\" + Percorso + "\" + A(I, 2)) <> "" Then
-                            .DrawImage(Dir1.Path + "\" + Percorso + "\" + A(I, 2), 2, 16)
-                        End If
-                    Else
-                        Exit For
-                    End If
-                    I = I + 1
-                    If I < N_Record Then
-                        If Dir(Dir1.Path + "\" + Percorso + "\" + A(I, 2)) <> "" Then
-                            .DrawImage(Dir1.Path + "\" + Percorso + "\" + A(I, 2), 2, 27)
-                        End If
-                    Else
-                        Exit For
-                    End If
-                    ' After three images a new page starts, and the title, rules, footer and page
-                    ' number are drawn again.
-                    .EndPage()
-                    .BeginPage()
-                    .SetFont("Arial", 18, vbPDF.pdfFontStyle.pdfBold, vbPDF.pdfEncoding.pdfWinAnsiEncoding)
-                    .DrawText(10.5, 2, sPagin, vbPDF.pdfTextAlignment.pdfCenter)
-                    .SetColorLine("Black")
-                    .DrawLine(1, 2.2, 20, 2.2, vbPDF.pdfDrawOptions.pdfVisible)
-                    .DrawLine(1, 26, 20, 26, vbPDF.pdfDrawOptions.pdfVisible)
-
-                    If CheckBox2.Checked = True Then
-                        .SetFont("Arial", 8, vbPDF.pdfFontStyle.pdfUnderline, vbPDF.pdfEncoding.pdfWinAnsiEncoding)
-                        .SetColorText("Blue")
-                        .DrawText(10, 27, "@mail Autore Mario Rossi -  Accordi per Chitarra generati il " & Now, vbPDF.pdfTextAlignment.pdfCenter)
-                        .LinkTo("mailto:autore@mail.example", 0, vbPDF.pdfLinkDown.pdfNone, vbPDF.pdfBookmarkType.pdfFitPage, 0, 0, 0, 0, 100)
-                        .SetColorLine("Black")
-                        .SetColorText("Black")
-                    End If
-                    .SetFont("Arial", 8, vbPDF.pdfFontStyle.pdfNormal, vbPDF.pdfEncoding.pdfWinAnsiEncoding)
-                    .DrawText(10.5, 28, "Pag. " & NPagin, vbPDF.pdfTextAlignment.pdfAlignLeft)
-                    NPagin = NPagin + 1
-                Next
-                .EndDoc()
-                If CheckBox1.Checked = True Then
-                    .OpenDoc()
-                End If
             End If
 
         End With

@@ -169,7 +169,7 @@ Public Class Menu
 
         Do Until Rs.EOF
             If ProgressBar1.Value + 1 < ProgressBar1.Maximum Then ProgressBar1.Value = ProgressBar1.Value + 1
-            Stringa = ""
+            Stringa = "CT00"
             Controllo = ""
             If Not System.DBNull.Value.Equals(Rs.Fields("Capotasto").Value) Then
                 If Len(Trim(Rs.Fields("Capotasto").Value)) > 0 Then
@@ -177,11 +177,11 @@ Public Class Menu
                 End If
             End If
 
-            ' Controllo begins with "CT" and the capotasto, padded by Formatta. Each non-blank field
-            ' then adds its string tag and its value, padded by Formatta, to Controllo. The numbered
-            ' fields also add the bare value to ControlloNum; the 0…0 fields do not. For example,
-            ' capotasto "0", 0MIC0 = "0", 6MI1 = "1" and 1MI3 = "3" give Controllo
-            ' "CT00E100E101E603" and ControlloNum "0103".
+            ' Controllo begins with "CT" and the capotasto, padded by Formatta ("CT00" when the
+            ' capotasto is Null or blank). Each non-blank field then adds its string tag and its
+            ' value, padded by Formatta, to Controllo. The numbered fields also add the bare value
+            ' to ControlloNum; the 0…0 fields do not. For example, capotasto "0", 0MIC0 = "0",
+            ' 6MI1 = "1" and 1MI3 = "3" give Controllo "CT00E100E101E603" and ControlloNum "0103".
             If Not System.DBNull.Value.Equals(Rs.Fields("0MIC0").Value) Then
                 If Len(Trim(Rs.Fields("0MIC0").Value)) > 0 Then
                     Stringa = Stringa & "E1" & Formatta(Trim(Rs.Fields("0MIC0").Value))
@@ -433,8 +433,8 @@ Public Class Menu
                 End If
             End If
 
-            ' Both fields are written even when empty, so a chord with no fret values gets a blank
-            ' Controllo and ControlloNum.
+            ' Both fields are written even when empty, so a chord with no fret values gets a
+            ' Controllo of the CT pair alone and a blank ControlloNum.
             Rs.Fields("Controllo").Value = Stringa
             Rs.Fields("ControlloNum").Value = Controllo
             Rs.Update()
@@ -513,8 +513,9 @@ Public Class Menu
             Txt(4, 2) = ""
             Txt(5, 2) = ""
             Txt(6, 2) = ""
-            NotaT = Val(Rs.Fields("Capotasto").Value)
-            Txt(0, 2) = Rs.Fields("Capotasto").Value
+            ' A Null or blank Capotasto reads as 0, as Val reads it.
+            NotaT = Val(Rs.Fields("Capotasto").Value & "")
+            Txt(0, 2) = Rs.Fields("Capotasto").Value & ""
             Stringa = Mid(Rs.Fields("Controllo").Value, 5, Len(Rs.Fields("Controllo").Value))
             TestoT = Rs.Fields("Controllo").Value
             ' Past its first pair, CT and the capotasto, Controllo is read as 4-character pairs: a
@@ -568,7 +569,7 @@ Public Class Menu
             ' starts at fret 1. For example, Capotasto 5 turns "05" and "07" into "01" and "03".
             ' Cont stays 0 otherwise. This shift, not the original Capotasto, is what gets stored
             ' in AccordiControllo.Capotasto.
-            If Int(Rs.Fields("Capotasto").Value) > 1 Then
+            If Int(Val(Rs.Fields("Capotasto").Value & "")) > 1 Then
                 Cont = Val(Rs.Fields("Capotasto").Value) - 1
                 Txt(0, 2) = "1"
                 For i = 1 To 6
@@ -622,6 +623,7 @@ Public Class Menu
         Cursor.Current = Cursors.Default
         ProgressBar1.Visible = False
         Rs.Close()
+        RsControllo.Close()
     End Sub
 
     ''' <summary>
@@ -1113,6 +1115,7 @@ Public Class Menu
             RsCecord.Update()
             RsCecord.MoveNext()
         Loop
+        RsCecord.Close()
         ProgressBar1.Value = 0
         ProgressBar1.Visible = False
     End Sub
@@ -1204,6 +1207,8 @@ Public Class Menu
             RecChitarra.Update()
             RecChitarra.MoveNext()
         Loop
+        RecChitarra.Close()
+        DatabaseChitarra.Close()
         ProgressBar1.Value = 0
     End Sub
 

@@ -52,7 +52,7 @@ Public Class PDFPrirafen
             .SetScale(vbPDF.pdfScaleMode.pdfCentimeter, 1)
 
             '**********************************************************************************************************
-            .BeginDoc("c:\prova\html2\" & Stringa)
+            .BeginDoc(MyDirPath & "\" & Stringa)
             '**********************************************************************************************************
 
             .BeginPage(0)
@@ -310,6 +310,8 @@ Public Class PDFPrirafen
             RSSuoni.MoveNext()
 
         End While
+        RSSuoni.Close()
+        ConnDB.Close()
         Scrivitabella()
         MsgBox("FATTO", MsgBoxStyle.Information, "OK")
     End Sub
@@ -407,6 +409,8 @@ Public Class PDFPrirafen
 
 
         FileClose(1)
+        RSSuoni.Close()
+        ConnDB.Close()
     End Sub
 
     Public Sub RicalcolaDemo()
@@ -563,10 +567,11 @@ Public Class PDFPrirafen
 
     Private Sub TextBox31_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox31.TextChanged
         TextBox36.Text = TextBox31.Text
-        TextBox35.Text = TextBox32.Text + 0.5
+        If IsNumeric(TextBox32.Text) Then TextBox35.Text = TextBox32.Text + 0.5
     End Sub
 
     Private Sub TextBox32_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox32.TextChanged
-        TextBox35.Text = TextBox32.Text + 0.5
+        ' An emptied or unfinished value leaves the second line where it was.
+        If IsNumeric(TextBox32.Text) Then TextBox35.Text = TextBox32.Text + 0.5
     End Sub
 End Class

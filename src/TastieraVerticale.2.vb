@@ -66,32 +66,30 @@ Partial Public Class TastieraVerticale
             ' folder must already exist, because FileOpen does not create it.
             FileOpen(1, (MyDirPath & "\INI\" & "DefaultImmagine" & ".ini"), OpenMode.Output)
             PrintLine(1, TextBox9.Text)
-            ' Text that can't be converted to an Integer, including empty or out-of-range text,
-            ' throws here. By then the earlier lines have already been written, and FileClose is
-            ' not reached.
-            Image9 = TextBox9.Text
+            ' The text is kept as typed and read by Val, so empty or non-numeric text counts as 0.
+            Image9 = Val(TextBox9.Text)
             PrintLine(1, TextBox10.Text)
-            Image10 = TextBox10.Text
+            Image10 = Val(TextBox10.Text)
             PrintLine(1, TextBox7.Text)
-            Image7 = TextBox7.Text
+            Image7 = Val(TextBox7.Text)
             PrintLine(1, TextBox8.Text)
-            Image8 = TextBox8.Text
+            Image8 = Val(TextBox8.Text)
             PrintLine(1, TextBox5.Text)
-            Image5 = TextBox5.Text
+            Image5 = Val(TextBox5.Text)
             PrintLine(1, TextBox6.Text)
-            Image6 = TextBox6.Text
+            Image6 = Val(TextBox6.Text)
             PrintLine(1, TextBox14.Text)
-            Image14 = TextBox14.Text
+            Image14 = Val(TextBox14.Text)
             PrintLine(1, TextBox15.Text)
-            Image15 = TextBox15.Text
+            Image15 = Val(TextBox15.Text)
             PrintLine(1, TextBox16.Text)
-            Image16 = TextBox16.Text
+            Image16 = Val(TextBox16.Text)
             PrintLine(1, TextBox17.Text)
-            Image17 = TextBox17.Text
+            Image17 = Val(TextBox17.Text)
             PrintLine(1, TextBox18.Text)
-            Image18 = TextBox18.Text
+            Image18 = Val(TextBox18.Text)
             PrintLine(1, TextBox19.Text)
-            Image19 = TextBox19.Text
+            Image19 = Val(TextBox19.Text)
             FileClose(1)
 
         End If

@@ -48,6 +48,7 @@ Partial Public Class TastieraVerticale
         Stringa = "Mezzomanico" & val1
         nomedafissare = Stringa
         val2 = System.IO.Path.Combine(MyDirPath, "Resources", nomedafissare & ".jpg")
+        If Myaccordo.Image IsNot Nothing Then Myaccordo.Image.Dispose()
         Myaccordo.Image = Image.FromFile(val2)
         spostamento = 0
         ' Capotasto 0 or 1 gives an offset of 0, and capotasto 5 gives 4. Fret numbers are reduced
@@ -65,7 +66,7 @@ Partial Public Class TastieraVerticale
             End If
         End If
         If Not DBNull.Value.Equals(rs.Fields("0SI0").Value) Then
-            If rs.Fields("0SI0").Value <> "" Then
+            If Trim(rs.Fields("0SI0").Value) <> "" Then
                 Fissa("SI0")
                 Fissa("B0")
             End If

@@ -113,7 +113,7 @@ Partial Public Class TastieraVerticale
 
 
         Rs2.MoveFirst()
-        Me.TextBox12.Text = Rs2.Fields("ControlloNum").Value
+        Me.TextBox12.Text = Rs2.Fields("ControlloNum").Value & ""
         Me.Label17.Text = Rs2.AbsolutePosition & " / " & Rs2.RecordCount
         ' The id comes from the main recordset rs, not Rs2, so it stays on the chord picked in the
         ' main list while Rs2 moves.
@@ -154,7 +154,7 @@ Partial Public Class TastieraVerticale
                 Rs2.MoveFirst()
             End If
 
-            Me.TextBox12.Text = Rs2.Fields("ControlloNum").Value
+            Me.TextBox12.Text = Rs2.Fields("ControlloNum").Value & ""
 
             Me.TextBox13.Text = rs.Fields("id").Value
 
@@ -234,7 +234,7 @@ Partial Public Class TastieraVerticale
 
         Me.Label17.Text = Rs2.AbsolutePosition & " / " & Rs2.RecordCount
 
-        Me.TextBox12.Text = Rs2.Fields("ControlloNum").Value
+        Me.TextBox12.Text = Rs2.Fields("ControlloNum").Value & ""
         Me.TextBox13.Text = rs.Fields("id").Value
         Call VisibileFalse()
         If Rs2.Fields("Variante").Value = True Then

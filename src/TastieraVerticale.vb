@@ -85,18 +85,18 @@ Partial Public Class TastieraVerticale
             TextBox19.Text = LineInput(1)
             FileClose(1)
         End If
-        Image9 = TextBox9.Text
-        Image10 = TextBox10.Text
-        Image7 = TextBox7.Text
-        Image8 = TextBox8.Text
-        Image5 = TextBox5.Text
-        Image6 = TextBox6.Text
-        Image14 = TextBox14.Text
-        Image15 = TextBox15.Text
-        Image16 = TextBox16.Text
-        Image17 = TextBox17.Text
-        Image18 = TextBox18.Text
-        Image19 = TextBox19.Text
+        Image9 = Val(TextBox9.Text)
+        Image10 = Val(TextBox10.Text)
+        Image7 = Val(TextBox7.Text)
+        Image8 = Val(TextBox8.Text)
+        Image5 = Val(TextBox5.Text)
+        Image6 = Val(TextBox6.Text)
+        Image14 = Val(TextBox14.Text)
+        Image15 = Val(TextBox15.Text)
+        Image16 = Val(TextBox16.Text)
+        Image17 = Val(TextBox17.Text)
+        Image18 = Val(TextBox18.Text)
+        Image19 = Val(TextBox19.Text)
 
         Call Button42_Click(sender, e)
     End Sub
@@ -109,7 +109,7 @@ Partial Public Class TastieraVerticale
         Call VisibileFalse()
         Call ComponiPicture()
         TextBox13.Text = rs.Fields("id").Value
-        TextBox12.Text = rs.Fields("ControlloNum").Value
+        TextBox12.Text = rs.Fields("ControlloNum").Value & ""
         If rs.Fields("variante").Value = True Then
             CheckBox2.Visible = True
             TextBox4.Text = TextBox4.Text & " - Variaz."

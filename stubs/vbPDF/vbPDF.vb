@@ -203,12 +203,10 @@ Public Class vbPDF
     End Function
 
     ' Windows paths as the callers give them, for this machine: off Windows each "\" becomes
-    ' "/" and a leading drive letter is dropped, so "c:\prova\x.pdf" is "/prova/x.pdf"; and, as
-    ' on Windows, a folder or file named in another case is the one that exists.
+    ' "/"; and, as on Windows, a folder or file named in another case is the one that exists.
     Private Shared Function PercorsoLocale(ByVal Percorso As String) As String
         If Path.DirectorySeparatorChar = "\"c Then Return Percorso
         Percorso = Percorso.Replace("\", "/")
-        If Percorso.Length >= 2 AndAlso Percorso(1) = ":"c AndAlso Char.IsLetter(Percorso(0)) Then Percorso = Percorso.Substring(2)
         Dim Parti() As String = Percorso.Split("/"c)
         Dim Cartella As String = If(Percorso.StartsWith("/"), "/", ".")
         For k As Integer = 0 To Parti.Length - 1

@@ -99,6 +99,14 @@ Public Class HTMLTest
             Assert.DoesNotContain("Minore", html)
             Assert.Contains("""DO Maggiore.asp", html)
             Assert.Equal({sito & "\DO Maggiore.html"}, Aperti(sito, 1))
+            ' Scrivi Nota copies the chord's bitmap too, and a note with no chord writes nothing.
+            File.WriteAllText(Path.Combine(MyDirPath, "Picture", "MDOMaggiore - 1.bmp"), "bmp")
+            f.ScriviNotaToolStripMenuItem.PerformClick()
+            Assert.Equal("bmp", File.ReadAllText(Path.Combine(sito, "Img", "MDOMaggiore - 1.bmp")))
+            f.ComboBox1.Text = "SI"
+            f.ComboBox4.Text = "dim"
+            f.ScriviNotaToolStripMenuItem.PerformClick()
+            Assert.False(File.Exists(Path.Combine(sito, "SI dim.html")))
         End Using
     End Sub
 
@@ -152,6 +160,10 @@ Public Class HTMLTest
             Dim cerca As String = Pagina(sito, "Cerca.html")
             Assert.Equal(String.Join("|", gruppi.Values.Where(Function(v) v <> "")), String.Join("|", Regex.Matches(cerca, "href=""([^""]*)\.html""").Cast(Of Match).Select(Function(l) l.Groups(1).Value)))
             Assert.Contains("onkeyup=""Filtra()""", cerca)
+            ' The visit counter starts from 1 when its file is missing or empty.
+            For Each asp In {indice, Pagina(sito, "IndexCell.asp")}
+                Assert.Matches("(?s)dim Totale\s+totale = 1\s+filePath", asp)
+            Next
             Assert.Equal(9, File.ReadAllLines(Path.Combine(MyDirPath, "INI", "DefaultHTML.ini")).Length)
             Assert.Equal({sito & "\IndexCell.asp", sito & "\IndexFrame.html"}, Aperti(sito, 2).OrderBy(Function(r) r))
         End Using
@@ -206,6 +218,13 @@ Public Class HTMLTest
             Next
             f.TextBox4.Text = "3"
             Assert.Equal("16", f.TextBox2.Text)
+            ' An emptied or wrong page width counts as 0.
+            f.TextBox1.Text = ""
+            f.TextBox4.Text = "2"
+            Assert.Equal("0", f.TextBox2.Text)
+            f.TextBox1.Text = "x"
+            Evento(f.TextBox4, "OnLostFocus", EventArgs.Empty)
+            Assert.Equal("0", f.TextBox2.Text)
             For Each v In {"150", "0"}
                 f.TextBox2.Text = v
                 Evento(f.TextBox2, "OnLostFocus", EventArgs.Empty)

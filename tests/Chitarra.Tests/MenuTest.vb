@@ -86,7 +86,8 @@ Public Class MenuTest
     Public Sub UtilityCompletaScriveOgniCampo()
         Cartella.Nuova("UPDATE Accordi SET Ordine = 99, OrdineTono = 99;" &
             "INSERT INTO Accordi (ID, Nota, Tono, Capotasto, ControlloNum, ""0MIC0"", ""6MI1"", ""1MI3"") VALUES (12, 'C#', 'm7', '0', '', '0', '1', '3');" &
-            "INSERT INTO Accordi (ID, Nota, Tono, Capotasto, ControlloNum, ""5SI1"", ""4SOL1"", ""3RE1"", ""2LA2"") VALUES (13, 'RE', 'm7', '5', '', '5', '5', '5', '7');")
+            "INSERT INTO Accordi (ID, Nota, Tono, Capotasto, ControlloNum, ""5SI1"", ""4SOL1"", ""3RE1"", ""2LA2"") VALUES (13, 'RE', 'm7', '5', '', '5', '5', '5', '7');" &
+            "INSERT INTO Accordi (ID, Capotasto, ControlloNum, ""0MIC0"", ""5SI1"") VALUES (14, NULL, '', '0', '1'), (15, '', '', '2', '1');")
         Dim visti As List(Of String)
         Using f As New Menu()
             f.Show()
@@ -98,6 +99,8 @@ Public Class MenuTest
         ' Capotasto 5: the frets 05 and 07 are stored as 01 and 03; 5SI1, 4SOL1, 3RE1 make the mask 011100.
         Assert.Equal("-1|21|  |  |01|  |01|  |01|  |03|  |  |  |", Db("SELECT barrestecca || '|' || numbarra || '|' || ControlloNum FROM Accordi WHERE ID = 13;"))
         Assert.Equal("4|1|1|3", Db("SELECT c.Capotasto || '|' || c.SOL || '|' || c.RE || '|' || c.LA FROM Accordi a JOIN AccordiControllo c ON c.Id = a.IdControllo WHERE a.ID = 13;"))
+        ' Without a capotasto the key still begins with E1, as with capotasto 0.
+        Assert.Equal("14|CT00E100B201|0001|0|1 15|CT00E102B201|0201|2|1", Db("SELECT a.ID || '|' || a.Controllo || '|' || c.Controllo || '|' || c.MIC || '|' || c.SI FROM Accordi a JOIN AccordiControllo c ON c.Id = a.IdControllo WHERE a.ID > 13 ORDER BY a.ID;").Replace(vbLf, " "))
     End Sub
 
     <Fact>

@@ -105,19 +105,25 @@ Public Class PDFTest
         Assert.Equal({1, 1, 2, 3, 4, 4, 5, 6}, Immagini(pdf))
     End Sub
 
-    ' Six chords of one tonality fill a page; the next tonality still begins a titled page.
+    ' Six chords of one tonality fill a page; the seventh begins a titled page, and so does the next tonality.
     <Fact>
     Public Sub SeiImmaginiInUnaPagina()
         Dim dir As String = Nothing
-        Dim sql As String = String.Concat(Enumerable.Range(9, 4).Select(Function(n) String.Format(
+        Dim sql As String = String.Concat(Enumerable.Range(9, 5).Select(Function(n) String.Format(
             "INSERT INTO Accordi (Nota, Tono, Capotasto, Ordine, OrdineTono, variante, NomeFile, NomePDF) VALUES ('DO', 'Maggiore', '0', 1, 1, -1, 'MDOMaggiore-{0}.Jpg', 'DO Maggiore-{0}.Pdf');", n)))
         Using f = Finestra(dir, sql)
             Clic(f.ScriviPDFSingolaNotaEVariantiToolStripMenuItem)
             Clic(f.ScriviPDFTutteLeNoteEVariantiToolStripMenuItem)
         End Using
-        Assert.Equal({1, 1, 1, 1, 1, 1}, Immagini(dir & "/out/DO Maggiore-1.Pdf"))
-        Assert.Equal({"DO MAGGIORE", "DO MINORE", "DO 7"}, Titoli(dir & "/out/GruppoDO Maggiore-1.Pdf"))
-        Assert.Equal({1, 1, 1, 1, 1, 1, 2, 3}, Immagini(dir & "/out/GruppoDO Maggiore-1.Pdf"))
+        Dim pdf As String = dir & "/out/DO Maggiore-1.Pdf"
+        Assert.Equal({1, 1, 1, 1, 1, 1, 2}, Immagini(pdf))
+        Assert.Equal({"DO MAGGIORE", "DO MAGGIORE"}, Titoli(pdf))
+        Assert.EndsWith("Pag. 2", Pagine(pdf)(1).Trim())
+        Assert.Equal({"DO MAGGIORE"}, Segnalibri(pdf))
+        pdf = dir & "/out/GruppoDO Maggiore-1.Pdf"
+        Assert.Equal({"DO MAGGIORE", "DO MAGGIORE", "DO MINORE", "DO 7"}, Titoli(pdf))
+        Assert.Equal({1, 1, 1, 1, 1, 1, 2, 3, 4}, Immagini(pdf))
+        Assert.EndsWith("Pag. 2", Pagine(pdf)(1).Trim())
     End Sub
 
     ''' <summary>Pictures of every scale row under out\Percorso.</summary>
@@ -130,12 +136,14 @@ Public Class PDFTest
     End Sub
 
     ' Suoni's groups have two rows (fewer than four: one page), DOMaggiore3 five (two pages);
-    ' SuoniBasso's four. DOMaggiore3's fifth picture is missing: page 2 has its caption alone.
+    ' SuoniBasso's four (three a page), BassoDOMinore3 two. DOMaggiore3's fifth picture is
+    ' missing: page 2 has its caption alone.
     <Fact>
     Public Sub ScaleA3OA4Dita()
         Dim dir As String = Nothing
         Dim sql As String = String.Concat(Enumerable.Range(3, 3).Select(Function(n) String.Format(
-            "INSERT INTO Suoni (Indice, Nota, Tono, Percorso, HTML, D4, scala, scalaN, File) VALUES (1, 'DO', 'Maggiore', 'Maggiore', 'DOMaggiore3.html', 0, {0}, '', 'DOMaggiore3-{0}.jpg');", n)))
+            "INSERT INTO Suoni (Indice, Nota, Tono, Percorso, HTML, D4, scala, scalaN, File) VALUES (1, 'DO', 'Maggiore', 'Maggiore', 'DOMaggiore3.html', 0, {0}, '', 'DOMaggiore3-{0}.jpg');", n))) &
+            "DELETE FROM SuoniBasso WHERE HTML = 'BassoDOMinore3.html' AND scala > 2;"
         Using f = Finestra(dir, sql)
             Scale(dir, dir & "/out", "Percorso")
             File.Delete(dir & "/out/Maggiore/DOMaggiore3-5.jpg")
@@ -150,8 +158,10 @@ Public Class PDFTest
         Assert.Equal({1, 1, 1, 1}, Immagini(pdf))
         Assert.Contains("DO Maggiore 5 Posizione", Pagine(pdf)(1))
         pdf = dir & "/out/Blues/BASSODOBLUES3..Pdf"
-        Assert.Equal("DO Blues - DO - 1° Posizione", Titoli(pdf)(0))
-        Assert.Equal({1, 1, 1, 2, 2, 2, 3}, Immagini(pdf))
+        Assert.Equal({"DO Blues - DO - 1° Posizione", "DO Blues - DO - 1° Posizione"}, Titoli(pdf))
+        Assert.Equal({1, 1, 1, 2}, Immagini(pdf))
+        Assert.Contains("Pag. 2", Pagine(pdf)(1))
+        Assert.Equal({1, 1}, Immagini(dir & "/out/Minore/BASSODOMINORE3..Pdf"))
     End Sub
 
     ''' <summary>Runs a job of the Demo window, which keeps LogDemo.ini and its .vb files in the
@@ -172,31 +182,32 @@ Public Class PDFTest
         End Try
     End Function
 
-    ' Start writes a page in c:\prova\html2 (here /prova/html2) from the 34 values, which
-    ' LogDemo.ini gives back to the next Demo window.
+    ' Start writes a page in the Demo's folder from the 34 values, which LogDemo.ini gives back
+    ' to the next Demo window; a value box may be emptied on the way to a new value.
     <Fact>
     Public Sub DemoStart()
         Cartella.Nuova()
-        Directory.CreateDirectory("/prova/html2")
         Dim nome As String = "t" & Guid.NewGuid().ToString("N")
-        Dim riletto As String = Nothing
+        Dim riletto As String = Nothing, pagina As String = Nothing, figure As Integer() = Nothing
         Demo(Sub(f)
                  f.TextBox1.Text = "3"
+                 Dim y As String = f.TextBox32.Text
+                 f.TextBox32.Text = ""
+                 f.TextBox32.Text = y
                  f.txtFile.Text = nome
                  f.cmdStart.PerformClick()
                  Using g As New PDFPrirafen()
                      g.Show()
                      riletto = g.TextBox1.Text
                  End Using
+                 Dim programma As String = CStr(GetType(PDFPrirafen).GetField("MyDirPath", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                 Dim pdf As String = Directory.GetFiles(programma, nome & "*.PDF").Single()
+                 pagina = Pagine(pdf).Single()
+                 figure = Immagini(pdf)
              End Sub)
-        Dim pdf As String = Directory.GetFiles("/prova/html2", nome & "*.PDF").Single()
-        Try
-            Assert.Equal("3", riletto)
-            Assert.Matches("(?s)DO MAGGIORE.*DO Maggiore.*MDO5 - 46.*Email Autore Carlo Verdi", Pagine(pdf).Single())
-            Assert.Equal({1, 1, 1, 1}, Immagini(pdf))
-        Finally
-            File.Delete(pdf)
-        End Try
+        Assert.Equal("3", riletto)
+        Assert.Matches("(?s)DO MAGGIORE.*DO Maggiore.*MDO5 - 46.*Email Autore Carlo Verdi", pagina)
+        Assert.Equal({1, 1, 1, 1}, figure)
     End Sub
 
     <Fact>

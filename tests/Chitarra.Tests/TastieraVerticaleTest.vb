@@ -81,10 +81,12 @@ Public Class TastieraVerticaleTest
 
     <Fact>
     Public Sub AccordiSimiliSiScorrono()
-        Cartella.Nuova()
+        ' Both chords of the group have no ControlloNum yet.
+        Cartella.Nuova("UPDATE Accordi SET ControlloNum = NULL WHERE ID IN (2, 6);")
         Using f = Apri()
             f.Button41.PerformClick()
             Assert.Equal("Accordi simili 1/2", f.Label17.Text)
+            Assert.Equal("", f.TextBox12.Text)
             f.Button7.PerformClick()
             Assert.Equal("RE Maggiore - Variaz.", f.TextBox4.Text)
             Assert.Equal("2 / 2", f.Label17.Text)
@@ -95,6 +97,7 @@ Public Class TastieraVerticaleTest
             Assert.Equal("2 / 2", f.Label17.Text)
             f.Button6.PerformClick()
             Assert.Equal("1 / 2", f.Label17.Text)
+            Assert.Equal("", f.TextBox12.Text)
         End Using
     End Sub
 
@@ -143,6 +146,13 @@ Public Class TastieraVerticaleTest
         End Using
         Using f = Apri()
             Assert.Equal("393", f.TextBox6.Text)
+            ' A box left empty is saved as it is, and the file is closed for the next window.
+            f.ProvaImmagineToolStripMenuItem.PerformClick()
+            f.TextBox9.Text = ""
+            f.ProvaImmagineToolStripMenuItem.PerformClick()
+        End Using
+        Using f = Apri()
+            Assert.Equal({"", "393"}, {f.TextBox9.Text, f.TextBox6.Text})
         End Using
     End Sub
 
