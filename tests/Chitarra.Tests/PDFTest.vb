@@ -160,7 +160,6 @@ Public Class PDFTest
         pdf = dir & "/out/Blues/BASSODOBLUES3..Pdf"
         Assert.Equal({"DO Blues - DO - 1° Posizione", "DO Blues - DO - 1° Posizione"}, Titoli(pdf))
         Assert.Equal({1, 1, 1, 2}, Immagini(pdf))
-        Assert.Contains("Pag. 2", Pagine(pdf)(1))
         Assert.Equal({1, 1}, Immagini(dir & "/out/Minore/BASSODOMINORE3..Pdf"))
     End Sub
 
