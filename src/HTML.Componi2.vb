@@ -33,16 +33,16 @@ Partial Public Class HTML
 
         RS = New ADODB.Recordset
         ' A static cursor is needed so that RecordCount gives the real row count used to size
-        ' Manu2 and to bound the page loop. Quotes in NomeHTML are doubled so the value stays one
+        ' Posizioni and to bound the page loop. Quotes in NomeHTML are doubled so the value stays one
         ' SQL string literal.
         RS.Open("Select * from " & nomeTabella & " where " & nomeTabella & ".HTML = '" & _
                 Replace(NomeHTML, "'", "''") & "' order by scala", Con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
 
 
-        Dim Manu2(20, 5) As Object
+        Dim Posizioni(20, 5) As Object
         ' VB bounds are inclusive, so this allows rows 0 to RecordCount. Columns 1 to 4 hold note,
         ' tone, scale and image path.
-        ReDim Manu2(RS.RecordCount, 5)
+        ReDim Posizioni(RS.RecordCount, 5)
 
         i = 1
         k1 = ""
@@ -64,10 +64,10 @@ Partial Public Class HTML
         i = 0
         ' i advances only when another row follows, so it never points past the last filled row.
         Do Until RS.EOF
-            Manu2(i, 1) = RS.Fields("NOTA").Value
-            Manu2(i, 2) = RS.Fields("tono").Value
-            Manu2(i, 3) = RS.Fields("scala").Value
-            Manu2(i, 4) = Dir1.Path & "\" & Percorso & "\" & RS.Fields("file").Value
+            Posizioni(i, 1) = RS.Fields("NOTA").Value
+            Posizioni(i, 2) = RS.Fields("tono").Value
+            Posizioni(i, 3) = RS.Fields("scala").Value
+            Posizioni(i, 4) = Dir1.Path & "\" & Percorso & "\" & RS.Fields("file").Value
             RS.MoveNext()
             If Not RS.EOF Then
                 i = i + 1
@@ -111,30 +111,30 @@ Partial Public Class HTML
 
                 ' Dir returns "" for a missing file. A missing image leaves i unchanged, so the
                 ' later slots on this page test the same file and skip it too.
-                If i <= RS.RecordCount - 1 AndAlso Dir(Manu2(i, 4)) <> "" Then
-                    .DrawImage(Manu2(i, 4), 2, 5, 17, 0, , "")
+                If i <= RS.RecordCount - 1 AndAlso Dir(Posizioni(i, 4)) <> "" Then
+                    .DrawImage(Posizioni(i, 4), 2, 5, 17, 0, , "")
                     Img = 1
                     i = i + 1
                 Else
                     If i > RS.RecordCount - 1 Then GoTo Testi
                 End If
 
-                If i <= RS.RecordCount - 1 AndAlso Dir(Manu2(i, 4)) <> "" Then
-                    .DrawImage(Manu2(i, 4), 2, 10, 17, 0, , "")
+                If i <= RS.RecordCount - 1 AndAlso Dir(Posizioni(i, 4)) <> "" Then
+                    .DrawImage(Posizioni(i, 4), 2, 10, 17, 0, , "")
                     Img = 2
                     i = i + 1
                 Else
                     If i > RS.RecordCount - 1 Then GoTo Testi
                 End If
-                If i <= RS.RecordCount - 1 AndAlso Dir(Manu2(i, 4)) <> "" Then
-                    .DrawImage(Manu2(i, 4), 2, 15, 17, 0, , "")
+                If i <= RS.RecordCount - 1 AndAlso Dir(Posizioni(i, 4)) <> "" Then
+                    .DrawImage(Posizioni(i, 4), 2, 15, 17, 0, , "")
                     Img = 3
                     i = i + 1
                 Else
                     If i > RS.RecordCount - 1 Then GoTo Testi
                 End If
-                If i <= RS.RecordCount - 1 AndAlso Dir(Manu2(i, 4)) <> "" Then
-                    .DrawImage(Manu2(i, 4), 2, 20, 17, 0, , "")
+                If i <= RS.RecordCount - 1 AndAlso Dir(Posizioni(i, 4)) <> "" Then
+                    .DrawImage(Posizioni(i, 4), 2, 20, 17, 0, , "")
                     Img = 4
                     i = i + 1
                 Else
@@ -149,7 +149,7 @@ Testi:
                 i = i - Img
                 If i <= RS.RecordCount - 1 Then
 
-                    .DrawText(5, 10, Manu2(i, 1) & " " & Manu2(i, 2) & " " & Manu2(i, 3) & " Posizione", vbPDF.pdfTextAlignment.pdfCenter)
+                    .DrawText(5, 10, Posizioni(i, 1) & " " & Posizioni(i, 2) & " " & Posizioni(i, 3) & " Posizione", vbPDF.pdfTextAlignment.pdfCenter)
                     i = i + 1
                 Else
                     If i > RS.RecordCount - 1 Then Exit For
@@ -157,16 +157,7 @@ Testi:
 
                 If i <= RS.RecordCount - 1 Then
 
-                    .DrawText(5, 15, Manu2(i, 1) & " " & Manu2(i, 2) & " " & Manu2(i, 3) & " Posizione", vbPDF.pdfTextAlignment.pdfCenter)
-                    i = i + 1
-                Else
-                    If i > RS.RecordCount - 1 Then Exit For
-                End If
-
-
-                If i <= RS.RecordCount - 1 Then
-
-                    .DrawText(5, 20, Manu2(i, 1) & " " & Manu2(i, 2) & " " & Manu2(i, 3) & " Posizione", vbPDF.pdfTextAlignment.pdfCenter)
+                    .DrawText(5, 15, Posizioni(i, 1) & " " & Posizioni(i, 2) & " " & Posizioni(i, 3) & " Posizione", vbPDF.pdfTextAlignment.pdfCenter)
                     i = i + 1
                 Else
                     If i > RS.RecordCount - 1 Then Exit For
@@ -175,7 +166,16 @@ Testi:
 
                 If i <= RS.RecordCount - 1 Then
 
-                    .DrawText(5, 25, Manu2(i, 1) & " " & Manu2(i, 2) & " " & Manu2(i, 3) & " Posizione", vbPDF.pdfTextAlignment.pdfCenter)
+                    .DrawText(5, 20, Posizioni(i, 1) & " " & Posizioni(i, 2) & " " & Posizioni(i, 3) & " Posizione", vbPDF.pdfTextAlignment.pdfCenter)
+                    i = i + 1
+                Else
+                    If i > RS.RecordCount - 1 Then Exit For
+                End If
+
+
+                If i <= RS.RecordCount - 1 Then
+
+                    .DrawText(5, 25, Posizioni(i, 1) & " " & Posizioni(i, 2) & " " & Posizioni(i, 3) & " Posizione", vbPDF.pdfTextAlignment.pdfCenter)
                     i = i + 1
                 Else
                     If i > RS.RecordCount - 1 Then Exit For

@@ -235,7 +235,7 @@ Partial Public Class HTML
     ''' This counts the backslashes in MyDirectory. "C:\a\b" gives 2, and a path with no backslash
     ''' gives 0.
     ''' </summary>
-    Public Function RitornaPuntWueb(ByVal MyDirectory As String) As Integer
+    Public Function RitornaPuntiWeb(ByVal MyDirectory As String) As Integer
         Dim RitSlash As Long
         Dim i As Integer
         i = 0
@@ -249,7 +249,7 @@ Partial Public Class HTML
                 Exit Do
             End If
         Loop
-        RitornaPuntWueb = i
+        RitornaPuntiWeb = i
     End Function
 
     ''' <summary>

@@ -107,7 +107,7 @@ Partial Public Class HTML
         Dim i As Long
         Dim conta As Integer
         Dim Matrice(,) As String
-        Dim notaa, tonoo As String
+        Dim PrimaNota, PrimoTono As String
         npaginaLocale = 1
         With pdfbox
             ' inizializza il documento
@@ -160,11 +160,11 @@ Partial Public Class HTML
             If conta > 6 Then
                 Beep()
             End If
-            tonoo = ""
-            notaa = ""
-            notaa = UCase(Rs.Fields("nota").Value)
+            PrimoTono = ""
+            PrimaNota = ""
+            PrimaNota = UCase(Rs.Fields("nota").Value)
 
-            tonoo = UCase(Rs.Fields("tono").Value)
+            PrimoTono = UCase(Rs.Fields("tono").Value)
 
 
             For i = 0 To Rs.RecordCount - 1
@@ -176,12 +176,12 @@ Partial Public Class HTML
                 ' whenever its value differs from the first record's. The array holds strings, so
                 ' the flags are stored as "1" or "0", and the tests against 1 further down rely on
                 ' implicit conversion.
-                If notaa <> UCase(Rs.Fields("nota").Value) Then
+                If PrimaNota <> UCase(Rs.Fields("nota").Value) Then
                     Matrice(i, 3) = 1
                 Else
                     Matrice(i, 3) = 0
                 End If
-                If tonoo <> UCase(Rs.Fields("tono").Value) Then
+                If PrimoTono <> UCase(Rs.Fields("tono").Value) Then
                     Matrice(i, 4) = 1
                 Else
                     Matrice(i, 4) = 0

@@ -1,11 +1,11 @@
 Imports ADODB
 Public Class Menu
-    Dim Dbazienda As New ADODB.Connection
+    Dim Con As New ADODB.Connection
     ''' <summary>
     ''' A shared cursor opened in Menu_Load and kept for the form's life. NomiBMP and NomePDF rewind
     ''' it when done, so the next job starts from the first row.
     ''' </summary>
-    Dim RsCecord As New ADODB.Recordset
+    Dim RsAccordi As New ADODB.Recordset
     ''' <summary>
     ''' A loop counter shared by the For loops in the schema and numeric-control jobs.
     ''' </summary>
@@ -16,7 +16,7 @@ Public Class Menu
     ''' first.
     ''' </summary>
     Private Sub EsciToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EsciToolStripMenuItem.Click
-        Dbazienda.Close()
+        Con.Close()
         End
     End Sub
 
@@ -55,13 +55,13 @@ Public Class Menu
         ' Copies each Nota row's id into Accordi.Ordine by matching note text. The load query and
         ' the shared-cursor jobs walk Accordi by Ordine. Chords whose Nota has no match keep their
         ' old Ordine.
-        Dbazienda.Execute("UPDATE Nota INNER JOIN Accordi ON Nota.Nota = Accordi.Nota SET Accordi.Ordine = [nota].[id];")
+        Con.Execute("UPDATE Nota INNER JOIN Accordi ON Nota.Nota = Accordi.Nota SET Accordi.Ordine = [nota].[id];")
     End Sub
 
     Private Sub SincronizzaIndiceTONOToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SincronizzaIndiceTONOToolStripMenuItem.Click
         Me.Text = "Sincronizza Indice TONO"
         ' Same as above, for Tono into OrdineTono, the second sort key.
-        Dbazienda.Execute("UPDATE Tono INNER JOIN Accordi ON Tono.Tono = Accordi.Tono SET Accordi.OrdineTono = [tono].[id];")
+        Con.Execute("UPDATE Tono INNER JOIN Accordi ON Tono.Tono = Accordi.Tono SET Accordi.OrdineTono = [tono].[id];")
     End Sub
 
    
@@ -73,15 +73,15 @@ Public Class Menu
     Private Sub SincronizzaIndiceNomiBMPToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SincronizzaIndiceNomiBMPToolStripMenuItem.Click
         Me.Text = "Sincronizza Indice nomi BMP/JPG"
         ProgressBar1.Visible = True
-        ProgressBar1.Maximum = RsCecord.RecordCount + 5 'Colpo d'ala per vedere la prima x grossa
+        ProgressBar1.Maximum = RsAccordi.RecordCount + 5 'Colpo d'ala per vedere la prima x grossa
         ProgressBar1.Value = 0
-        RsCecord.MoveFirst()
-        Do Until RsCecord.EOF
+        RsAccordi.MoveFirst()
+        Do Until RsAccordi.EOF
             ' Value stops at Maximum - 1, so it never goes out of range, whatever RecordCount
             ' returned.
             If ProgressBar1.Value + 1 < ProgressBar1.Maximum Then ProgressBar1.Value = ProgressBar1.Value + 1
-            ' Nota and Tono cannot be Null here, because RsCecord's query filters those rows out.
-            Stringa = RsCecord.Fields("nota").Value & " " & RsCecord.Fields("tono").Value
+            ' Nota and Tono cannot be Null here, because RsAccordi's query filters those rows out.
+            Stringa = RsAccordi.Fields("nota").Value & " " & RsAccordi.Fields("tono").Value
             Stringa = Replace(Stringa, ",", "")
             Stringa = Replace(Stringa, ".", "")
             Stringa = Replace(Stringa, "#", "d")
@@ -90,17 +90,17 @@ Public Class Menu
             Stringa = Replace(Stringa, ":", "")
             Stringa = Replace(Stringa, "(", "")
             Stringa = Replace(Stringa, ")", "")
-            If RsCecord.EOF = False Then
-                Stringa = "M" & Stringa & "-" & RsCecord.Fields("id").Value & ".Jpg"
-                RsCecord.Fields("NomeFile").Value = Stringa
-                RsCecord.Update()
+            If RsAccordi.EOF = False Then
+                Stringa = "M" & Stringa & "-" & RsAccordi.Fields("id").Value & ".Jpg"
+                RsAccordi.Fields("NomeFile").Value = Stringa
+                RsAccordi.Update()
             End If
             ' Lets the form repaint the progress bar during the walk.
             System.Windows.Forms.Application.DoEvents()
-            RsCecord.MoveNext()
+            RsAccordi.MoveNext()
         Loop
         ProgressBar1.Visible = False
-        RsCecord.MoveFirst()
+        RsAccordi.MoveFirst()
     End Sub
 
     Private Sub Menu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -135,15 +135,15 @@ Public Class Menu
 
         ' Microsoft.Jet.OLEDB.4.0 is available only as a 32-bit provider, so the process must run
         ' as x86 for Open to succeed.
-        Dbazienda.ConnectionString = "PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source =" & TypeConn.PathDataBase & pw
-        Dbazienda.Open()
+        Con.ConnectionString = "PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source =" & TypeConn.PathDataBase & pw
+        Con.Open()
 
-        ' RsCecord covers only chords with non-empty Nota, Capotasto and Tono, in Ordine then
+        ' RsAccordi covers only chords with non-empty Nota, Capotasto and Tono, in Ordine then
         ' OrdineTono order. The jobs that walk it skip all other rows.
         Stringa = "SELECT Accordi.*  FROM(Accordi) WHERE (((Accordi.Nota)<>'' And (Accordi.Nota) Is Not Null) AND ((Accordi.Capotasto)<>'' And (Accordi.Capotasto) Is Not Null) AND ((Accordi.Tono)<>'' And (Accordi.Tono) Is Not Null)) Order by Accordi.Ordine, Accordi.OrdineTono;"
-        RsCecord.Open(Stringa, Dbazienda, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+        RsAccordi.Open(Stringa, Con, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
         ' With no matching row, MoveFirst raises an error and the form fails to load.
-        RsCecord.MoveFirst()
+        RsAccordi.MoveFirst()
         ' Covers only the title line, so a missing Chitarra.exe does not stop the load. Errors
         ' above this line still propagate.
         On Error Resume Next
@@ -153,7 +153,7 @@ Public Class Menu
     
     ''' <summary>
     ''' Rebuilds Controllo and ControlloNum for every Accordi row. It uses its own unfiltered
-    ''' recordset rather than RsCecord, and the groups always come in the order CT, E1, B2, G3, D4,
+    ''' recordset rather than RsAccordi, and the groups always come in the order CT, E1, B2, G3, D4,
     ''' A5, E6.
     ''' </summary>
     Private Sub SincronizzaIndiceControlloToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SincronizzaIndiceControlloToolStripMenuItem.Click
@@ -161,7 +161,7 @@ Public Class Menu
         Dim Rs As New ADODB.Recordset
 
         Stringa = "SELECT Accordi.*  FROM Accordi   Order by Accordi.Ordine, Accordi.OrdineTono;"
-        Rs.Open(Stringa, Dbazienda, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+        Rs.Open(Stringa, Con, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
         Rs.MoveFirst()
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = Rs.RecordCount + 5 'Colpo d'ala per vedere la prima x grossa
@@ -477,7 +477,7 @@ Public Class Menu
         Cursor.Current = Cursors.WaitCursor
         Stringa = "SELECT Accordi.*  FROM Accordi   Order by Accordi.Ordine, Accordi.OrdineTono;"
         Rs = New ADODB.Recordset
-        Rs.Open(Stringa, Dbazienda, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+        Rs.Open(Stringa, Con, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
         Rs.MoveFirst()
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = Rs.RecordCount + 5 'Colpo d'ala per vedere la prima x grossa
@@ -485,7 +485,7 @@ Public Class Menu
 
         RsControllo = New ADODB.Recordset
         Stringa = " SELECT Id, Controllo, Capotasto, MIC, MIC2, SI, SI2, SOL, SOL2, RE, RE2, LA, LA2, MI, MI2  FROM AccordiControllo ORDER BY Controllo;"
-        RsControllo.Open(Stringa, Dbazienda, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+        RsControllo.Open(Stringa, Con, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
         NotaT = ""
         Txt(0, 0) = "CT"
         Txt(1, 0) = "MIC"
@@ -589,7 +589,7 @@ Public Class Menu
             Dim Ric As New ADODB.Recordset
             ' Quotes in the key are doubled so it stays one Jet string literal. A key not yet in
             ' AccordiControllo gets a new row through AddNew.
-            Ric.Open("SELECT AccordiControllo.Controllo FROM AccordiControllo WHERE (((AccordiControllo.Controllo)=""" & Replace(Stringa, """", """""") & """));", Dbazienda, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+            Ric.Open("SELECT AccordiControllo.Controllo FROM AccordiControllo WHERE (((AccordiControllo.Controllo)=""" & Replace(Stringa, """", """""") & """));", Con, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
             If Ric.EOF = True Then
                 RsControllo.AddNew()
                 Ric.Close()
@@ -632,12 +632,12 @@ Public Class Menu
     ''' </summary>
     Private Sub SincronizzaNomePDFToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SincronizzaNomePDFToolStripMenuItem.Click
         ProgressBar1.Visible = True
-        ProgressBar1.Maximum = RsCecord.RecordCount + 5 'Colpo d'ala per vedere la prima x grossa
+        ProgressBar1.Maximum = RsAccordi.RecordCount + 5 'Colpo d'ala per vedere la prima x grossa
         ProgressBar1.Value = 0
-        RsCecord.MoveFirst()
-        Do Until RsCecord.EOF
+        RsAccordi.MoveFirst()
+        Do Until RsAccordi.EOF
             If ProgressBar1.Value + 1 < ProgressBar1.Maximum Then ProgressBar1.Value = ProgressBar1.Value + 1
-            Stringa = RsCecord.Fields("nota").Value & " " & RsCecord.Fields("tono").Value
+            Stringa = RsAccordi.Fields("nota").Value & " " & RsAccordi.Fields("tono").Value
             Stringa = Replace(Stringa, ",", "")
             Stringa = Replace(Stringa, ".", "")
             Stringa = Replace(Stringa, "#", "d")
@@ -645,16 +645,16 @@ Public Class Menu
             Stringa = Replace(Stringa, ":", "")
             Stringa = Replace(Stringa, "(", "")
             Stringa = Replace(Stringa, ")", "")
-            If RsCecord.EOF = False Then
-                Stringa = Stringa & "-" & RsCecord.Fields("ID").Value & ".Pdf"
-                RsCecord.Fields("NomePDF").Value = Stringa
-                RsCecord.Update()
+            If RsAccordi.EOF = False Then
+                Stringa = Stringa & "-" & RsAccordi.Fields("ID").Value & ".Pdf"
+                RsAccordi.Fields("NomePDF").Value = Stringa
+                RsAccordi.Update()
             End If
             System.Windows.Forms.Application.DoEvents()
-            RsCecord.MoveNext()
+            RsAccordi.MoveNext()
         Loop
         ProgressBar1.Visible = False
-        RsCecord.MoveFirst()
+        RsAccordi.MoveFirst()
     End Sub
 
     Private Sub TablatureToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TablatureToolStripMenuItem.Click
@@ -670,18 +670,18 @@ Public Class Menu
         Dim Nota(6, 3) As String
 
         'Setto il recordset
-        If RsCecord.State <> 1 Then
+        If RsAccordi.State <> 1 Then
             Stringa = "SELECT Accordi.*  FROM(Accordi) WHERE (((Accordi.Nota)<>'' And (Accordi.Nota) Is Not Null) AND ((Accordi.Capotasto)<>'' And (Accordi.Capotasto) Is Not Null) AND ((Accordi.Tono)<>'' And (Accordi.Tono) Is Not Null)) Order by Accordi.Ordine, Accordi.OrdineTono;"
-            RsCecord.Open(Stringa, Dbazienda, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+            RsAccordi.Open(Stringa, Con, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
         End If
         Appoggio = ""
-        RsCecord.MoveFirst()
+        RsAccordi.MoveFirst()
         ProgressBar1.Visible = True
-        ProgressBar1.Maximum = RsCecord.RecordCount + 5 'Colpo d'ala per vedere la prima x grossa
+        ProgressBar1.Maximum = RsAccordi.RecordCount + 5 'Colpo d'ala per vedere la prima x grossa
         ProgressBar1.Value = 0
         Cap = 0
-        Do Until RsCecord.EOF
-            If RsCecord.Fields("ID").Value = 834 Then Beep()
+        Do Until RsAccordi.EOF
+            If RsAccordi.Fields("ID").Value = 834 Then Beep()
             Appoggio = ""
             If ProgressBar1.Value + 1 < ProgressBar1.Maximum Then ProgressBar1.Value = ProgressBar1.Value + 1
             Nota(1, 0) = ""
@@ -701,72 +701,72 @@ Public Class Menu
             ' n. They are filled first from the 0…0 field and then from the numbered fields in the
             ' loops below. A third value shows a critical message and is dropped, and the row is
             ' still written.
-            If Not System.DBNull.Value.Equals(RsCecord.Fields("0MIC0").Value) Then
-                If Trim(RsCecord.Fields("0MIC0").Value) <> "" Then
+            If Not System.DBNull.Value.Equals(RsAccordi.Fields("0MIC0").Value) Then
+                If Trim(RsAccordi.Fields("0MIC0").Value) <> "" Then
                     If Nota(1, 0) = "" Then
-                        Nota(1, 0) = RsCecord.Fields("0MIC0").Value
+                        Nota(1, 0) = RsAccordi.Fields("0MIC0").Value
                     ElseIf Nota(1, 1) = "" Then
-                        Nota(1, 1) = RsCecord.Fields("0MIC0").Value
+                        Nota(1, 1) = RsAccordi.Fields("0MIC0").Value
                     Else
                         MsgBox("ci sono errori su 0MIC0", MsgBoxStyle.Critical)
                     End If
                 End If
             End If
 
-            If Not System.DBNull.Value.Equals(RsCecord.Fields("0SI0").Value) Then
-                If RsCecord.Fields("0SI0").Value <> "" Then
+            If Not System.DBNull.Value.Equals(RsAccordi.Fields("0SI0").Value) Then
+                If RsAccordi.Fields("0SI0").Value <> "" Then
                     If Nota(2, 0) = "" Then
-                        Nota(2, 0) = RsCecord.Fields("0SI0").Value
+                        Nota(2, 0) = RsAccordi.Fields("0SI0").Value
                     ElseIf Nota(2, 1) = "" Then
-                        Nota(2, 1) = RsCecord.Fields("0SI0").Value
+                        Nota(2, 1) = RsAccordi.Fields("0SI0").Value
                     Else
                         MsgBox("ci sono errori su 0SI0", MsgBoxStyle.Critical)
                     End If
                 End If
             End If
 
-            If Not System.DBNull.Value.Equals(RsCecord.Fields("0SOL0").Value) Then
-                If Trim(RsCecord.Fields("0SOL0").Value) <> "" Then
+            If Not System.DBNull.Value.Equals(RsAccordi.Fields("0SOL0").Value) Then
+                If Trim(RsAccordi.Fields("0SOL0").Value) <> "" Then
                     If Nota(3, 0) = "" Then
-                        Nota(3, 0) = RsCecord.Fields("0SOL0").Value
+                        Nota(3, 0) = RsAccordi.Fields("0SOL0").Value
                     ElseIf Nota(3, 1) = "" Then
-                        Nota(3, 1) = RsCecord.Fields("0SOL0").Value
+                        Nota(3, 1) = RsAccordi.Fields("0SOL0").Value
                     Else
                         MsgBox("ci sono errori su 0SOL0", MsgBoxStyle.Critical)
                     End If
                 End If
             End If
 
-            If Not System.DBNull.Value.Equals(RsCecord.Fields("0RE0").Value) Then
-                If Trim(RsCecord.Fields("0RE0").Value) <> "" Then
+            If Not System.DBNull.Value.Equals(RsAccordi.Fields("0RE0").Value) Then
+                If Trim(RsAccordi.Fields("0RE0").Value) <> "" Then
                     If Nota(4, 0) = "" Then
-                        Nota(4, 0) = RsCecord.Fields("0RE0").Value
+                        Nota(4, 0) = RsAccordi.Fields("0RE0").Value
                     ElseIf Nota(4, 1) = "" Then
-                        Nota(4, 1) = RsCecord.Fields("0RE0").Value
+                        Nota(4, 1) = RsAccordi.Fields("0RE0").Value
                     Else
                         MsgBox("ci sono errori su 0RE0", MsgBoxStyle.Critical)
                     End If
                 End If
             End If
 
-            If Not System.DBNull.Value.Equals(RsCecord.Fields("0LA0").Value) Then
-                If Trim(RsCecord.Fields("0LA0").Value) <> "" Then
+            If Not System.DBNull.Value.Equals(RsAccordi.Fields("0LA0").Value) Then
+                If Trim(RsAccordi.Fields("0LA0").Value) <> "" Then
                     If Nota(5, 0) = "" Then
-                        Nota(5, 0) = RsCecord.Fields("0LA0").Value
+                        Nota(5, 0) = RsAccordi.Fields("0LA0").Value
                     ElseIf Nota(5, 1) = "" Then
-                        Nota(5, 1) = RsCecord.Fields("0LA0").Value
+                        Nota(5, 1) = RsAccordi.Fields("0LA0").Value
                     Else
                         MsgBox("ci sono errori su 0LA0", MsgBoxStyle.Critical)
                     End If
                 End If
             End If
 
-            If Not System.DBNull.Value.Equals(RsCecord.Fields("0MI0").Value) Then
-                If Trim(RsCecord.Fields("0MI0").Value) <> "" Then
+            If Not System.DBNull.Value.Equals(RsAccordi.Fields("0MI0").Value) Then
+                If Trim(RsAccordi.Fields("0MI0").Value) <> "" Then
                     If Nota(6, 0) = "" Then
-                        Nota(6, 0) = RsCecord.Fields("0MI0").Value
+                        Nota(6, 0) = RsAccordi.Fields("0MI0").Value
                     ElseIf Nota(6, 1) = "" Then
-                        Nota(6, 1) = RsCecord.Fields("0MI0").Value
+                        Nota(6, 1) = RsAccordi.Fields("0MI0").Value
                     Else
                         MsgBox("ci sono errori su 0MI0", MsgBoxStyle.Critical)
                     End If
@@ -774,12 +774,12 @@ Public Class Menu
             End If
 
             For i = 1 To 6
-                If Not System.DBNull.Value.Equals(RsCecord.Fields("1MI" & i).Value) Then
-                    If Trim(RsCecord.Fields("1MI" & i).Value) <> "" Then
+                If Not System.DBNull.Value.Equals(RsAccordi.Fields("1MI" & i).Value) Then
+                    If Trim(RsAccordi.Fields("1MI" & i).Value) <> "" Then
                         If Nota(1, 0) = "" Then
-                            Nota(1, 0) = RsCecord.Fields("1MI" & i).Value
+                            Nota(1, 0) = RsAccordi.Fields("1MI" & i).Value
                         ElseIf Nota(1, 1) = "" Then
-                            Nota(1, 1) = RsCecord.Fields("1MI" & i).Value
+                            Nota(1, 1) = RsAccordi.Fields("1MI" & i).Value
                         Else
                             MsgBox("ci sono errori su 1MI", MsgBoxStyle.Critical)
                         End If
@@ -787,12 +787,12 @@ Public Class Menu
                 End If
             Next
             For i = 1 To 6
-                If Not System.DBNull.Value.Equals(RsCecord.Fields("2LA" & i).Value) Then
-                    If Trim(RsCecord.Fields("2LA" & i).Value) <> "" Then
+                If Not System.DBNull.Value.Equals(RsAccordi.Fields("2LA" & i).Value) Then
+                    If Trim(RsAccordi.Fields("2LA" & i).Value) <> "" Then
                         If Nota(5, 0) = "" Then
-                            Nota(5, 0) = RsCecord.Fields("2LA" & i).Value
+                            Nota(5, 0) = RsAccordi.Fields("2LA" & i).Value
                         ElseIf Nota(5, 1) = "" Then
-                            Nota(5, 1) = RsCecord.Fields("2LA" & i).Value
+                            Nota(5, 1) = RsAccordi.Fields("2LA" & i).Value
                         Else
                             MsgBox("ci sono errori su 2LA", MsgBoxStyle.Critical)
                         End If
@@ -801,12 +801,12 @@ Public Class Menu
             Next
 
             For i = 1 To 6
-                If Not System.DBNull.Value.Equals(RsCecord.Fields("3RE" & i).Value) Then
-                    If Trim(RsCecord.Fields("3RE" & i).Value) <> "" Then
+                If Not System.DBNull.Value.Equals(RsAccordi.Fields("3RE" & i).Value) Then
+                    If Trim(RsAccordi.Fields("3RE" & i).Value) <> "" Then
                         If Nota(4, 0) = "" Then
-                            Nota(4, 0) = RsCecord.Fields("3RE" & i).Value
+                            Nota(4, 0) = RsAccordi.Fields("3RE" & i).Value
                         ElseIf Nota(4, 1) = "" Then
-                            Nota(4, 1) = RsCecord.Fields("3RE" & i).Value
+                            Nota(4, 1) = RsAccordi.Fields("3RE" & i).Value
                         Else
                             MsgBox("ci sono errori su 3RE", MsgBoxStyle.Critical)
                         End If
@@ -815,12 +815,12 @@ Public Class Menu
             Next
 
             For i = 1 To 6
-                If Not System.DBNull.Value.Equals(RsCecord.Fields("4SOL" & i).Value) Then
-                    If Trim(RsCecord.Fields("4SOL" & i).Value) <> "" Then
+                If Not System.DBNull.Value.Equals(RsAccordi.Fields("4SOL" & i).Value) Then
+                    If Trim(RsAccordi.Fields("4SOL" & i).Value) <> "" Then
                         If Nota(3, 0) = "" Then
-                            Nota(3, 0) = RsCecord.Fields("4SOL" & i).Value
+                            Nota(3, 0) = RsAccordi.Fields("4SOL" & i).Value
                         ElseIf Nota(3, 1) = "" Then
-                            Nota(3, 1) = RsCecord.Fields("4SOL" & i).Value
+                            Nota(3, 1) = RsAccordi.Fields("4SOL" & i).Value
                         Else
                             MsgBox("ci sono errori su 4SOL", MsgBoxStyle.Critical)
                         End If
@@ -829,12 +829,12 @@ Public Class Menu
             Next
 
             For i = 1 To 6
-                If Not System.DBNull.Value.Equals(RsCecord.Fields("5SI" & i).Value) Then
-                    If Trim(RsCecord.Fields("5SI" & i).Value) <> "" Then
+                If Not System.DBNull.Value.Equals(RsAccordi.Fields("5SI" & i).Value) Then
+                    If Trim(RsAccordi.Fields("5SI" & i).Value) <> "" Then
                         If Nota(2, 0) = "" Then
-                            Nota(2, 0) = RsCecord.Fields("5SI" & i).Value
+                            Nota(2, 0) = RsAccordi.Fields("5SI" & i).Value
                         ElseIf Nota(2, 1) = "" Then
-                            Nota(2, 1) = RsCecord.Fields("5SI" & i).Value
+                            Nota(2, 1) = RsAccordi.Fields("5SI" & i).Value
                         Else
                             MsgBox("ci sono errori su 5SI", MsgBoxStyle.Critical)
                         End If
@@ -843,12 +843,12 @@ Public Class Menu
             Next
 
             For i = 1 To 6
-                If Not System.DBNull.Value.Equals(RsCecord.Fields("6MI" & i).Value) Then
-                    If Trim(RsCecord.Fields("6MI" & i).Value) <> "" Then
+                If Not System.DBNull.Value.Equals(RsAccordi.Fields("6MI" & i).Value) Then
+                    If Trim(RsAccordi.Fields("6MI" & i).Value) <> "" Then
                         If Nota(6, 0) = "" Then
-                            Nota(6, 0) = RsCecord.Fields("6MI" & i).Value
+                            Nota(6, 0) = RsAccordi.Fields("6MI" & i).Value
                         ElseIf Nota(6, 1) = "" Then
-                            Nota(6, 1) = RsCecord.Fields("6MI" & i).Value
+                            Nota(6, 1) = RsAccordi.Fields("6MI" & i).Value
                         Else
                             MsgBox("ci sono errori su 6MI", MsgBoxStyle.Critical)
                         End If
@@ -858,10 +858,10 @@ Public Class Menu
 
             ' Cap is the amount taken off every fret value. Capotasto 5 gives 4, so a stored 7
             ' becomes 3. Capotasto 1 gives 1, and 0 gives 0.
-            If Val(RsCecord.Fields("capotasto").Value) > 1 Then
-                Cap = Val(RsCecord.Fields("capotasto").Value - 1)
+            If Val(RsAccordi.Fields("capotasto").Value) > 1 Then
+                Cap = Val(RsAccordi.Fields("capotasto").Value - 1)
             Else
-                Cap = Val(RsCecord.Fields("capotasto").Value)
+                Cap = Val(RsAccordi.Fields("capotasto").Value)
             End If
 
             ' Each of the twelve slots adds three characters to ControlloNum. The slots run first
@@ -870,92 +870,92 @@ Public Class Menu
             ' always 36 characters long. An empty slot does not touch its E1…ee2 field, which
             ' keeps whatever it held before.
             If Trim(Nota(1, 0)) <> "" Then
-                RsCecord.Fields("E1").Value = Val(Nota(1, 0)) - Cap
+                RsAccordi.Fields("E1").Value = Val(Nota(1, 0)) - Cap
                 Appoggio = Appoggio & RitornaDoppio(Val(Nota(1, 0)) - Cap) & "|"
             Else
                 Appoggio = Appoggio & "  " & "|"
             End If
 
             If Trim(Nota(1, 1)) <> "" Then
-                RsCecord.Fields("E2").Value = Val(Nota(1, 1)) - Cap
+                RsAccordi.Fields("E2").Value = Val(Nota(1, 1)) - Cap
                 Appoggio = Appoggio & RitornaDoppio(Val(Nota(1, 1)) - Cap) & "|"
             Else
                 Appoggio = Appoggio & "  " & "|"
             End If
 
             If Trim(Nota(2, 0)) <> "" Then
-                RsCecord.Fields("b1").Value = Val(Nota(2, 0)) - Cap
+                RsAccordi.Fields("b1").Value = Val(Nota(2, 0)) - Cap
                 Appoggio = Appoggio & RitornaDoppio(Val(Nota(2, 0)) - Cap) & "|"
             Else
                 Appoggio = Appoggio & "  " & "|"
             End If
 
             If Trim(Nota(2, 1)) <> "" Then
-                RsCecord.Fields("b2").Value = Val(Nota(2, 1)) - Cap
+                RsAccordi.Fields("b2").Value = Val(Nota(2, 1)) - Cap
                 Appoggio = Appoggio & RitornaDoppio(Val(Nota(2, 1)) - Cap) & "|"
             Else
                 Appoggio = Appoggio & "  " & "|"
             End If
 
             If Trim(Nota(3, 0)) <> "" Then
-                RsCecord.Fields("g1").Value = Val(Nota(3, 0)) - Cap
+                RsAccordi.Fields("g1").Value = Val(Nota(3, 0)) - Cap
                 Appoggio = Appoggio & RitornaDoppio(Val(Nota(3, 0)) - Cap) & "|"
             Else
                 Appoggio = Appoggio & "  " & "|"
             End If
 
             If Trim(Nota(3, 1)) <> "" Then
-                RsCecord.Fields("g2").Value = Val(Nota(3, 1)) - Cap
+                RsAccordi.Fields("g2").Value = Val(Nota(3, 1)) - Cap
                 Appoggio = Appoggio & RitornaDoppio(Val(Nota(3, 1)) - Cap) & "|"
             Else
                 Appoggio = Appoggio & "  " & "|"
             End If
 
             If Trim(Nota(4, 0)) <> "" Then
-                RsCecord.Fields("d1").Value = Val(Nota(4, 0)) - Cap
+                RsAccordi.Fields("d1").Value = Val(Nota(4, 0)) - Cap
                 Appoggio = Appoggio & RitornaDoppio(Val(Nota(4, 0)) - Cap) & "|"
             Else
                 Appoggio = Appoggio & "  " & "|"
             End If
 
             If Trim(Nota(4, 1)) <> "" Then
-                RsCecord.Fields("d2").Value = Val(Nota(4, 1)) - Cap
+                RsAccordi.Fields("d2").Value = Val(Nota(4, 1)) - Cap
                 Appoggio = Appoggio & RitornaDoppio(Val(Nota(4, 1)) - Cap) & "|"
             Else
                 Appoggio = Appoggio & "  " & "|"
             End If
 
             If Trim(Nota(5, 0)) <> "" Then
-                RsCecord.Fields("a1").Value = Val(Nota(5, 0)) - Cap
+                RsAccordi.Fields("a1").Value = Val(Nota(5, 0)) - Cap
                 Appoggio = Appoggio & RitornaDoppio(Val(Nota(5, 0)) - Cap) & "|"
             Else
                 Appoggio = Appoggio & "  " & "|"
             End If
 
             If Trim(Nota(5, 1)) <> "" Then
-                RsCecord.Fields("a2").Value = Val(Nota(5, 1)) - Cap
+                RsAccordi.Fields("a2").Value = Val(Nota(5, 1)) - Cap
                 Appoggio = Appoggio & RitornaDoppio(Val(Nota(5, 1)) - Cap) & "|"
             Else
                 Appoggio = Appoggio & "  " & "|"
             End If
 
             If Trim(Nota(6, 0)) <> "" Then
-                RsCecord.Fields("ee1").Value = Val(Nota(6, 0)) - Cap
+                RsAccordi.Fields("ee1").Value = Val(Nota(6, 0)) - Cap
                 Appoggio = Appoggio & RitornaDoppio(Val(Nota(6, 0)) - Cap) & "|"
             Else
                 Appoggio = Appoggio & "  " & "|"
             End If
 
             If Trim(Nota(6, 1)) <> "" Then
-                RsCecord.Fields("ee2").Value = Val(Nota(6, 1)) - Cap
+                RsAccordi.Fields("ee2").Value = Val(Nota(6, 1)) - Cap
                 Appoggio = Appoggio & RitornaDoppio(Val(Nota(6, 1)) - Cap) & "|"
             Else
                 Appoggio = Appoggio & "  " & "|"
             End If
             'Scrivo le nuove note 
-            RsCecord.Fields("controllonum").Value = Appoggio
-            RsCecord.Update()
-            RsCecord.MoveNext()
+            RsAccordi.Fields("controllonum").Value = Appoggio
+            RsAccordi.Update()
+            RsAccordi.MoveNext()
         Loop
         ProgressBar1.Visible = False
         ProgressBar1.Value = 0
@@ -977,24 +977,24 @@ Public Class Menu
     Private Sub BarrèelaborazioneToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BarrèelaborazioneToolStripMenuItem.Click
         Dim Appoggio As String = ""
         Dim Controllo As String = ""
-        ' This local RsCecord hides the form-level one. The barre job therefore walks every
+        ' This local RsAccordi hides the form-level one. The barre job therefore walks every
         ' Accordi row, not only those with Nota, Capotasto and Tono, and leaves the shared cursor
         ' where it was.
-        Dim RsCecord As ADODB.Recordset
+        Dim RsAccordi As ADODB.Recordset
         ProgressBar1.Visible = True
         ProgressBar1.Value = 0
         Appoggio = "SELECT Accordi.*  FROM Accordi   Order by Accordi.Ordine, Accordi.OrdineTono;"
-        RsCecord = New ADODB.Recordset
-        RsCecord.Open(Appoggio, Dbazienda, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
-        RsCecord.MoveFirst()
-        ProgressBar1.Maximum = RsCecord.RecordCount + 5 'Colpo d'ala per vedere la prima x grossa
-        Do Until RsCecord.EOF
+        RsAccordi = New ADODB.Recordset
+        RsAccordi.Open(Appoggio, Con, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+        RsAccordi.MoveFirst()
+        ProgressBar1.Maximum = RsAccordi.RecordCount + 5 'Colpo d'ala per vedere la prima x grossa
+        Do Until RsAccordi.EOF
             If ProgressBar1.Value + 1 < ProgressBar1.Maximum Then ProgressBar1.Value = ProgressBar1.Value + 1
             ' The mask is rebuilt from scratch for each row.
             Controllo = ""
 
-            If Not System.DBNull.Value.Equals(RsCecord.Fields("1mi1").Value) Then
-                If Len(Trim(RsCecord.Fields("1mi1").Value)) > 0 Then
+            If Not System.DBNull.Value.Equals(RsAccordi.Fields("1mi1").Value) Then
+                If Len(Trim(RsAccordi.Fields("1mi1").Value)) > 0 Then
                     Controllo = "1"
                 Else
                     Controllo = Controllo & "0"
@@ -1003,8 +1003,8 @@ Public Class Menu
                 Controllo = Controllo & "0"
             End If
 
-            If Not System.DBNull.Value.Equals(RsCecord.Fields("5si1").Value) Then
-                If Len(Trim(RsCecord.Fields("5si1").Value)) > 0 Then
+            If Not System.DBNull.Value.Equals(RsAccordi.Fields("5si1").Value) Then
+                If Len(Trim(RsAccordi.Fields("5si1").Value)) > 0 Then
                     Controllo = Controllo & "1"
                 Else
                     Controllo = Controllo & "0"
@@ -1013,8 +1013,8 @@ Public Class Menu
                 Controllo = Controllo & "0"
             End If
 
-            If Not System.DBNull.Value.Equals(RsCecord.Fields("4sol1").Value) Then
-                If Len(Trim(RsCecord.Fields("4sol1").Value)) > 0 Then
+            If Not System.DBNull.Value.Equals(RsAccordi.Fields("4sol1").Value) Then
+                If Len(Trim(RsAccordi.Fields("4sol1").Value)) > 0 Then
                     Controllo = Controllo & "1"
                 Else
                     Controllo = Controllo & "0"
@@ -1023,8 +1023,8 @@ Public Class Menu
                 Controllo = Controllo & "0"
             End If
 
-            If Not System.DBNull.Value.Equals(RsCecord.Fields("3re1").Value) Then
-                If Len(Trim(RsCecord.Fields("3re1").Value)) > 0 Then
+            If Not System.DBNull.Value.Equals(RsAccordi.Fields("3re1").Value) Then
+                If Len(Trim(RsAccordi.Fields("3re1").Value)) > 0 Then
                     Controllo = Controllo & "1"
                 Else
                     Controllo = Controllo & "0"
@@ -1033,8 +1033,8 @@ Public Class Menu
                 Controllo = Controllo & "0"
             End If
 
-            If Not System.DBNull.Value.Equals(RsCecord.Fields("2la1").Value) Then
-                If Len(Trim(RsCecord.Fields("2la1").Value)) > 0 Then
+            If Not System.DBNull.Value.Equals(RsAccordi.Fields("2la1").Value) Then
+                If Len(Trim(RsAccordi.Fields("2la1").Value)) > 0 Then
                     Controllo = Controllo & "1"
                 Else
                     Controllo = Controllo & "0"
@@ -1043,8 +1043,8 @@ Public Class Menu
                 Controllo = Controllo & "0"
             End If
 
-            If Not System.DBNull.Value.Equals(RsCecord.Fields("6mi1").Value) Then
-                If Len(Trim(RsCecord.Fields("6mi1").Value)) > 0 Then
+            If Not System.DBNull.Value.Equals(RsAccordi.Fields("6mi1").Value) Then
+                If Len(Trim(RsAccordi.Fields("6mi1").Value)) > 0 Then
                     Controllo = Controllo & "1"
                 Else
                     Controllo = Controllo & "0"
@@ -1060,62 +1060,62 @@ Public Class Menu
             ' but keeps the old numbarra. A mask with a gap, such as "101000", matches no branch
             ' and leaves both fields as they were.
             If Controllo = "000000" Or Controllo = "100000" Or Controllo = "010000" Or Controllo = "001000" Or Controllo = "000100" Or Controllo = "000010" Or Controllo = "000001" Then
-                RsCecord.Fields("barrestecca").Value = False
+                RsAccordi.Fields("barrestecca").Value = False
             ElseIf Controllo = "110000" Then
-                RsCecord.Fields("barrestecca").Value = True
-                RsCecord.Fields("numbarra").Value = 10
+                RsAccordi.Fields("barrestecca").Value = True
+                RsAccordi.Fields("numbarra").Value = 10
             ElseIf Controllo = "011000" Then
-                RsCecord.Fields("barrestecca").Value = True
-                RsCecord.Fields("numbarra").Value = 11
+                RsAccordi.Fields("barrestecca").Value = True
+                RsAccordi.Fields("numbarra").Value = 11
             ElseIf Controllo = "001100" Then
-                RsCecord.Fields("barrestecca").Value = True
-                RsCecord.Fields("numbarra").Value = 12
+                RsAccordi.Fields("barrestecca").Value = True
+                RsAccordi.Fields("numbarra").Value = 12
             ElseIf Controllo = "000110" Then
-                RsCecord.Fields("barrestecca").Value = True
-                RsCecord.Fields("numbarra").Value = 13
+                RsAccordi.Fields("barrestecca").Value = True
+                RsAccordi.Fields("numbarra").Value = 13
             ElseIf Controllo = "000011" Then
-                RsCecord.Fields("barrestecca").Value = True
-                RsCecord.Fields("numbarra").Value = 14
+                RsAccordi.Fields("barrestecca").Value = True
+                RsAccordi.Fields("numbarra").Value = 14
 
             ElseIf Controllo = "111000" Then
-                RsCecord.Fields("barrestecca").Value = True
-                RsCecord.Fields("numbarra").Value = 20
+                RsAccordi.Fields("barrestecca").Value = True
+                RsAccordi.Fields("numbarra").Value = 20
             ElseIf Controllo = "011100" Then
-                RsCecord.Fields("barrestecca").Value = True
-                RsCecord.Fields("numbarra").Value = 21
+                RsAccordi.Fields("barrestecca").Value = True
+                RsAccordi.Fields("numbarra").Value = 21
             ElseIf Controllo = "001110" Then
-                RsCecord.Fields("barrestecca").Value = True
-                RsCecord.Fields("numbarra").Value = 22
+                RsAccordi.Fields("barrestecca").Value = True
+                RsAccordi.Fields("numbarra").Value = 22
             ElseIf Controllo = "000111" Then
-                RsCecord.Fields("barrestecca").Value = True
-                RsCecord.Fields("numbarra").Value = 23
+                RsAccordi.Fields("barrestecca").Value = True
+                RsAccordi.Fields("numbarra").Value = 23
 
             ElseIf Controllo = "111100" Then
-                RsCecord.Fields("barrestecca").Value = True
-                RsCecord.Fields("numbarra").Value = 30
+                RsAccordi.Fields("barrestecca").Value = True
+                RsAccordi.Fields("numbarra").Value = 30
             ElseIf Controllo = "011110" Then
-                RsCecord.Fields("barrestecca").Value = True
-                RsCecord.Fields("numbarra").Value = 31
+                RsAccordi.Fields("barrestecca").Value = True
+                RsAccordi.Fields("numbarra").Value = 31
             ElseIf Controllo = "001111" Then
-                RsCecord.Fields("barrestecca").Value = True
-                RsCecord.Fields("numbarra").Value = 32
+                RsAccordi.Fields("barrestecca").Value = True
+                RsAccordi.Fields("numbarra").Value = 32
 
             ElseIf Controllo = "111110" Then
-                RsCecord.Fields("barrestecca").Value = True
-                RsCecord.Fields("numbarra").Value = 40
+                RsAccordi.Fields("barrestecca").Value = True
+                RsAccordi.Fields("numbarra").Value = 40
             ElseIf Controllo = "011111" Then
-                RsCecord.Fields("barrestecca").Value = True
-                RsCecord.Fields("numbarra").Value = 41
+                RsAccordi.Fields("barrestecca").Value = True
+                RsAccordi.Fields("numbarra").Value = 41
 
             ElseIf Controllo = "111111" Then
-                RsCecord.Fields("barrestecca").Value = True
-                RsCecord.Fields("numbarra").Value = 50
+                RsAccordi.Fields("barrestecca").Value = True
+                RsAccordi.Fields("numbarra").Value = 50
             End If
             ' Update runs for every row, even when no branch matched.
-            RsCecord.Update()
-            RsCecord.MoveNext()
+            RsAccordi.Update()
+            RsAccordi.MoveNext()
         Loop
-        RsCecord.Close()
+        RsAccordi.Close()
         ProgressBar1.Value = 0
         ProgressBar1.Visible = False
     End Sub

@@ -101,7 +101,7 @@ Public Class PDFPrirafen
         End With
     End Sub
 
-    Private Sub vbPDFDEmo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub vbPDFDemo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer = 0
         MyDirPath = Replace(My.Application.Info.DirectoryPath, "\bin\Debug", "")
         MyDirPath = Replace(MyDirPath, "\bin", "")
@@ -322,31 +322,31 @@ Public Class PDFPrirafen
         Stringa &= " GROUP BY Suoni.Indice, Suoni.Nota, Suoni.Tono, Suoni.Percorso, Suoni.HTML, Suoni.D4"
         Stringa &= " HAVING (((Suoni.D4)=False)) "
         Stringa &= " ORDER BY Suoni.Indice, Suoni.d4;"
-        ScriviHTYMLTabella(Stringa, "ChitarraFalse.html", True)
+        ScriviHTMLTabella(Stringa, "ChitarraFalse.html", True)
 
         Stringa = " SELECT Suoni.Indice, Suoni.Nota, Suoni.Tono, Suoni.Percorso, Suoni.HTML, Suoni.D4"
         Stringa &= " FROM Suoni "
         Stringa &= " GROUP BY Suoni.Indice, Suoni.Nota, Suoni.Tono, Suoni.Percorso, Suoni.HTML, Suoni.D4"
         Stringa &= " HAVING (((Suoni.D4)=True)) "
         Stringa &= " ORDER BY Suoni.Indice, Suoni.d4;"
-        ScriviHTYMLTabella(Stringa, "ChitarraTrue.html", True)
+        ScriviHTMLTabella(Stringa, "ChitarraTrue.html", True)
 
         Stringa = " SELECT Suonibasso.Indice, Suonibasso.Nota, Suonibasso.Tono, Suonibasso.Percorso, Suonibasso.HTML, Suonibasso.D4"
         Stringa &= " FROM Suonibasso "
         Stringa &= " GROUP BY Suonibasso.Indice, Suonibasso.Nota, Suonibasso.Tono, Suonibasso.Percorso, Suonibasso.HTML, Suonibasso.D4"
         Stringa &= " HAVING (((SuoniBasso.D4)=False)) "
         Stringa &= " ORDER BY Suonibasso.Indice,Suonibasso.d4;"
-        ScriviHTYMLTabella(Stringa, "bassofalse.html", False)
+        ScriviHTMLTabella(Stringa, "bassofalse.html", False)
 
         Stringa = " SELECT Suonibasso.Indice, Suonibasso.Nota, Suonibasso.Tono, Suonibasso.Percorso, Suonibasso.HTML, Suonibasso.D4"
         Stringa &= " FROM Suonibasso "
         Stringa &= " GROUP BY Suonibasso.Indice, Suonibasso.Nota, Suonibasso.Tono, Suonibasso.Percorso, Suonibasso.HTML, Suonibasso.D4"
         Stringa &= " HAVING (((SuoniBasso.D4)=true)) "
         Stringa &= " ORDER BY Suonibasso.Indice,Suonibasso.d4;"
-        ScriviHTYMLTabella(Stringa, "bassoTrue.html", False)
+        ScriviHTMLTabella(Stringa, "bassoTrue.html", False)
         MsgBox("Terminato", MsgBoxStyle.Information, "OK")
     End Sub
-    Public Sub ScriviHTYMLTabella(ByVal MyREcordset As String, ByVal NomeHTML As String, ByVal Chitarra As Boolean)
+    Public Sub ScriviHTMLTabella(ByVal MyRecordset As String, ByVal NomeHTML As String, ByVal Chitarra As Boolean)
         Dim ConnDB As New ADODB.Connection
         Dim passwordNameDB As String
         Dim RSSuoni As New ADODB.Recordset
@@ -360,7 +360,7 @@ Public Class PDFPrirafen
         "Data Source =" & TypeConn.PathDataBase & passwordNameDB
         ConnDB.Open()
 
-        RSSuoni.Open(MyREcordset, ConnDB, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
+        RSSuoni.Open(MyRecordset, ConnDB, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
 
         FileOpen(1, Master.Text & "\" & NomeHTML, OpenMode.Output)
         ' Write everything in here.

@@ -45,12 +45,12 @@ Partial Public Class TastieraVerticale
         End If
     End Sub
     Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' The recordset is closed before its connection, and then Form1_Load runs again.
+        ' The recordset is closed before its connection, and then TastieraVerticale_Load runs again.
         rs.Close()
         con.Close()
 
         Me.Button1.Text = "Filtra Gruppo"
-        Me.Form1_Load(sender, e)
+        Me.TastieraVerticale_Load(sender, e)
     End Sub
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 

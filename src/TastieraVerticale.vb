@@ -53,7 +53,7 @@ Partial Public Class TastieraVerticale
     'Richiesto da Progettazione Windows Form
     Private components As System.ComponentModel.IContainer
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TastieraVerticale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Pass As String = "YOUR_DB_PASSWORD"
         If Len(Trim(Pass)) = 0 Then
             Pass = ";Persist Security Info=False"

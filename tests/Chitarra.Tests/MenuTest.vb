@@ -19,7 +19,7 @@ Public Class MenuTest
             Assert.True(f.EseguiUtilityCompletaToolStripMenuItem.Available)
             Dim attesi As Integer = CInt(Db("SELECT COUNT(*) FROM Accordi WHERE Nota<>'' AND Tono<>'' AND Capotasto<>'';"))
             Assert.True(attesi > 0)
-            Assert.Equal(attesi, CInt(Campo(f, "RsCecord").RecordCount))
+            Assert.Equal(attesi, CInt(Campo(f, "RsAccordi").RecordCount))
         End Using
     End Sub
 
