@@ -4,19 +4,11 @@ Partial Public Class HTML
     Public Sub Componi2(ByVal NomeHTML As String, ByVal nomeTabella As String, ByVal Percorso As String)
         Dim NomeCanzone As String
         Dim i As Long
-        Dim Manu As Object
-        Dim NomeImage As String
-        Dim nota_dita As String
-        Dim x As Integer, xx As Integer, Inizio As Long
-        x = 1
-        NomeImage = ""
-        xx = 0
         Dim pdf As vbPDF
 
         Dim RS As ADODB.Recordset, k1 As String, Password As String
         Dim Img As Long
 
-        Dim k As Boolean, FindOF() As String
         ' State 0 is closed. The connection is kept between calls and opened only on first use.
         If Con.State = 0 Then
             Password = "DATABASE_PASSWORD"
@@ -82,9 +74,6 @@ Partial Public Class HTML
             .SetScale(vbPDF.pdfScaleMode.pdfCentimeter)
             .BeginDoc(NomeCanzone)
 
-            Dim Improvvisata As Boolean
-
-            Dim U As Long, ImgAggiuntiva As Boolean
             Dim BeginPag As Boolean
             BeginPag = False
 

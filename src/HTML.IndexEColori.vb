@@ -245,7 +245,6 @@ Partial Public Class HTML
                 MyDirectory = Mid(MyDirectory, RitSlash + 1, Len(MyDirectory))
                 i = i + 1
             Else
-                i = i
                 Exit Do
             End If
         Loop

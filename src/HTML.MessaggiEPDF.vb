@@ -102,13 +102,11 @@ Partial Public Class HTML
     ''' checked, and a page number. The file is opened at the end when CheckBox1 is checked.
     ''' </summary>
     Public Sub ScriviTestataPDF(ByVal NomeFile As String, ByVal NumeroPagina As Boolean)
-        Dim npaginaLocale As Integer
         Dim pdfbox As New vbPDF
         Dim i As Long
         Dim conta As Integer
         Dim Matrice(,) As String
         Dim PrimaNota, PrimoTono As String
-        npaginaLocale = 1
         With pdfbox
             ' inizializza il documento
             .SetScale(vbPDF.pdfScaleMode.pdfCentimeter, 1)
@@ -150,7 +148,6 @@ Partial Public Class HTML
             ' tono are read before the loop. RecordCount must be an actual count: ADO reports -1
             ' for cursors that cannot count, and the ReDim and the loop bounds below depend on it.
             Rs.MoveFirst()
-            ReDim Matrice(12, 4)
             ' One row per record, five columns: nota, tono, image file name, nota-changed flag and
             ' tono-changed flag.
             ReDim Matrice(Rs.RecordCount - 1, 4)

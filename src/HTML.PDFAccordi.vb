@@ -5,11 +5,9 @@ Partial Public Class HTML
 	    Sub ScriviTestataPDFNew(ByVal StringaRecordset As ADODB.Command, ByVal TipoStampa As Integer)
         Dim LINEA As String
         Dim LINEAVECCHIA As String
-        Dim InizioStringa As String
         Dim Contatore As Integer
         Dim VecchiaLinea As String
         Dim PDF As New vbPDF
-        Dim TitoloDocumento As String
         Dim Y As Long
         Contatore = 1
         I = 0
@@ -45,7 +43,6 @@ Partial Public Class HTML
                 .SetFont("Arial", 18, vbPDF.pdfFontStyle.pdfBold, vbPDF.pdfEncoding.pdfWinAnsiEncoding)
                 '----------------------------
                 'TRATTA IL DISCORSO DEI BOOKMARKS
-                TitoloDocumento = UCase(Rs.Fields("nota").Value) & Replace(UCase(Rs.Fields("tono").Value), " ", "")
                 ' Centred at 10.5 cm, the midpoint of the 1 to 20 cm rules, with spaces removed
                 ' from the chord type.
                 .DrawText(10.5, 2, UCase(Rs.Fields("nota").Value) & " " & Replace(UCase(Rs.Fields("tono").Value), " ", ""), vbPDF.pdfTextAlignment.pdfCenter)
@@ -166,7 +163,6 @@ Partial Public Class HTML
                     .SetFont("Arial", 18, vbPDF.pdfFontStyle.pdfBold, vbPDF.pdfEncoding.pdfWinAnsiEncoding)
                     '----------------------------
                     'TRATTA IL DISCORSO DEI BOOKMARKS
-                    TitoloDocumento = UCase(Rs.Fields("nota").Value) & Replace(UCase(Rs.Fields("tono").Value), " ", "")
                     .DrawText(10.5, 2, UCase(Rs.Fields("nota").Value) & " " & Replace(UCase(Rs.Fields("tono").Value), " ", ""), vbPDF.pdfTextAlignment.pdfCenter)
                     '-----------------------------
                     'Linea Orizzontale
@@ -188,10 +184,9 @@ Partial Public Class HTML
                     .SetFont("Arial", 12, vbPDF.pdfFontStyle.pdfNormal, vbPDF.pdfEncoding.pdfWinAnsiEncoding)
                     ' LINEA holds the chord type of the current record and VecchiaLinea that of
                     ' the previous one; a mismatch marks the start of a new group.
-                    LINEA = "" : InizioStringa = "" : VecchiaLinea = "" : LINEAVECCHIA = ""
+                    LINEA = "" : VecchiaLinea = "" : LINEAVECCHIA = ""
                     LINEAVECCHIA = Rs.Fields("nota").Value
                     VecchiaLinea = Rs.Fields("tono").Value
-                    InizioStringa = Rs.Fields("nota").Value
                     LINEA = Rs.Fields("tono").Value
                     '-----------------------------------------------
                     '------PARTE 2---------------------------
@@ -271,7 +266,6 @@ Partial Public Class HTML
                                 Exit For
                             End If
                             LINEA = Rs.Fields("tono").Value
-                            InizioStringa = Rs.Fields("nota").Value
                             If Not LINEA = VecchiaLinea Then
                                 ' Bookmark for the finished group, as note, a space, then the
                                 ' chord type with its spaces removed.

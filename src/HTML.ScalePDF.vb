@@ -52,13 +52,10 @@ Partial Public Class HTML
     ''' or "SuoniBasso"; NomeHTML is passed as a parameter.
     ''' </summary>
     Sub scriviPDF(ByVal NomeHTML As String, ByVal nomeTabella As String, ByVal Percorso As String)
-        Dim nPage As Integer
-        Dim sPagin As String, stringa1 As String
-        Dim stringa2 As String
+        Dim sPagin As String
         Dim N_Record As Integer
 
         Dim pdf As New vbPDF
-        nPage = 1 'valore della prima pagina
 
         sPagin = ""
 
@@ -125,17 +122,9 @@ Partial Public Class HTML
             rsDati.MoveFirst()
 
             Dim A(,) As String
-            ReDim A(12, 4)
             ReDim A(rsDati.RecordCount - 1, 4)
 
             N_Record = rsDati.RecordCount
-            stringa1 = ""
-            stringa2 = ""
-
-
-            stringa2 = rsDati.Fields("nota").Value
-            stringa1 = rsDati.Fields("tono").Value
-
             Dim I As Long
             ' The loop stops early if the recordset reaches EOF before RecordCount rows have been
             ' read.

@@ -102,7 +102,6 @@ Public Class PDFPrirafen
     End Sub
 
     Private Sub vbPDFDemo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim i As Integer = 0
         MyDirPath = Replace(My.Application.Info.DirectoryPath, "\bin\Debug", "")
         MyDirPath = Replace(MyDirPath, "\bin", "")
 
@@ -414,12 +413,9 @@ Public Class PDFPrirafen
     End Sub
 
     Public Sub RicalcolaDemo()
-        Dim Iterazione As Long
         Dim FImmaginiFinita As Boolean
         Dim i As Long
-        Dim VericaleIMAGINe As Single
         Dim MyDescrizioneTitolo() As String
-        Dim PercorsoCompleto As String
         FileOpen(1, MyDirPath & "\LogDemo.ini", OpenMode.Output)
         ' Write everything in here.
         PrintLine(1, TextBox1.Text)
@@ -457,7 +453,6 @@ Public Class PDFPrirafen
         PrintLine(1, TextBox33.Text)
         PrintLine(1, TextBox34.Text)
         FileClose(1)
-        Iterazione = 1
         FImmaginiFinita = False
         ' inizializzazione nome temporaneo file PDF 
         Dim PDFs As New vbPDF
@@ -477,10 +472,8 @@ Public Class PDFPrirafen
             '**********************************************************************************************************
             Stringa = Master.Text & "\" & Subdirectory.Text & "\" & FilePDF.Text
             .BeginDoc(LCase(Stringa))
-            PercorsoCompleto = Master.Text & "\" & Subdirectory.Text & "\" & Stringa
             '**********************************************************************************************************
             ReDim MyDescrizioneTitolo(4)
-            VericaleIMAGINe = 0
             While i <= MyFileJpg.Items.Count - 1
                 .BeginPage()
                 FImmaginiFinita = False
@@ -516,7 +509,6 @@ Public Class PDFPrirafen
                     .DrawImage(Master.Text & "\" & Subdirectory.Text & "\" & MyFileJpg.Items.Item(i), TextBox1.Text, TextBox2.Text, TextBox3.Text, 0, 1)
                     MyDescrizioneTitolo(1) = MyDescrizione.Items.Item(i)
                     i += 1
-                    VericaleIMAGINe += 1
                 End If
 
                 '' imagine 2
@@ -524,21 +516,18 @@ Public Class PDFPrirafen
                     .DrawImage(Master.Text & "\" & Subdirectory.Text & "\" & MyFileJpg.Items.Item(i), TextBox4.Text, TextBox5.Text, TextBox6.Text, 0, 1)
                     MyDescrizioneTitolo(2) = MyDescrizione.Items.Item(i)
                     i += 1
-                    VericaleIMAGINe += 1
                 End If
                 '   imagine 3
                 If i <= MyFileJpg.Items.Count - 1 Then
                     .DrawImage(Master.Text & "\" & Subdirectory.Text & "\" & MyFileJpg.Items.Item(i), TextBox7.Text, TextBox8.Text, TextBox9.Text, 0, 1)
                     MyDescrizioneTitolo(3) = MyDescrizione.Items.Item(i)
                     i += 1
-                    VericaleIMAGINe += 1
                 End If
                 '   imagine 4
                 If i <= MyFileJpg.Items.Count - 1 Then
                     .DrawImage(Master.Text & "\" & Subdirectory.Text & "\" & MyFileJpg.Items.Item(i), TextBox10.Text, TextBox11.Text, TextBox12.Text, 0, 1)
                     MyDescrizioneTitolo(4) = MyDescrizione.Items.Item(i)
                     i += 1
-                    VericaleIMAGINe += 1
                 End If
                 .SetColorText("Blue")
                 ' TESTO SOTTO LE IMMAGINI 
@@ -550,7 +539,6 @@ Public Class PDFPrirafen
                     Exit While
                 End If
                 .EndPage()
-                Iterazione += 1
                 FImmaginiFinita = True
             End While
             If FImmaginiFinita = False Then

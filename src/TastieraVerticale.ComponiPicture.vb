@@ -35,8 +35,6 @@ Partial Public Class TastieraVerticale
     Private Sub ComponiPicture()
         Dim n As Long
         Dim val1, val2 As String
-        Dim nomedafissare As String
-        Dim ultimospostamento As Long
         Dim spostamento As Integer
         ' With no current record, nothing is changed and the form keeps what it already showed.
         If rs.EOF Then Exit Sub
@@ -46,8 +44,7 @@ Partial Public Class TastieraVerticale
         ' For example, capotasto "3" loads Mezzomanico3.jpg from Resources. Image.FromFile throws
         ' if that file is absent.
         Stringa = "Mezzomanico" & val1
-        nomedafissare = Stringa
-        val2 = System.IO.Path.Combine(MyDirPath, "Resources", nomedafissare & ".jpg")
+        val2 = System.IO.Path.Combine(MyDirPath, "Resources", Stringa & ".jpg")
         If Myaccordo.Image IsNot Nothing Then Myaccordo.Image.Dispose()
         Myaccordo.Image = Image.FromFile(val2)
         spostamento = 0

@@ -103,13 +103,11 @@ Partial Public Class TastieraVerticale
     ''' </summary>
     Private Sub VisibileFalse()
         Dim ctrl As Control
-        Dim p As PictureBox
         For Each ctrl In Controls
             If TypeOf ctrl Is PictureBox Then
-                p = CType(ctrl, PictureBox)
                 ' A Tag of Nothing compares as an empty string, so untagged pictures are hidden.
                 ' Pictures tagged "NO" keep their current visibility rather than being shown.
-                If p.Tag <> "NO" Then p.Visible = False
+                If ctrl.Tag <> "NO" Then ctrl.Visible = False
             End If
         Next ctrl
     End Sub
