@@ -27,8 +27,7 @@ Partial Public Class HTML
     End Sub
 
     Private Sub HTML_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        ' Character 27 is Escape.
-        If e.KeyChar = ChrW(27) Then
+        If e.KeyChar = ChrW(Keys.Escape) Then
             Me.Close()
         End If
 
@@ -50,8 +49,7 @@ Partial Public Class HTML
 
         ComboBox1.Items.Clear()
         Stringa = "Select Nota from Nota order by ID"
-        ' 3, 3 opens a static cursor with optimistic locking.
-        Rs.Open(Stringa, Con, 3, 3)
+        Rs.Open(Stringa, Con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
         While Rs.EOF = False
             ComboBox1.Items.Add(Rs.Fields("Nota").Value)
             Rs.MoveNext()
@@ -59,7 +57,7 @@ Partial Public Class HTML
         ComboBox4.Items.Clear()
         ' The same Recordset must be closed before it is opened again.
         Rs.Close()
-        Rs.Open("Select Tono from Tono order by ID", Con, 3, 3)
+        Rs.Open("Select Tono from Tono order by ID", Con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
         While Rs.EOF = False
             ComboBox4.Items.Add(Rs.Fields("tono").Value)
             Rs.MoveNext()
@@ -70,12 +68,12 @@ Partial Public Class HTML
         Stringa = "SELECT Accordi.*  FROM(Accordi) " & _
                        "WHERE (((Accordi.Nota)<>'' And (Accordi.Nota) Is Not Null) AND ((Accordi.Capotasto)<>'' And (Accordi.Capotasto) Is Not Null) AND ((Accordi.Tono)<>'' And (Accordi.Tono) Is Not Null)) Order by Accordi.Ordine, Accordi.OrdineTono, Accordi.variante DESC;"
         MyRecordsetInizioLoad = Stringa
-        ' State 0 means closed. Closing an already closed Recordset raises an error.
-        If Not Rs.State = 0 Then
+        ' Closing an already closed Recordset raises an error.
+        If Not Rs.State = ADODB.ObjectStateEnum.adStateClosed Then
             Rs.Close()
         End If
         ' This recordset stays open after Load, and the menu handler checks its EOF.
-        Rs.Open(Stringa, Con, 3, 3)
+        Rs.Open(Stringa, Con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
 
         '-----------------------------------------------------------
         ' IMPOSTO LA DIRECTORY INIZIALE
@@ -133,7 +131,7 @@ ErrorIni:
         ' placeholders.
         Cmd.Parameters.Append(Cmd.CreateParameter("Nota", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, ComboBox1.Text))
         Cmd.Parameters.Append(Cmd.CreateParameter("Tono", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, ComboBox4.Text))
-        RsNota.Open(Cmd, , 3, 3)
+        RsNota.Open(Cmd, , ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
 
         If RsNota.EOF = False Then
             RsNota.MoveFirst()
@@ -184,8 +182,7 @@ ErrorIni:
             Exit Sub
         Else
             Risposta = MsgBox("Vuoi creare la directory " & TextBox7.Text, MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Creazione Directory")
-            ' 6 is the Yes answer.
-            If Risposta = 6 Then
+            If Risposta = MsgBoxResult.Yes Then
                 If Dir(TextBox7.Text, FileAttribute.Directory) = "" Then
                     MkDir(TextBox7.Text)
                     ' The list is refreshed so the new folder can be selected. Setting Path raises

@@ -9,8 +9,8 @@ Partial Public Class HTML
         Dim RS As ADODB.Recordset, k1 As String, Password As String
         Dim Img As Long
 
-        ' State 0 is closed. The connection is kept between calls and opened only on first use.
-        If Con.State = 0 Then
+        ' The connection is kept between calls and opened only on first use.
+        If Con.State = ADODB.ObjectStateEnum.adStateClosed Then
             Password = "DATABASE_PASSWORD"
             If Len(Trim(Password)) = 0 Then
                 Password = ";Persist Security Info=False"

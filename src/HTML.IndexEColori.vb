@@ -81,8 +81,8 @@ Partial Public Class HTML
         ScriviLog()
         ScriviCercaHTML()
         ScriviMenuCell()
-        Shell("Explorer.exe """ & Dir1.Path & "\IndexCell.asp""", 1)
-        Shell("Explorer.exe """ & Dir1.Path & "\IndexFrame.html""", 1)
+        Shell("Explorer.exe """ & Dir1.Path & "\IndexCell.asp""", AppWinStyle.NormalFocus)
+        Shell("Explorer.exe """ & Dir1.Path & "\IndexFrame.html""", AppWinStyle.NormalFocus)
     End Sub
 
     Private Sub Button4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button4.Click

@@ -22,10 +22,9 @@ Partial Public Class HTML
         ImgArr(4, 1) = 2 : ImgArr(4, 2) = 16 : ImgArr(4, 3) = 5 : ImgArr(4, 4) = 0
         ImgArr(5, 1) = 8 : ImgArr(5, 2) = 16 : ImgArr(5, 3) = 5 : ImgArr(5, 4) = 0
         ImgArr(6, 1) = 14 : ImgArr(6, 2) = 16 : ImgArr(6, 3) = 5 : ImgArr(6, 4) = 0
-        If Rs.State = 1 Then Rs.Close()
-        ' Cursor type 3 and lock type 3 are ADO static and optimistic; a static cursor gives the
-        ' real RecordCount that the loops and progress bar rely on.
-        Rs.Open(StringaRecordset, , 3, 3)
+        If Rs.State = ADODB.ObjectStateEnum.adStateOpen Then Rs.Close()
+        ' A static cursor gives the real RecordCount that the loops and progress bar rely on.
+        Rs.Open(StringaRecordset, , ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
         ' An empty result has no first row, so MoveFirst raises an error; the query must return at
         ' least one record.
         Rs.MoveFirst()

@@ -13,10 +13,9 @@ Partial Public Class HTML
         File1.Pattern = NomeAccordo & "*.*"
         File1.Path = MyDirPath & "\Picture"
         File1.Refresh()
-        If Rs.State = 0 Then
-            ' Cursor type 3 is adOpenStatic and lock type 3 is adLockOptimistic. A static cursor
-            ' lets the MoveFirst calls below move back to the start.
-            Rs.Open(HTMLRs, Con, 3, 3)
+        If Rs.State = ADODB.ObjectStateEnum.adStateClosed Then
+            ' A static cursor lets the MoveFirst calls below move back to the start.
+            Rs.Open(HTMLRs, Con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
         End If
         ' And binds tighter than Or, so the header is written when Blocco is False or when NPagina
         ' is 1, whatever Blocco holds.
@@ -204,9 +203,9 @@ Partial Public Class HTML
         ' only when CheckBox1 is checked and Mystop is True, and the file name comes from
         ' MyNomeaccordo.
         If CheckBox1.Checked = True And CheckBox4.Checked = False And Mystop = True Then
-            Shell("Explorer.exe " & Chr(34) & Dir1.Path & "\" & MyNomeaccordo & ".html" & Chr(34), 1)
+            Shell("Explorer.exe " & Chr(34) & Dir1.Path & "\" & MyNomeaccordo & ".html" & Chr(34), AppWinStyle.NormalFocus)
         ElseIf CheckBox1.Checked = True And CheckBox4.Checked = True And Mystop = True Then
-            Shell("Explorer.exe " & Chr(34) & Dir1.Path & "\" & MyNomeaccordo & ".html" & Chr(34), 1)
+            Shell("Explorer.exe " & Chr(34) & Dir1.Path & "\" & MyNomeaccordo & ".html" & Chr(34), AppWinStyle.NormalFocus)
         End If
     End Sub
 End Class

@@ -59,8 +59,8 @@ Partial Public Class HTML
 
         sPagin = ""
 
-        ' A State of 0 means the connection is closed, so it is opened here only when needed.
-        If Con.State = 0 Then
+        ' The connection is opened here only when it is closed.
+        If Con.State = ADODB.ObjectStateEnum.adStateClosed Then
             Dim Password As String
             Password = "<DB_PASSWORD>"
             ' With an empty password, no Jet password clause is added to the connection string.
@@ -80,9 +80,9 @@ Partial Public Class HTML
         cmd.CommandText = "Select * from " + nomeTabella + " where " + nomeTabella + ".HTML = ? order by scala"
         ' The size is Len + 1, so an empty NomeHTML still gives a parameter of size 1.
         cmd.Parameters.Append(cmd.CreateParameter("HTML", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Len(NomeHTML) + 1, NomeHTML & ""))
-        ' The values 3, 3 are a static cursor with optimistic locking. A static cursor gives a
-        ' real RecordCount and allows MoveFirst, which the code below relies on.
-        rsDati.Open(cmd, , 3, 3)
+        ' A static cursor gives a real RecordCount and allows MoveFirst, which the code below
+        ' relies on.
+        rsDati.Open(cmd, , ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
 
         If Dir(Dir1.Path + "\" + Percorso, FileAttribute.Directory) = "" Then
             MkDir(Dir1.Path + "\" + Percorso)

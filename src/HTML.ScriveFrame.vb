@@ -370,16 +370,15 @@ Partial Public Class HTML
         ' Ordine in that same order.
         Stringa = "SELECT * FROM Nota  ORDER BY id;"
 
-        ' Cursor type 3 (static) is used because it gives a usable RecordCount for the progress
-        ' bar. Lock type 3 is optimistic.
-        rs.Open(Stringa, Con, 3, 3)
+        ' A static cursor gives a usable RecordCount for the progress bar.
+        rs.Open(Stringa, Con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
         rsint = New ADODB.Recordset
         ' The GROUP BY leaves one row per Nota/Tono/Ordine/OrdineTono combination, so duplicate
         ' chord rows produce a single menu entry. First() keeps one NomeFile from each group. The
         ' ORDER BY must list Ordine first so that all chords of a note are contiguous.
         Stringa = "SELECT Accordi.Nota, Accordi.Tono, First(Accordi.NomeFile) AS PrimoDiNomeFile, Accordi.Ordine, Accordi.OrdineTono FROM Accordi GROUP BY Accordi.Nota, Accordi.Tono, Accordi.Ordine, Accordi.OrdineTono " & _
                   "ORDER BY Accordi.Ordine, Accordi.OrdineTono;"
-        rsint.Open(Stringa, Con, 3, 3)
+        rsint.Open(Stringa, Con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
         ProgressBar1.Value = 0
         ' The extra 1 leaves room for the final increment in the loop, so it cannot exceed
         ' Maximum.

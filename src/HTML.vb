@@ -155,7 +155,7 @@ Partial Public Class HTML
                 Cmd.ActiveConnection = Con
                 Cmd.CommandText = "SELECT Accordi.Tono FROM Accordi WHERE Accordi.Nota = ? GROUP BY Accordi.Tono, Accordi.OrdineTono ORDER BY Accordi.OrdineTono;"
                 Cmd.Parameters.Append(Cmd.CreateParameter("Nota", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, Nota))
-                RsTono.Open(Cmd, , 3, 3)
+                RsTono.Open(Cmd, , ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
                 Do Until RsTono.EOF
                     ScriviPaginaAccordi(Nota, RsTono.Fields("Tono").Value, False)
                     RsTono.MoveNext()
@@ -164,7 +164,7 @@ Partial Public Class HTML
             End If
         Next
         ' a fine elaborazione si apre l'ultima pagina scritta
-        If CheckBox1.Checked = True And MyNomeaccordo <> "" Then Shell("Explorer.exe """ & Dir1.Path & "\" & MyNomeaccordo & ".html""", 1)
+        If CheckBox1.Checked = True And MyNomeaccordo <> "" Then Shell("Explorer.exe """ & Dir1.Path & "\" & MyNomeaccordo & ".html""", AppWinStyle.NormalFocus)
     End Sub
 
     ''' <summary>
@@ -180,8 +180,8 @@ Partial Public Class HTML
             Cmd.Parameters.Append(Cmd.CreateParameter("Tono", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, Tono))
             Nota = Nota & " " & Tono
         End If
-        If Not Rs.State = 0 Then Rs.Close()
-        Rs.Open(Cmd, , 3, 3)
+        If Not Rs.State = ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
+        Rs.Open(Cmd, , ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
         If Rs.EOF Then Exit Sub
         MyNomeaccordo = NomePagina(Nota)
         NomeAccordo = MyNomeaccordo
@@ -251,7 +251,7 @@ Partial Public Class HTML
         PrintLine(1, "<p><a href=""IndiceAccordi.Asp"">Indice</a></p> ")
         PrintLine(1, "<input type=""text"" id=""testo"" onkeyup=""Filtra()"" placeholder=""Cerca accordo"" /> ")
         PrintLine(1, "<ul id=""elenco""> ")
-        RsCerca.Open("SELECT Accordi.Nota, Accordi.Tono FROM Accordi GROUP BY Accordi.Nota, Accordi.Tono, Accordi.Ordine, Accordi.OrdineTono ORDER BY Accordi.Ordine, Accordi.OrdineTono;", Con, 3, 3)
+        RsCerca.Open("SELECT Accordi.Nota, Accordi.Tono FROM Accordi GROUP BY Accordi.Nota, Accordi.Tono, Accordi.Ordine, Accordi.OrdineTono ORDER BY Accordi.Ordine, Accordi.OrdineTono;", Con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
         Do Until RsCerca.EOF
             NomeAccordo = NomePagina(RsCerca.Fields("Nota").Value & " " & RsCerca.Fields("Tono").Value)
             PrintLine(1, " <li><a href=""" & NomeAccordo & ".html"" target=""Principale"">" & NomeAccordo & "</a></li> ")

@@ -42,7 +42,7 @@ Public Class Menu
     ''' </summary>
     Private Sub Menu_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         Dim Elemento As Long
-        If e.KeyChar = Chr(27) Then
+        If e.KeyChar = Chr(Keys.Escape) Then
             Elemento = MsgBox("Vuoi uscire?", MsgBoxStyle.YesNo, "Uscita dal programma")
             If Elemento = MsgBoxResult.Yes Then
                 End
@@ -670,7 +670,7 @@ Public Class Menu
         Dim Nota(6, 3) As String
 
         'Setto il recordset
-        If RsAccordi.State <> 1 Then
+        If RsAccordi.State <> ObjectStateEnum.adStateOpen Then
             Stringa = "SELECT Accordi.*  FROM(Accordi) WHERE (((Accordi.Nota)<>'' And (Accordi.Nota) Is Not Null) AND ((Accordi.Capotasto)<>'' And (Accordi.Capotasto) Is Not Null) AND ((Accordi.Tono)<>'' And (Accordi.Tono) Is Not Null)) Order by Accordi.Ordine, Accordi.OrdineTono;"
             RsAccordi.Open(Stringa, Con, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
         End If

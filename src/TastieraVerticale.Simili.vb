@@ -29,9 +29,8 @@ Partial Public Class TastieraVerticale
         ' Tono.
         cmd.Parameters.Append(cmd.CreateParameter("Nota", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, ComboBox1.Text))
         cmd.Parameters.Append(cmd.CreateParameter("Tono", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, ComboBox2.Text))
-        ' Cursor type 3 is adOpenStatic and lock type 3 is adLockOptimistic; a static cursor is
-        ' what makes RecordCount below a real count instead of -1.
-        rs.Open(cmd, , 3, 3)
+        ' A static cursor is what makes RecordCount below a real count instead of -1.
+        rs.Open(cmd, , ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
 
         ' With no match, reopen the previous query text kept in RicordaRecordset so Button42
         ' always has rows to show.
@@ -40,7 +39,7 @@ Partial Public Class TastieraVerticale
             Call Button42_Click(sender, e)
         Else
             rs.Close()
-            rs.Open(RicordaRecordset, con, 3, 3)
+            rs.Open(RicordaRecordset, con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
             Call Button42_Click(sender, e)
         End If
     End Sub
@@ -55,7 +54,7 @@ Partial Public Class TastieraVerticale
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         rs.Close()
-        rs.Open("SELECT Accordi.* FROM Accordi  ORDER BY Accordi.CONTROLLO;", con, 3, 3)
+        rs.Open("SELECT Accordi.* FROM Accordi  ORDER BY Accordi.CONTROLLO;", con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
         rs.MoveFirst()
 
     End Sub
@@ -81,14 +80,13 @@ Partial Public Class TastieraVerticale
     End Sub
     Public Sub ControllaSimili(ByVal NumeroIndice As Long)
 
-        ' State 0 is adStateClosed; Rs2 is only closed when it is open, so the first call does not
-        ' fail.
-        If Not Rs2.State = 0 Then
+        ' Rs2 is only closed when it is open, so the first call does not fail.
+        If Not Rs2.State = ADODB.ObjectStateEnum.adStateClosed Then
             Rs2.Close()
         End If
 
         ' Rows are sorted by the numeric value of capotasto, so a capo of 10 comes after 2.
-        Rs2.Open("Select * from Accordi where IndiceCoppia = " & NumeroIndice & "  order by val(capotasto)", con, 3, 3)
+        Rs2.Open("Select * from Accordi where IndiceCoppia = " & NumeroIndice & "  order by val(capotasto)", con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
         ' One row means no similar chords, so the four navigation buttons are disabled and the
         ' label reads 1/1.
         If Rs2.RecordCount = 1 Then
@@ -147,9 +145,9 @@ Partial Public Class TastieraVerticale
 
         If Rs2.BOF = False Then
             Rs2.MovePrevious()
-            ' MovePrevious from the first row leaves the cursor before it, and -2 is adPosBOF;
-            ' beep and return to the first row so the fields below can be read.
-            If Rs2.AbsolutePosition = -2 Then
+            ' MovePrevious from the first row leaves the cursor before it: beep and return to the
+            ' first row so the fields below can be read.
+            If Rs2.AbsolutePosition = ADODB.PositionEnum.adPosBOF Then
                 Beep()
                 Rs2.MoveFirst()
             End If
@@ -186,9 +184,8 @@ Partial Public Class TastieraVerticale
 
 
             Rs2.MoveNext()
-            ' -3 is adPosEOF, reached by MoveNext from the last row; beep and return to the last
-            ' row.
-            If Rs2.AbsolutePosition = -3 Then
+            ' MoveNext from the last row reaches EOF: beep and return to the last row.
+            If Rs2.AbsolutePosition = ADODB.PositionEnum.adPosEOF Then
                 Beep()
                 Rs2.MoveLast()
             End If

@@ -65,7 +65,7 @@ Partial Public Class TastieraVerticale
         ' The chords the Menu walks, each variant after its chord. Filtra Gruppo falls back on
         ' this text when its group is empty.
         RicordaRecordset = "SELECT Accordi.*  FROM(Accordi) WHERE (((Accordi.Nota)<>'' And (Accordi.Nota) Is Not Null) AND ((Accordi.Capotasto)<>'' And (Accordi.Capotasto) Is Not Null) AND ((Accordi.Tono)<>'' And (Accordi.Tono) Is Not Null)) Order by Accordi.Ordine, Accordi.OrdineTono, Accordi.variante DESC;"
-        rs.Open(RicordaRecordset, con, 3, 3)
+        rs.Open(RicordaRecordset, con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
 
         ' The image values, one a line in the order OriginaleCreaImmagine writes them; without
         ' the file the panel's own values stay.
@@ -179,7 +179,7 @@ Partial Public Class TastieraVerticale
 
     Private Sub TastieraVerticale_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' KeyPreview is on, so Esc closes the window whichever control has the focus.
-        If e.KeyChar = ChrW(27) Then Me.Close()
+        If e.KeyChar = ChrW(Keys.Escape) Then Me.Close()
     End Sub
 
     Private Sub EsciToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EsciToolStripMenuItem.Click

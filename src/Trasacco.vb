@@ -21,6 +21,6 @@ Public Class Trasacco
     End Sub
 
     Private Sub Trasacco_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        If e.KeyChar = ChrW(27) Then Me.Close()
+        If e.KeyChar = ChrW(Keys.Escape) Then Me.Close()
     End Sub
 End Class

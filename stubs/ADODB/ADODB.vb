@@ -24,6 +24,17 @@ Namespace ADODB
         adParamInput = 1
     End Enum
 
+    Public Enum ObjectStateEnum
+        adStateClosed = 0
+        adStateOpen = 1
+    End Enum
+
+    Public Enum PositionEnum
+        adPosUnknown = -1
+        adPosBOF = -2
+        adPosEOF = -3
+    End Enum
+
     Public Class Connection
         Public ConnectionString As String = ""
         Friend Db As SqliteConnection
@@ -36,7 +47,7 @@ Namespace ADODB
         ''' <summary>0 closed, 1 open.</summary>
         Public ReadOnly Property State As Integer
             Get
-                Return If(Db Is Nothing, 0, 1)
+                Return If(Db Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
             End Get
         End Property
 
@@ -200,7 +211,7 @@ Namespace ADODB
 
         Public ReadOnly Property State As Integer
             Get
-                Return If(Aperto, 1, 0)
+                Return If(Aperto, ObjectStateEnum.adStateOpen, ObjectStateEnum.adStateClosed)
             End Get
         End Property
 
@@ -225,13 +236,13 @@ Namespace ADODB
             End Get
         End Property
 
-        ''' <summary>From 1 on a row; -2 at BOF, -3 at EOF, -1 when empty.</summary>
+        ''' <summary>From 1 on a row.</summary>
         Public ReadOnly Property AbsolutePosition As Integer
             Get
                 Aperto_()
-                If Righe.Count = 0 Then Return -1
-                If Pos < 0 Then Return -2
-                If Pos >= Righe.Count Then Return -3
+                If Righe.Count = 0 Then Return PositionEnum.adPosUnknown
+                If Pos < 0 Then Return PositionEnum.adPosBOF
+                If Pos >= Righe.Count Then Return PositionEnum.adPosEOF
                 Return Pos + 1
             End Get
         End Property
