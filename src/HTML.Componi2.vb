@@ -6,7 +6,7 @@ Partial Public Class HTML
         Dim i As Long
         Dim pdf As vbPDF
 
-        Dim RS As ADODB.Recordset, k1 As String, Password As String
+        Dim RS As ADODB.Recordset, TitoloPagina As String, Password As String
         Dim Img As Long
 
         ' The connection is kept between calls and opened only on first use.
@@ -37,14 +37,14 @@ Partial Public Class HTML
         ReDim Posizioni(RS.RecordCount, 5)
 
         i = 1
-        k1 = ""
+        TitoloPagina = ""
         ' The title and the file name come from the first record, so at least one row must match.
         If RS.Fields("D4").Value = False Then
             NomeCanzone = RS.Fields("Nota").Value & " " & RS.Fields("Tono").Value & " a 3 dita"
-            k1 = RS.Fields("Nota").Value & " " & RS.Fields("Tono").Value & " a 3 dita"
+            TitoloPagina = RS.Fields("Nota").Value & " " & RS.Fields("Tono").Value & " a 3 dita"
         Else
             NomeCanzone = RS.Fields("Nota").Value & " " & RS.Fields("Tono").Value & " a 4 dita"
-            k1 = RS.Fields("Nota").Value & " " & RS.Fields("Tono").Value & " a 4 dita"
+            TitoloPagina = RS.Fields("Nota").Value & " " & RS.Fields("Tono").Value & " a 4 dita"
 
         End If
         ' Example: "F# min a 3 dita" becomes "Fdmina3dita.PDF", with "#" replaced and spaces
@@ -83,7 +83,7 @@ Partial Public Class HTML
                 .BeginPage()
                 .SetFont("Arial", 18, vbPDF.pdfFontStyle.pdfBold)
                 .SetFont("Arial", 18, vbPDF.pdfFontStyle.pdfBold)
-                .DrawText(8, 2, k1, vbPDF.pdfTextAlignment.pdfCenter)
+                .DrawText(8, 2, TitoloPagina, vbPDF.pdfTextAlignment.pdfCenter)
                 .SetColorLine("Black")
                 .DrawLine(1, 4, 20, 4)
                 .DrawLine(1, 27, 20, 27)

@@ -4,9 +4,6 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class HTML
     Inherits System.Windows.Forms.Form
 
-#Region "Windows Form Designer generated code "
-#End Region
-
     Public Sub ScriveIndex()
 
         'apro il file di testo

@@ -34,24 +34,23 @@ Partial Public Class TastieraVerticale
     ''' </summary>
     Private Sub ComponiPicture()
         Dim n As Long
-        Dim val1, val2 As String
+        Dim Capotasto As String
         Dim spostamento As Integer
         ' With no current record, nothing is changed and the form keeps what it already showed.
         If rs.EOF Then Exit Sub
         RsVideo = rs
-        val1 = rs.Fields("capotasto").Value
-        TextBox3.Text = val1
+        Capotasto = rs.Fields("capotasto").Value
+        TextBox3.Text = Capotasto
         ' For example, capotasto "3" loads Mezzomanico3.jpg from Resources. Image.FromFile throws
         ' if that file is absent.
-        Stringa = "Mezzomanico" & val1
-        val2 = System.IO.Path.Combine(MyDirPath, "Resources", Stringa & ".jpg")
+        Stringa = "Mezzomanico" & Capotasto
         If Myaccordo.Image IsNot Nothing Then Myaccordo.Image.Dispose()
-        Myaccordo.Image = Image.FromFile(val2)
+        Myaccordo.Image = Image.FromFile(System.IO.Path.Combine(MyDirPath, "Resources", Stringa & ".jpg"))
         spostamento = 0
         ' Capotasto 0 or 1 gives an offset of 0, and capotasto 5 gives 4. Fret numbers are reduced
         ' by this offset to fit the neck picture that starts at the capotasto. CDbl throws if
         ' capotasto is not numeric.
-        If CDbl(val1) > 1 Then spostamento = CDbl(val1) - 1
+        If CDbl(Capotasto) > 1 Then spostamento = CDbl(Capotasto) - 1
         TextBox1.Text = rs.Fields("nota").Value
         TextBox2.Text = rs.Fields("tono").Value
         TextBox4.Text = rs.Fields("nota").Value & " " & rs.Fields("tono").Value
