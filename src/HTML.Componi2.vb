@@ -25,8 +25,8 @@ Partial Public Class HTML
 
         RS = New ADODB.Recordset
         ' A static cursor is needed so that RecordCount gives the real row count used to size
-        ' Posizioni and to bound the page loop. Quotes in NomeHTML are doubled so the value stays one
-        ' SQL string literal.
+        ' Posizioni and to bound the page loop. Quotes in NomeHTML are doubled so the value stays
+        ' one SQL string literal.
         RS.Open("Select * from " & nomeTabella & " where " & nomeTabella & ".HTML = '" & _
                 Replace(NomeHTML, "'", "''") & "' order by scala", Con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
 

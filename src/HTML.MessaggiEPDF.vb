@@ -157,8 +157,6 @@ Partial Public Class HTML
             If conta > 6 Then
                 Beep()
             End If
-            PrimoTono = ""
-            PrimaNota = ""
             PrimaNota = UCase(Rs.Fields("nota").Value)
 
             PrimoTono = UCase(Rs.Fields("tono").Value)
